@@ -1,0 +1,55 @@
+Partial Class formOpportunity
+    Inherits Desktop_Sales_Manager.formMDIMaster
+
+    Friend WithEvents lblBOD As System.Windows.Forms.Label
+    Friend WithEvents lblLastModified As System.Windows.Forms.Label
+    Friend WithEvents lblExpectedDate As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents lblSalesCycle As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents lblClosedDate As System.Windows.Forms.Label
+    Friend WithEvents meterRating As Desktop_Sales_Manager.clsMeter
+    Friend WithEvents meterOurSales As Desktop_Sales_Manager.clsMeter
+    Friend WithEvents meterOurSolution As Desktop_Sales_Manager.clsMeter
+    Friend WithEvents meterCompetiveSolution As Desktop_Sales_Manager.clsMeter
+    Friend WithEvents meterCompetitiveSales As Desktop_Sales_Manager.clsMeter
+    Friend WithEvents lblWeightedRevenue As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents lblFYQuarter As System.Windows.Forms.Label
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents lblFYMonth As System.Windows.Forms.Label
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents lblFYDay As System.Windows.Forms.Label
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents rib_FY As Desktop_Sales_Manager.clsRibbonBox
+    Friend WithEvents ClsRibbonBox3 As Desktop_Sales_Manager.clsRibbonBox
+    Friend WithEvents rib_Sales_Cycle As Desktop_Sales_Manager.clsRibbonBox
+    Friend WithEvents ClsRibbonBox1 As Desktop_Sales_Manager.clsRibbonBox
+    Friend WithEvents btnWatched As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btn_Set_Watched As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btn_Set_NotWatched As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents Bar1 As DevComponents.DotNetBar.Bar
+    Friend WithEvents btn_DateTimeStamp As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btn_Expanded_Editor As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents Bar2 As DevComponents.DotNetBar.Bar
+    Friend WithEvents Bar3 As DevComponents.DotNetBar.Bar
+    Friend WithEvents btn_DateTimeStamp_J1 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btn_Expanded_Editor_J1 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btn_DateTimeStamp_J2 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btn_Expanded_Editor_J2 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btn_Email_Journal As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btn_Task_Journal As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btn_Appointment_Journal As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents rib_Contacts As DevComponents.DotNetBar.RibbonTabItem
+    Friend WithEvents btn_Outlook_Action As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents rib_Journal As DevComponents.DotNetBar.RibbonTabItem
+    Friend WithEvents rib_Journal1 As DevComponents.DotNetBar.RibbonTabItem
+    Friend WithEvents rib_Journal2 As DevComponents.DotNetBar.RibbonTabItem
+    Friend WithEvents rib_Group_Journals As DevComponents.DotNetBar.RibbonTabItemGroup
+    Friend WithEvents btn_Clipboard_Name_Address As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btn_Clipboard_All As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents LabelItem1 As DevComponents.DotNetBar.LabelItem
+    Friend WithEvents LabelItem2 As DevComponents.DotNetBar.LabelItem
+End Class
