@@ -204,7 +204,8 @@ Friend Class Licenser
         Try
             InstallationDate = CDate(Decrypt(EncryptedInstallationdate))
         Catch ex As Exception
-            InstallationDate = Now
+            ' An unreadable installation date ends the trial; it does not start a new one.
+            InstallationDate = Date.MinValue
         End Try
     End Sub
     Friend Function StateString(ByVal theState As String) As LicenseStatus

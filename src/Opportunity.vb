@@ -67,7 +67,7 @@ Public Class Opportunity
             ' Address(n) read below.
             globalAddress.LoadAddress(MyVal)
 
-            MyContact = globalAddress.Contacts(Data(globalLabels.ContactIndex))
+            MyContact = globalAddress.FirstName(Data(globalLabels.ContactIndex))
             MyContact = BuildDelimitedString(MyContact, Delimiter, globalAddress.LastName(Data(globalLabels.ContactIndex)))
             MyContact = BuildDelimitedString(MyContact, Delimiter, globalAddress.Address(0))
             MyContact = BuildDelimitedString(MyContact, Delimiter, globalAddress.Address(1))
@@ -1182,7 +1182,7 @@ Public Class Opportunity
                     Case 71  '71 FY ClosedQuarter
                         myField = Me.FY_ClosedQuarterString
                     Case 72
-                        myField = globalAddress.Contacts(Me.myFields(globalLabels.ContactIndex))
+                        myField = globalAddress.FirstName(Me.myFields(globalLabels.ContactIndex))
                     Case 73
                         myField = globalAddress.LastName(Me.myFields(globalLabels.ContactIndex))
                     Case 74
@@ -1423,7 +1423,7 @@ Public Class Opportunity
                         Dim myQuarter As Long = (Me.FY_ClosedYear * 10) + Me.FY_ClosedQuarter
                         Return Format(myQuarter, numberString2)
                     Case 72
-                        theKeyValue = globalAddress.Contacts(Me.Data(globalLabels.ContactIndex))
+                        theKeyValue = globalAddress.FirstName(Me.Data(globalLabels.ContactIndex))
                     Case 73
                         theKeyValue = globalAddress.LastName(Me.Data(globalLabels.ContactIndex))
                     Case 74

@@ -48,6 +48,13 @@ Public Class RegistrySettings
 	Friend Filter_Begin As Integer = -365
 	Friend Filter_End As Integer = 365
 	Friend Prefers_Journal As Boolean = True
+	Friend Email_Prefers_Include_Message As Boolean = True
+	Friend Calendar_Outlook_FolderEntryID As String = ""
+	Friend Calendar_DaysBefore As Integer = 30
+	Friend Calendar_DaysAfter As Integer = 90
+	Friend Calendar_Uses_Desktop As Boolean = True
+	Friend Calendar_Uses_Google As Boolean = False
+	Friend Calendar_Uses_Outlook As Boolean = False
 	Public Property LastLocation() As String
 		Get
 			Return myLastLocation
@@ -288,6 +295,7 @@ Public Class RegistrySettings
         Registry.SaveSetting(myAppName, "DateTimeStampStateChange", "StateChange", DateTimeStampStateChange.ToString)
         ' this covers journaling
         Registry.SaveSetting(myAppName, "Journal", "Uses", Prefers_Journal.ToString)
+        Registry.SaveSetting(myAppName, "Journal", "IncludeMessage", Email_Prefers_Include_Message.ToString)
         Registry.SaveSetting(myAppName, "FY", "Month", FY_Start_Month.ToString)
         Registry.SaveSetting(myAppName, "FY", "DayOfMonth", FY_Start_Day.ToString)
         Registry.SaveSetting(myAppName, "Post Office", "Name", PO_Name)
@@ -307,6 +315,13 @@ Public Class RegistrySettings
             Registry.SaveSetting(myAppName, "Filter", "Use" + Counter.ToString, Me.FieldFilter(Counter).ToString)
         Next Counter
         Registry.SaveSetting(myAppName, "Filter", "Text", FieldFilter_Text)
+        Registry.SaveSetting(myAppName, "Calendar", "OutlookFolderEntryID", Calendar_Outlook_FolderEntryID)
+        Registry.SaveSetting(myAppName, "Calendar", "DaysBefore", Calendar_DaysBefore)
+        Registry.SaveSetting(myAppName, "Calendar", "DaysAfter", Calendar_DaysAfter)
+        Registry.SaveSetting(myAppName, "Calendar", "UsesDesktop", Calendar_Uses_Desktop.ToString)
+        Registry.SaveSetting(myAppName, "Calendar", "UsesGoogle", Calendar_Uses_Google.ToString)
+        Registry.SaveSetting(myAppName, "Calendar", "UsesOutlook", Calendar_Uses_Outlook.ToString)
+        Registry.SaveSettingsToFile()
 
     End Sub
     Public Sub GetSettings()
@@ -365,8 +380,8 @@ Public Class RegistrySettings
         Dim License_Installation_Date, License_State, License_Key_String, License_Unique_ID As String
         License_Installation_Date = CStr(Registry.GetSetting(myAppName, "Status", "1", License.Encrypt(System.DateTime.Now.ToString)))
         License_State = CStr(Registry.GetSetting(myAppName, "Status", "2", License.Encrypt(Licenser.LicenseStatus.Evaluation.ToString)))
-        License_Key_String = CStr(Registry.GetSetting(myAppName, "Status", "3", ""))
-        License_Unique_ID = CStr(Registry.GetSetting(myAppName, "Status", "4", ""))
+        License_Key_String = CStr(Registry.GetSetting(myAppName, "Status", "3", License.Encrypt("")))
+        License_Unique_ID = CStr(Registry.GetSetting(myAppName, "Status", "4", License.Encrypt("")))
         License.DownloadSite = CStr(Registry.GetSetting(myAppName, "Status", "Download", License.Encrypt("")))
         License.LeadSource = CStr(Registry.GetSetting(myAppName, "Status", "Source", ""))
         License.Set_License_Encrypted_Info(License_Installation_Date, License_State, License_Key_String, License_Unique_ID)
@@ -376,6 +391,7 @@ Public Class RegistrySettings
         DateTimeStampName = Boolean.Parse(Registry.GetSetting(myAppName, "DateTimeStamp", "UseName", "True"))
         DateTimeStampStateChange = Boolean.Parse(Registry.GetSetting(myAppName, "DateTimeStampStateChange", "StateChange", "True"))
         Prefers_Journal = Boolean.Parse(Registry.GetSetting(myAppName, "Journal", "Uses", "True"))
+        Email_Prefers_Include_Message = Boolean.Parse(Registry.GetSetting(myAppName, "Journal", "IncludeMessage", "True"))
         FY_Start_Month = CInt(Registry.GetSetting(myAppName, "FY", "Month", "1"))
         FY_Start_Day = CInt(Registry.GetSetting(myAppName, "FY", "DayOfMonth", "1"))
         FY_Start_Of_Year = FY_Year.SetFYStart(FY_Start_Month, FY_Start_Day)
@@ -401,6 +417,12 @@ Public Class RegistrySettings
             Me.FieldFilter(Counter) = Boolean.Parse(Registry.GetSetting(myAppName, "Filter", "Use" + Counter.ToString, "True"))
         Next Counter
         Me.FieldFilter_Text = Registry.GetSetting(myAppName, "Filter", "Text", "")
+        Calendar_Outlook_FolderEntryID = CStr(Registry.GetSetting(myAppName, "Calendar", "OutlookFolderEntryID", ""))
+        Calendar_DaysBefore = Registry.GetSetting(myAppName, "Calendar", "DaysBefore", 30)
+        Calendar_DaysAfter = Registry.GetSetting(myAppName, "Calendar", "DaysAfter", 90)
+        Calendar_Uses_Desktop = Boolean.Parse(Registry.GetSetting(myAppName, "Calendar", "UsesDesktop", "True"))
+        Calendar_Uses_Google = Boolean.Parse(Registry.GetSetting(myAppName, "Calendar", "UsesGoogle", "False"))
+        Calendar_Uses_Outlook = Boolean.Parse(Registry.GetSetting(myAppName, "Calendar", "UsesOutlook", "False"))
 
     End Sub
     Private Function StringToIndex(ByVal theRegistryString As String, ByVal thedefaultOrder As Integer) As Integer

@@ -63,6 +63,14 @@ Public Class User
         myFields(5) = telephone
     End Sub
 
+    Public Function HasMemberGotPhoneNumber(ByVal name As String, ByVal telephone As String) As Boolean
+        Return myFields(1) = name AndAlso myFields(5) = telephone
+    End Function
+
+    Public Function HasEmail(ByVal email As String) As Boolean
+        Return String.Equals(myFields(4), email, StringComparison.OrdinalIgnoreCase)
+    End Function
+
 #End Region
 
 #Region "Constructor."

@@ -238,6 +238,15 @@ Public Class clsfieldLabels
         End Get
     End Property
 
+    ''' <summary>
+    ''' A label is there when it is not empty.
+    ''' </summary>
+    Public ReadOnly Property Label_There(ByVal Index As Integer) As Boolean
+        Get
+            Return Label(Index).Length > 0
+        End Get
+    End Property
+
     Public ReadOnly Property [Label](ByVal Index As Integer) As String
         Get
             Dim MapColumn As Integer = Index

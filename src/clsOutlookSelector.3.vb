@@ -331,7 +331,7 @@ Partial Public Class clsOutlookSelector
                 'filter by search criteria
                 searchApproved = True
                 If txtSearch.TextLength > 0 Then
-                    searchApproved = common.globalOutlook.OutlookSearch(x, txtSearch.Text)
+                    searchApproved = common.globalOutlook.IsStringInContact(x, txtSearch.Text)
                 End If
 
                 If searchApproved Then

@@ -1,5 +1,5 @@
 Public Class clsSalesPeople
-    Inherits System.Collections.ObjectModel.Collection(Of clsSalesPerson)
+    Inherits System.Collections.ObjectModel.Collection(Of User)
 
     ''' <summary>
     ''' TheIDString carries two parts separated by a line break, passed in order to

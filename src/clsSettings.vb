@@ -3,9 +3,10 @@ Option Explicit On
 Imports System.IO
 Imports System.IO.IsolatedStorage
 
-Public Class clsSettings
+Public Class CSettings
 
     Friend ds As dataSetRegistry = New dataSetRegistry
+    Friend AlternatePath As String
     Private isLoaded As Boolean
     Friend DefaultFileName As String
     Friend ErrorMessage As String
@@ -23,6 +24,18 @@ Public Class clsSettings
         isLoaded = False
         ErrorMessage = ""
         ds = New dataSetRegistry
+    End Sub
+
+    Friend Sub New(ByVal UseAppName As Boolean)
+        Me.New()
+    End Sub
+
+    ''' <summary>
+    ''' Reads the stored settings once, before the first one is read or written.
+    ''' </summary>
+    Private Sub EnsureLoaded()
+        If Not isLoaded Then Load_SettingsFromFile()
+        isLoaded = True
     End Sub
 
     Friend Function File_Exists(ByVal FileName As String) As Boolean
@@ -213,6 +226,7 @@ Public Class clsSettings
         Dim retstring As String
 
         retstring = ""
+        EnsureLoaded()
         If Not IsNothing(ds) Then
 
             tempstring = _Combined_Key(Category, Key)
@@ -234,13 +248,20 @@ Public Class clsSettings
     End Function
 
     ''' <summary>
-    ''' Appends a new row rather than updating one, and any exception is swallowed without touching
-    ''' ErrorMessage, so callers get no sign that the value was not stored.
+    ''' Updates the row of the key, or adds one when there is none; any exception is swallowed
+    ''' without touching ErrorMessage, so callers get no sign that the value was not stored.
     ''' </summary>
     Friend Sub SaveSetting(ByVal AppName As String, ByVal Category As String, ByVal Key As String, ByVal Value As String)
         Try
             Dim newSetting As dataSetRegistry.SettingsRow
 
+            EnsureLoaded()
+            For Each newSetting In ds.Settings.Rows
+                If Not newSetting.IsKeyNull AndAlso newSetting.Key = _Combined_Key(Category, Key) Then
+                    newSetting.Value = Value
+                    Exit Sub
+                End If
+            Next
             newSetting = ds.Settings.NewSettingsRow
             newSetting.Key = _Combined_Key(Category, Key)
             newSetting.Value = Value
@@ -251,57 +272,19 @@ Public Class clsSettings
     End Sub
 
     Friend Sub SaveSetting(ByVal AppName As String, ByVal Category As String, ByVal Key As String, ByVal Value As Boolean)
-        Try
-            Dim newSetting As dataSetRegistry.SettingsRow
-            Dim newValue As String
-
-            newSetting = ds.Settings.NewSettingsRow
-            newSetting.Key = _Combined_Key(Category, Key)
-            newValue = Value.ToString
-            newSetting.Value = newValue
-            ds.Settings.AddSettingsRow(newSetting)
-        Catch ex As Exception
-            ' do nofin
-        End Try
+        SaveSetting(AppName, Category, Key, Value.ToString)
     End Sub
 
     Friend Sub SaveSetting(ByVal AppName As String, ByVal Category As String, ByVal Key As String, ByVal Value As Integer)
-        Try
-            Dim newSetting As dataSetRegistry.SettingsRow
-
-            newSetting = ds.Settings.NewSettingsRow
-            newSetting.Key = _Combined_Key(Category, Key)
-            newSetting.Value = Value.ToString
-            ds.Settings.AddSettingsRow(newSetting)
-        Catch ex As Exception
-            ' do nofin
-        End Try
+        SaveSetting(AppName, Category, Key, Value.ToString)
     End Sub
 
     Friend Sub SaveSetting(ByVal AppName As String, ByVal Category As String, ByVal Key As String, ByVal Value As Decimal)
-        Try
-            Dim newSetting As dataSetRegistry.SettingsRow
-
-            newSetting = ds.Settings.NewSettingsRow
-            newSetting.Key = _Combined_Key(Category, Key)
-            newSetting.Value = Value.ToString
-            ds.Settings.AddSettingsRow(newSetting)
-        Catch ex As Exception
-            ' do nofin
-        End Try
+        SaveSetting(AppName, Category, Key, Value.ToString)
     End Sub
 
     Friend Sub SaveSetting(ByVal AppName As String, ByVal Category As String, ByVal Key As String, ByVal Value As Double)
-        Try
-            Dim newSetting As dataSetRegistry.SettingsRow
-
-            newSetting = ds.Settings.NewSettingsRow
-            newSetting.Key = _Combined_Key(Category, Key)
-            newSetting.Value = Value.ToString
-            ds.Settings.AddSettingsRow(newSetting)
-        Catch ex As Exception
-            ' do nofin
-        End Try
+        SaveSetting(AppName, Category, Key, Value.ToString)
     End Sub
 
 End Class

@@ -74,7 +74,7 @@ Public Class cls_Outlook
     ''' Default property. True when theString occurs, ignoring case, in the contact's full name and
     ''' company or in either e-mail address. False when the contact cannot be wrapped.
     ''' </summary>
-    Default Friend ReadOnly Property IsStringInContact(ByVal theContact, ByVal theString As String) As Boolean
+    Default Friend ReadOnly Property IsStringInContact(ByVal theContact As Object, ByVal theString As String) As Boolean
         Get
             IsStringInContact = False
             Dim tempName As String
@@ -810,7 +810,7 @@ Public Class cls_Outlook
     ''' Fills a template by replacing each "&lt;Label&gt;" token with the matching contact field.
     ''' Unknown tokens are left as written. A Nothing contact gives "".
     ''' </summary>
-    Friend ReadOnly Property OutlookMap2ContactInfo(ByVal theContact, ByVal theMAPString As String) As String
+    Friend ReadOnly Property OutlookMap2ContactInfo(ByVal theContact As Object, ByVal theMAPString As String) As String
         Get
             If IsNothing(theContact) Then
                 Return ""

@@ -21,6 +21,10 @@ Module common
 #Region " Commbox "
     Friend Const globalDatafields As Integer = 20
     Friend Const globalSpecialFields As Integer = 60
+    ''' <summary>
+    ''' The field that names an opportunity in lists and navigator nodes.
+    ''' </summary>
+    Friend Const NameField As Integer = 1
 
 #End Region
 
@@ -44,7 +48,7 @@ Module common
     Friend globalLabels As New clsfieldLabels
     Friend globalStatus As New Status
     Friend globalOpportunity As New formOpportunity
-    Friend globalEntertainment As New formBuildingReport
+    Friend globalEntertainment As New clsAlert_ReportProgress
 #End Region
 
 #Region " Global strings "
@@ -59,7 +63,14 @@ Module common
 #End Region
 
 #Region " globalOutlook "
-    Friend globalOutlook As New clsOutlook
+    Friend globalOutlook As New cls_Outlook
+#End Region
+
+#Region " Calendars "
+    Friend globalDesktop As New cls_Desktop_Storage
+    Friend globalGoogle As New cls_Google
+    Friend global_Appointments As New Collection
+    Friend global_Appointments_Load_Was_Attempted As Boolean
 #End Region
 
 #Region " Colors "
@@ -99,6 +110,16 @@ Module common
         VeryPositive = 5
         BestPossible = 6
 
+    End Enum
+
+    ''' <summary>
+    ''' Where an appointment is kept.
+    ''' </summary>
+    Enum Calendars_Supported
+        Unknown
+        Desktop
+        Google
+        Outlook
     End Enum
 
 #End Region

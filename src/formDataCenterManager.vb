@@ -96,7 +96,7 @@ Public Class formDataCenterManager
         If TheBox.Number > 0 Then
             Try
                 MailboxResponse = myDC.Mailbox_Info(myPass.Tergo("Get_Mailbox"), PO_Name, TheBox.Number)
-                If InStr(SaveMessage, "not successful") Then
+                If InStr(MailboxResponse, "not successful") Then
                     Return False
                 Else
                     MyResult = True

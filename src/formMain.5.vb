@@ -162,59 +162,59 @@ Partial Public Class formMain
 #End Region
 
   Private Sub rbtn_Reports_Deals_Active_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
-      Handles rbtn_Reports_Deals_PastDue.Click
+      Handles rbtn_Reports_Deals_PastDue.Click, rbtn_Reports_Deals_Overview.Click, rbtn_Reports_Deals_BigDeals.Click, rbtn_Reports_Deals_Active.Click, rbtn_Reports_Deals_Close.Click, rbtn_Reports_Deals_DealSheets.Click, rbtn_Reports_Deals_Contacts.Click, rbtn_Reports_Deals_Journal.Click
 
     ' Each report button passes itself along with its report group name.
     ShowReport(CType(sender, BaseItem), "Deals")
 
   End Sub
 
-  Private Sub rbtn_Reports_Forecast_Bar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub rbtn_Reports_Forecast_Bar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtn_Reports_Forecast_Revenue.Click, rbtn_Reports_Forecast_Month.Click, rbtn_Reports_Forecast_Timing.Click, rbtn_Reports_Forecast_Bar.Click, rbtn_Reports_Forecast_Pie.Click, rbtn_Reports_Forecast_Radar.Click
 
     ShowReport(CType(sender, BaseItem), "Forecast")
 
   End Sub
 
-  Private Sub rbtn_Reports_Analysis_SummaryAnalysis_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub rbtn_Reports_Analysis_SummaryAnalysis_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtn_Reports_Analysis_SummaryAnalysis.Click, rbtn_Reports_Analysis_SalesCycle.Click, rbtn_Reports_Analysis_Winning.Click, rbtn_Reports_Analysis_Advantage.Click, rbtn_Reports_Analysis_Selling.Click, rbtn_Reports_Analysis_Selling_Competitors.Click, rbtn_Reports_Analysis_Offering.Click, rbtn_Reports_Analysis_OfferingCompetitors.Click
 
     ShowReport(CType(sender, BaseItem), "Analysis")
 
   End Sub
 
-  Private Sub rbtn_Reports_Executive_Active_Age_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub rbtn_Reports_Executive_Active_Age_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtn_Reports_Executive_Revenue.Click, rbtn_Reports_Executive_Revenue_Month.Click, rbtn_Reports_Executive_BigDeals.Click, rbtn_Reports_Executive_WinLoss_MTD.Click, rbtn_Reports_Executive_WinLoss_QTD.Click, rbtn_Reports_Executive_WinLoss_LastMonth.Click, rbtn_Reports_Executive_WinLoss_LastQtr.Click, rbtn_Reports_Executive_PastDue.Click, rbtn_Reports_Executive_Close.Click, rbtn_Reports_Executive_SalesCycle.Click, rbtn_Reports_Executive_Active_Age.Click, rbtn_Reports_Executive_Close_Days.Click, rbtn_Reports_Executive_Advantage.Click
 
     ShowReport(CType(sender, BaseItem), "Executive")
 
   End Sub
 
-  Private Sub rbtn_Reports_Revenue_Bar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub rbtn_Reports_Revenue_Bar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtn_Reports_Revenue_Projection.Click, rbtn_Reports_Revenue_Project_Month.Click, rbtn_Reports_Revenue_Bar.Click, rbtn_Reports_Revenue_Pie.Click, rbtn_Reports_Revenue_Radar.Click, rbtn_Reports_Revenue_WinLoss_MTD.Click, rbtn_Reports_Revenue_WinLoss_QTD.Click, rbtn_Reports_Revenue_WinLoss_Last_QTR.Click, rbtn_Reports_Revenue_WinLoss_Last_Month.Click
 
     ShowReport(CType(sender, BaseItem), "Revenue")
 
   End Sub
 
-  Private Sub rbtn_Opp_Paste_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub rbtn_Opp_Paste_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtn_Opp_Paste.Click, rbtn_Opp_Cut.Click, rbtn_Opp_Copy.Click, rbtn_Opp_Cut_1.Click, rbtn_Opp_Copy_1.Click
 
     ' The button's caption is used as the action name, so changing its Text changes what runs.
     OpportunityAction(CType(sender, BaseItem).Text, "")
 
   End Sub
 
-  Private Sub rbtn_Opp_Status_SelectAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub rbtn_Opp_Status_SelectAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtn_Opp_Status_SelectAll.Click
 
     SetStatusCheckboxes(True, True, True, True, True, True)
     Refresh_All_Child_Windows()
 
   End Sub
 
-  Private Sub rbtn_Opp_Status_Select_Active_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub rbtn_Opp_Status_Select_Active_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtn_Opp_Status_Select_Active.Click
 
     SetStatusCheckboxes(True, True, True, False, False, False)
     Refresh_All_Child_Windows()
 
   End Sub
 
-  Private Sub chkStatusContract_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub chkStatusContract_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkStatusPostponed.CheckedChanged, chkStatusLost.CheckedChanged, chkStatusWon.CheckedChanged, chkStatusContract.CheckedChanged, chkStatusEngaged.CheckedChanged, chkStatusUnknown.CheckedChanged
 
     ' While this flag is set, checkbox changes skip the refresh, so a batch of changes can refresh
     ' once.
@@ -263,7 +263,7 @@ Partial Public Class formMain
 
   End Sub
 
-  Private Sub rbtn_Opp_Dates_All_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub rbtn_Opp_Dates_All_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtn_Opp_Dates_All.Click
 
     Try
       ' A ten-year window around today stands for all dates. If a picker's MinDate or MaxDate is
@@ -280,7 +280,7 @@ Partial Public Class formMain
 
   End Sub
 
-  Private Sub dateBegin_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub dateBegin_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dateBegin.ValueChanged, dateEnd.ValueChanged
 
     If IgnoreDateClicks Then
       Return
@@ -292,7 +292,7 @@ Partial Public Class formMain
   End Sub
 
 
-  Private Sub rbtn_Opp_Dates_This_Week_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub rbtn_Opp_Dates_This_Week_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtn_Opp_Dates_This_Week.Click
 
     Dim myStart As DateTime
     Dim myEnd As DateTime
@@ -304,7 +304,7 @@ Partial Public Class formMain
 
   End Sub
 
-  Private Sub rbtn_Opp_Dates_This_Month_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub rbtn_Opp_Dates_This_Month_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtn_Opp_Dates_This_Month.Click
 
     Dim myStart As Date
     Dim myEnd As Date
@@ -316,7 +316,7 @@ Partial Public Class formMain
 
   End Sub
 
-  Private Sub rbtn_Opp_Dates_This_Quarter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub rbtn_Opp_Dates_This_Quarter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtn_Opp_Dates_This_Quarter.Click
 
     Dim myStart As Date
     Dim myEnd As Date
@@ -372,7 +372,7 @@ Partial Public Class formMain
 
   End Sub
 
-  Private Sub rbtn_Opp_Dates_Last_Week_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub rbtn_Opp_Dates_Last_Week_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtn_Opp_Dates_Last_Week.Click
 
     Dim myStart As Date
     Dim myEnd As Date
@@ -385,7 +385,7 @@ Partial Public Class formMain
 
   End Sub
 
-  Private Sub rbtn_Opp_Dates_Last_Month_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub rbtn_Opp_Dates_Last_Month_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtn_Opp_Dates_Last_Month.Click
 
     Dim myStart As Date
     Dim myEnd As Date
@@ -399,7 +399,7 @@ Partial Public Class formMain
 
   End Sub
 
-  Private Sub rbtn_Opp_Dates_Last_Quarter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub rbtn_Opp_Dates_Last_Quarter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtn_Opp_Dates_Last_Quarter.Click
 
     Dim myStart As Date
     Dim myEnd As Date
@@ -412,7 +412,7 @@ Partial Public Class formMain
 
   End Sub
 
-  Private Sub rbtn_Opp_Dates_Next_7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub rbtn_Opp_Dates_Next_7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtn_Opp_Dates_Next_7.Click
 
     Dim myStart As Date
     Dim myEnd As Date
@@ -426,7 +426,7 @@ Partial Public Class formMain
 
   End Sub
 
-  Private Sub rbtn_Opp_Dates_Next_30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub rbtn_Opp_Dates_Next_30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtn_Opp_Dates_Next_30.Click
 
     Dim myStart As Date
     Dim myEnd As Date
@@ -438,7 +438,7 @@ Partial Public Class formMain
 
   End Sub
 
-  Private Sub rbtn_Opp_Dates_Last_7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub rbtn_Opp_Dates_Last_7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtn_Opp_Dates_Last_7.Click
 
     Dim myStart As Date
     Dim myEnd As Date
@@ -451,7 +451,7 @@ Partial Public Class formMain
 
   End Sub
 
-  Private Sub rbtn_Opp_Dates_Last_30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub rbtn_Opp_Dates_Last_30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtn_Opp_Dates_Last_30.Click
 
     Dim myStart As Date
     Dim myEnd As Date
@@ -464,7 +464,7 @@ Partial Public Class formMain
 
   End Sub
 
-  Private Sub rbtn_Opp_Dates_FY_Month_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub rbtn_Opp_Dates_FY_Month_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtn_Opp_Dates_This_FY_Month.Click
 
     Dim myStart As Date
     Dim myEnd As Date
@@ -476,7 +476,7 @@ Partial Public Class formMain
 
   End Sub
 
-  Private Sub rbtn_Opp_Dates_This_FY_Quarter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub rbtn_Opp_Dates_This_FY_Quarter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtn_Opp_Dates_This_FY_Quarter.Click
 
     Dim myStart As Date
     Dim myEnd As Date
@@ -488,7 +488,7 @@ Partial Public Class formMain
 
   End Sub
 
-  Private Sub rbtn_Opp_Dates_Last_FY_Month_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub rbtn_Opp_Dates_Last_FY_Month_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtn_Opp_Dates_Last_FY_Month.Click
 
     Dim myStart As Date
     Dim myEnd As Date
@@ -500,7 +500,7 @@ Partial Public Class formMain
 
   End Sub
 
-  Private Sub rbtn_Opp_Dates_Last_FY_Quarter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub rbtn_Opp_Dates_Last_FY_Quarter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtn_Opp_Dates_Last_FY_Quarter.Click
 
     Dim myStart As Date
     Dim myEnd As Date
@@ -512,38 +512,38 @@ Partial Public Class formMain
 
   End Sub
 
-  Private Sub rbtn_Help_About_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub rbtn_Help_About_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtn_Help_About.Click
 
     Help_About()
 
   End Sub
 
-  Private Sub rbtn_Help_Contents_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub rbtn_Help_Contents_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtn_Help_Contents.Click
 
     globalShowHelp(Me, HelpNavigator.TableOfContents, "")
 
   End Sub
 
-  Private Sub rbtn_Help_Index_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub rbtn_Help_Index_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtn_Help_Index.Click
 
     globalShowHelp(Me, HelpNavigator.Index, "")
 
   End Sub
 
-  Private Sub rbtn_Help_License_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub rbtn_Help_License_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtn_Help_License.Click
 
     Help_License()
 
   End Sub
 
-  Private Sub rbtn_Help_Search_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub rbtn_Help_Search_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtn_Help_Search.Click
 
     ' The typed text goes to help as the keyword, and an empty box passes an empty keyword.
     globalShowHelp(Me, HelpNavigator.KeywordIndex, txt_Help_Search.TextBox.Text)
 
   End Sub
 
-  Private Sub btn_Email_Journal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub btn_Email_Journal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtn_Action_Communicate_Email_Journal.Click
 
     ' Action names are plain strings. They must match what OpportunityAction expects, spaces
     ' included, as in "Email Bcc".
@@ -551,37 +551,37 @@ Partial Public Class formMain
 
   End Sub
 
-  Private Sub btn_EmailBcc_Journal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub btn_EmailBcc_Journal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtn_Action_Communicate_Email_Bcc.Click
 
     OpportunityAction("GroupEmailBcc_Journal", "")
 
   End Sub
 
-  Private Sub btn_Email_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub btn_Email_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtn_Action_Communicate_Outlook.Click
 
     OpportunityAction("Email", "")
 
   End Sub
 
-  Private Sub btn_Email_Bcc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub btn_Email_Bcc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtn_Action_Communicate_Outlook_Bcc.Click
 
     OpportunityAction("Email Bcc", "")
 
   End Sub
 
-  Private Sub btn_File_Import_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub btn_File_Import_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_File_Import.Click
 
     Pipeline_Import()
 
   End Sub
 
-  Private Sub rbtn_Opp_Communicate_MailMerge_Copy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub rbtn_Opp_Communicate_MailMerge_Copy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtn_Action_Communicate_Mailmerge_Copy.Click, rbtn_Opp_Clipboard_Mailmerge.Click
 
     OpportunityAction("MailMerge", "")
 
   End Sub
 
-  Private Sub rbtn_Opp_Communicate_MailMerge_Save_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub rbtn_Opp_Communicate_MailMerge_Save_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtn_Action_Communicate_MailMerge_Save.Click
 
     OpportunityAction("MailMerge_Save", "")
 
@@ -607,7 +607,7 @@ Partial Public Class formMain
   End Sub
 
 
-  Private Sub rbtn_Filter_Search_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub rbtn_Filter_Search_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtn_Filter_Search.Click
 
     ' The wait cursor covers both the window refresh and the panel update.
     Cursor = Cursors.WaitCursor
@@ -654,7 +654,7 @@ Partial Public Class formMain
 
   End Sub
 
-  Private Sub barMgr_ItemClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub barMgr_ItemClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles barMgr.ItemClick
 
     Dim BarItem As BaseItem
 
@@ -704,7 +704,7 @@ Partial Public Class formMain
 
   End Sub
 
-  Private Sub rbtn_Action_Updated_Selected_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub rbtn_Action_Updated_Selected_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtn_Action_Updated_Selected.Click
 
     If cbo_Action_Field_List.SelectedIndex = -1 Then Return
 
@@ -736,7 +736,7 @@ Partial Public Class formMain
 
   End Sub
 
-  Private Sub rbtn_Action_Edit_Value_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub rbtn_Action_Edit_Value_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtn_Action_Edit_Value.Click
 
     Dim dateSelect As clsAlert_Field_Value
     Dim myFormOffset As Point
@@ -781,7 +781,7 @@ Partial Public Class formMain
 
   End Sub
 
-  Private Sub rbtn_Action_Update_Journal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub rbtn_Action_Update_Journal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtn_Action_Update_Journal.Click
 
     ' The same journal action is used by all three buttons, with the argument 0, 1 or 2 passed as
     ' text.
@@ -789,19 +789,19 @@ Partial Public Class formMain
 
   End Sub
 
-  Private Sub rbtn_Action_Update_Journal1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub rbtn_Action_Update_Journal1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtn_Action_Update_Journal1.Click
 
     OpportunityAction("Update_Journal", "1")
 
   End Sub
 
-  Private Sub rbtn_Action_Update_Journal2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub rbtn_Action_Update_Journal2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtn_Action_Update_Journal2.Click
 
     OpportunityAction("Update_Journal", "2")
 
   End Sub
 
-  Private Sub rbtn_Action_Timeline_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub rbtn_Action_Timeline_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtn_Action_Timeline.Click
 
     OpportunityAction("Timeline", "")
 

@@ -5,9 +5,6 @@ Partial Public Class formOpportunity
 	Inherits formMDIMaster
 
 
-    Property Watched() As Boolean
-
-    Property Opportunity() As Opportunity
 
     Private Sub dnbManager_ItemClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dnbManager.ItemClick
         If IgnoreClick Then Exit Sub

@@ -495,7 +495,7 @@ Partial Public Class formPipeline
         End If
 
         ' The total is built from the amount, quantity and discount fields.
-        panOpportunityList.Text = Me.Pipeline.WindowName & " - " & FormatCurrency(Me.Pipeline.Total(globalLabels.AmountIndex, globalLabels.QuantityIndex, globalLabels.DiscountIndex)) & sCount
+        panOpportunityList.Text = Me.Pipeline.WindowName & " - " & FormatCurrency(Me.Pipeline.RevenueVisible(globalLabels.AmountIndex, globalLabels.QuantityIndex, globalLabels.DiscountIndex)) & sCount
 
     End Sub
 

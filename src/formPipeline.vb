@@ -291,13 +291,13 @@ Partial Public Class formPipeline
         myBuffer = ""
         ' The labels row goes first and each selected opportunity adds one line after a CRLF. With
         ' two selected rows the buffer holds three lines.
-        myBuffer = myLocalOpp.get_Mailmerge_Contact_Labels(UseDelimiter)
+        myBuffer = myLocalOpp.Mailmerge_Contact_Labels(UseDelimiter)
 
         For Each ListItem In ListView1.SelectedItems
             strKey = CType(ListItem.Tag, String)
             myLocalOpp = CType(Pipeline.Opportunities(strKey), Opportunity)
 
-            myBuffer = myBuffer & vbCrLf & myLocalOpp.Item(UseDelimiter)
+            myBuffer = myBuffer & vbCrLf & myLocalOpp(UseDelimiter)
 
             If NewNotes.Length > 0 Then
                 ' Journal entries are written here, before the file or clipboard step below. They
@@ -383,7 +383,7 @@ Partial Public Class formPipeline
             strKey = CType(ListItem.Tag, String)
             myLocalOpp = CType(Pipeline.Opportunities(strKey), Opportunity)
 
-            strTemp = myLocalOpp.get_Data(EmailIndex)
+            strTemp = myLocalOpp.Data(EmailIndex)
             ' Opportunities with an empty e-mail field are skipped, not sent a blank address.
             If strTemp.Length > 0 Then
                 UserEMail = UserEMail & strTemp & ";"
@@ -443,7 +443,7 @@ Partial Public Class formPipeline
             strKey = CType(ListItem.Tag, String)
             myLocalOpp = CType(Pipeline.Opportunities(strKey), Opportunity)
 
-            strTemp = myLocalOpp.get_Data(EmailIndex)
+            strTemp = myLocalOpp.Data(EmailIndex)
             If strTemp.Length > 0 Then
                 UserEMail = UserEMail & strTemp & ";"
             End If
@@ -508,7 +508,7 @@ Partial Public Class formPipeline
         For Each ListItem In ListView1.SelectedItems
             myContactKey = CType(ListItem.Tag, String)
             myLocalOpp = CType(Pipeline.Opportunities(myContactKey), Opportunity)
-            myJournalAddress = myLocalOpp.get_Data(EmailIndex)
+            myJournalAddress = myLocalOpp.Data(EmailIndex)
 
             ' Only opportunities with an address get the journal entry, which matches the rule
             ' used to build the recipient list.

@@ -222,8 +222,7 @@ Public Class form_Message
         ' Prepends the stamp, so the newest stamp is always the first line.
         Me.txt_Journal.Text = myJournalizer.DateTimeStamp(True, _
                                                  common.globalSettings.DateStampFormat, _
-                                                 common.globalSettings.TimeStampFormat, _
-                                                 Now) & vbCrLf & Me.txt_Journal.Text
+                                                 common.globalSettings.TimeStampFormat) & vbCrLf & Me.txt_Journal.Text
     End Sub
 
     Private Sub btn_Preview_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Preview.Click
@@ -266,7 +265,7 @@ Public Class form_Message
     ''' </summary>
     Private Sub form_Journal_Message_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
         common.globalSettings.Email_Prefers_Include_Message = Me.chkIncludeMessage.Checked
-        common.globalSettings.Email_Prefers_Journal = Me.chkJournal_Me.Checked
+        common.globalSettings.Prefers_Journal = Me.chkJournal_Me.Checked
     End Sub
 
     Private Sub form_Journal_Message_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load

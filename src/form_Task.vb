@@ -102,7 +102,7 @@ Public Class form_Task
             i = e.Current
             listItems.Items.Add(i)
         Loop
-        Task_Importance = Task.Importance()
+        Task_Importance = Task.Importance
 
         Show_Duration()
     End Sub

@@ -104,7 +104,7 @@ Partial Class multiField
         'myDater
         '
         Me.myDater.CalendarFont = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.myDater.CalendarMonthBackground = System.Drawing.Color.Transparent
+        Me.myDater.CalendarMonthBackground = System.Drawing.SystemColors.Window
         Me.myDater.CalendarTitleBackColor = System.Drawing.Color.FromArgb(CType(CType(141, Byte), Integer), CType(CType(149, Byte), Integer), CType(CType(171, Byte), Integer))
         Me.myDater.CalendarTrailingForeColor = System.Drawing.Color.FromArgb(CType(CType(99, Byte), Integer), CType(CType(117, Byte), Integer), CType(CType(214, Byte), Integer))
         Me.myDater.Dock = System.Windows.Forms.DockStyle.Fill

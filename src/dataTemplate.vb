@@ -1,0 +1,1079 @@
+''' <summary>
+''' A template of field labels (template.sos): the labels, the environment and the author.
+''' </summary>
+Partial Public Class dataTemplate
+    Inherits Global.System.Data.DataSet
+
+    Public ReadOnly LabelDefinitions As New LabelDefinitionsDataTable
+    Public ReadOnly Environment As New EnvironmentDataTable
+    Public ReadOnly Author As New AuthorDataTable
+
+    Public Sub New()
+        Me.DataSetName = "dataTemplate"
+        Me.Namespace = "http://tempuri.org/dataTemplate.xsd"
+        Me.Tables.Add(Me.LabelDefinitions)
+        Me.Tables.Add(Me.Environment)
+        Me.Tables.Add(Me.Author)
+    End Sub
+
+    Public Class LabelDefinitionsDataTable
+        Inherits Global.System.Data.DataTable
+        Implements Global.System.Collections.IEnumerable
+
+        Public Sub New()
+            MyBase.New("LabelDefinitions")
+            Me.Columns.Add("Index", GetType(Integer))
+            Me.Columns.Add("Control", GetType(String))
+            Me.Columns.Add("Validation", GetType(String))
+            Me.Columns.Add("Label", GetType(String))
+            Me.Columns.Add("Values", GetType(String))
+            Me.Columns.Add("DefaultValue", GetType(String))
+            Me.Columns.Add("OutlookMap", GetType(String))
+        End Sub
+
+        Public Function NewLabelDefinitionsRow() As LabelDefinitionsRow
+            Return CType(Me.NewRow, LabelDefinitionsRow)
+        End Function
+
+        Public Sub AddLabelDefinitionsRow(ByVal row As LabelDefinitionsRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
+            Return Me.Rows.GetEnumerator
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New LabelDefinitionsDataTable
+        End Function
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New LabelDefinitionsRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(LabelDefinitionsRow)
+        End Function
+    End Class
+
+    Public Class LabelDefinitionsRow
+        Inherits Global.System.Data.DataRow
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+
+        Public Property Index() As Integer
+            Get
+                Return CType(Me("Index"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("Index") = value
+            End Set
+        End Property
+
+        Public Function IsIndexNull() As Boolean
+            Return Me.IsNull("Index")
+        End Function
+
+        Public Property Control() As String
+            Get
+                Return CType(Me("Control"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Control") = value
+            End Set
+        End Property
+
+        Public Function IsControlNull() As Boolean
+            Return Me.IsNull("Control")
+        End Function
+
+        Public Property Validation() As String
+            Get
+                Return CType(Me("Validation"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Validation") = value
+            End Set
+        End Property
+
+        Public Function IsValidationNull() As Boolean
+            Return Me.IsNull("Validation")
+        End Function
+
+        Public Property Label() As String
+            Get
+                Return CType(Me("Label"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Label") = value
+            End Set
+        End Property
+
+        Public Function IsLabelNull() As Boolean
+            Return Me.IsNull("Label")
+        End Function
+
+        Public Property Values() As String
+            Get
+                Return CType(Me("Values"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Values") = value
+            End Set
+        End Property
+
+        Public Function IsValuesNull() As Boolean
+            Return Me.IsNull("Values")
+        End Function
+
+        Public Property DefaultValue() As String
+            Get
+                Return CType(Me("DefaultValue"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("DefaultValue") = value
+            End Set
+        End Property
+
+        Public Function IsDefaultValueNull() As Boolean
+            Return Me.IsNull("DefaultValue")
+        End Function
+
+        Public Property OutlookMap() As String
+            Get
+                Return CType(Me("OutlookMap"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("OutlookMap") = value
+            End Set
+        End Property
+
+        Public Function IsOutlookMapNull() As Boolean
+            Return Me.IsNull("OutlookMap")
+        End Function
+    End Class
+
+    Public Class EnvironmentDataTable
+        Inherits Global.System.Data.DataTable
+        Implements Global.System.Collections.IEnumerable
+
+        Public Sub New()
+            MyBase.New("Environment")
+            Me.Columns.Add("HelpFileName", GetType(String))
+            Me.Columns.Add("GroupName1", GetType(String))
+            Me.Columns.Add("GroupName2", GetType(String))
+            Me.Columns.Add("GroupName3", GetType(String))
+            Me.Columns.Add("GroupName4", GetType(String))
+            Me.Columns.Add("Journal1Name", GetType(String))
+            Me.Columns.Add("Journal2Name", GetType(String))
+            Me.Columns.Add("Journal1", GetType(String))
+            Me.Columns.Add("Journal2", GetType(String))
+            Me.Columns.Add("DiscountIndex", GetType(Integer))
+            Me.Columns.Add("QuantityIndex", GetType(Integer))
+            Me.Columns.Add("AmountIndex", GetType(Integer))
+            Me.Columns.Add("BookDateIndex", GetType(Integer))
+            Me.Columns.Add("ProductIndex", GetType(Integer))
+            Me.Columns.Add("StageIndex", GetType(Integer))
+            Me.Columns.Add("ProbabilityIndex", GetType(Integer))
+            Me.Columns.Add("TypeIndex", GetType(Integer))
+            Me.Columns.Add("TerritoryIndex", GetType(Integer))
+            Me.Columns.Add("EmailIndex", GetType(Integer))
+            Me.Columns.Add("CompanyIndex", GetType(Integer))
+            Me.Columns.Add("PhoneIndex", GetType(Integer))
+            Me.Columns.Add("AddressIndex", GetType(Integer))
+            Me.Columns.Add("RoleIndex", GetType(Integer))
+            Me.Columns.Add("ContactIndex", GetType(Integer))
+            Me.Columns.Add("SalesAnalysis1", GetType(String))
+            Me.Columns.Add("SalesAnalysis2", GetType(String))
+            Me.Columns.Add("SalesAnalysis3", GetType(String))
+            Me.Columns.Add("SalesAnalysis4", GetType(String))
+            Me.Columns.Add("SalesAnalysis5", GetType(String))
+            Me.Columns.Add("SalesAnalysis6", GetType(String))
+            Me.Columns.Add("SalesAnalysis7", GetType(String))
+            Me.Columns.Add("SalesAnalysis8", GetType(String))
+            Me.Columns.Add("SalesAnalysis9", GetType(String))
+            Me.Columns.Add("SalesAnalysis10", GetType(String))
+            Me.Columns.Add("SalesAnalysis11", GetType(String))
+            Me.Columns.Add("SalesAnalysis12", GetType(String))
+            Me.Columns.Add("SalesAnalysis13", GetType(String))
+            Me.Columns.Add("SalesAnalysis14", GetType(String))
+            Me.Columns.Add("SalesAnalysis15", GetType(String))
+            Me.Columns.Add("SalesAnalysisWeight1", GetType(Double))
+            Me.Columns.Add("SalesAnalysisWeight2", GetType(Double))
+            Me.Columns.Add("SalesAnalysisWeight3", GetType(Double))
+            Me.Columns.Add("SalesAnalysisWeight4", GetType(Double))
+            Me.Columns.Add("SalesAnalysisWeight5", GetType(Double))
+            Me.Columns.Add("SalesAnalysisWeight6", GetType(Double))
+            Me.Columns.Add("SalesAnalysisWeight7", GetType(Double))
+            Me.Columns.Add("SalesAnalysisWeight8", GetType(Double))
+            Me.Columns.Add("SalesAnalysisWeight9", GetType(Double))
+            Me.Columns.Add("SalesAnalysisWeight10", GetType(Double))
+            Me.Columns.Add("SalesAnalysisWeight11", GetType(Double))
+            Me.Columns.Add("SalesAnalysisWeight12", GetType(Double))
+            Me.Columns.Add("SalesAnalysisWeight13", GetType(Double))
+            Me.Columns.Add("SalesAnalysisWeight14", GetType(Double))
+            Me.Columns.Add("SalesAnalysisWeight15", GetType(Double))
+        End Sub
+
+        Public Function NewEnvironmentRow() As EnvironmentRow
+            Return CType(Me.NewRow, EnvironmentRow)
+        End Function
+
+        Public Sub AddEnvironmentRow(ByVal row As EnvironmentRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
+            Return Me.Rows.GetEnumerator
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New EnvironmentDataTable
+        End Function
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New EnvironmentRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(EnvironmentRow)
+        End Function
+    End Class
+
+    Public Class EnvironmentRow
+        Inherits Global.System.Data.DataRow
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+
+        Public Property HelpFileName() As String
+            Get
+                Return CType(Me("HelpFileName"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("HelpFileName") = value
+            End Set
+        End Property
+
+        Public Function IsHelpFileNameNull() As Boolean
+            Return Me.IsNull("HelpFileName")
+        End Function
+
+        Public Property GroupName1() As String
+            Get
+                Return CType(Me("GroupName1"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("GroupName1") = value
+            End Set
+        End Property
+
+        Public Function IsGroupName1Null() As Boolean
+            Return Me.IsNull("GroupName1")
+        End Function
+
+        Public Property GroupName2() As String
+            Get
+                Return CType(Me("GroupName2"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("GroupName2") = value
+            End Set
+        End Property
+
+        Public Function IsGroupName2Null() As Boolean
+            Return Me.IsNull("GroupName2")
+        End Function
+
+        Public Property GroupName3() As String
+            Get
+                Return CType(Me("GroupName3"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("GroupName3") = value
+            End Set
+        End Property
+
+        Public Function IsGroupName3Null() As Boolean
+            Return Me.IsNull("GroupName3")
+        End Function
+
+        Public Property GroupName4() As String
+            Get
+                Return CType(Me("GroupName4"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("GroupName4") = value
+            End Set
+        End Property
+
+        Public Function IsGroupName4Null() As Boolean
+            Return Me.IsNull("GroupName4")
+        End Function
+
+        Public Property Journal1Name() As String
+            Get
+                Return CType(Me("Journal1Name"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Journal1Name") = value
+            End Set
+        End Property
+
+        Public Function IsJournal1NameNull() As Boolean
+            Return Me.IsNull("Journal1Name")
+        End Function
+
+        Public Property Journal2Name() As String
+            Get
+                Return CType(Me("Journal2Name"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Journal2Name") = value
+            End Set
+        End Property
+
+        Public Function IsJournal2NameNull() As Boolean
+            Return Me.IsNull("Journal2Name")
+        End Function
+
+        Public Property Journal1() As String
+            Get
+                Return CType(Me("Journal1"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Journal1") = value
+            End Set
+        End Property
+
+        Public Function IsJournal1Null() As Boolean
+            Return Me.IsNull("Journal1")
+        End Function
+
+        Public Property Journal2() As String
+            Get
+                Return CType(Me("Journal2"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Journal2") = value
+            End Set
+        End Property
+
+        Public Function IsJournal2Null() As Boolean
+            Return Me.IsNull("Journal2")
+        End Function
+
+        Public Property DiscountIndex() As Integer
+            Get
+                Return CType(Me("DiscountIndex"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("DiscountIndex") = value
+            End Set
+        End Property
+
+        Public Function IsDiscountIndexNull() As Boolean
+            Return Me.IsNull("DiscountIndex")
+        End Function
+
+        Public Property QuantityIndex() As Integer
+            Get
+                Return CType(Me("QuantityIndex"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("QuantityIndex") = value
+            End Set
+        End Property
+
+        Public Function IsQuantityIndexNull() As Boolean
+            Return Me.IsNull("QuantityIndex")
+        End Function
+
+        Public Property AmountIndex() As Integer
+            Get
+                Return CType(Me("AmountIndex"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("AmountIndex") = value
+            End Set
+        End Property
+
+        Public Function IsAmountIndexNull() As Boolean
+            Return Me.IsNull("AmountIndex")
+        End Function
+
+        Public Property BookDateIndex() As Integer
+            Get
+                Return CType(Me("BookDateIndex"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("BookDateIndex") = value
+            End Set
+        End Property
+
+        Public Function IsBookDateIndexNull() As Boolean
+            Return Me.IsNull("BookDateIndex")
+        End Function
+
+        Public Property ProductIndex() As Integer
+            Get
+                Return CType(Me("ProductIndex"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("ProductIndex") = value
+            End Set
+        End Property
+
+        Public Function IsProductIndexNull() As Boolean
+            Return Me.IsNull("ProductIndex")
+        End Function
+
+        Public Property StageIndex() As Integer
+            Get
+                Return CType(Me("StageIndex"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("StageIndex") = value
+            End Set
+        End Property
+
+        Public Function IsStageIndexNull() As Boolean
+            Return Me.IsNull("StageIndex")
+        End Function
+
+        Public Property ProbabilityIndex() As Integer
+            Get
+                Return CType(Me("ProbabilityIndex"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("ProbabilityIndex") = value
+            End Set
+        End Property
+
+        Public Function IsProbabilityIndexNull() As Boolean
+            Return Me.IsNull("ProbabilityIndex")
+        End Function
+
+        Public Property TypeIndex() As Integer
+            Get
+                Return CType(Me("TypeIndex"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("TypeIndex") = value
+            End Set
+        End Property
+
+        Public Function IsTypeIndexNull() As Boolean
+            Return Me.IsNull("TypeIndex")
+        End Function
+
+        Public Property TerritoryIndex() As Integer
+            Get
+                Return CType(Me("TerritoryIndex"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("TerritoryIndex") = value
+            End Set
+        End Property
+
+        Public Function IsTerritoryIndexNull() As Boolean
+            Return Me.IsNull("TerritoryIndex")
+        End Function
+
+        Public Property EmailIndex() As Integer
+            Get
+                Return CType(Me("EmailIndex"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("EmailIndex") = value
+            End Set
+        End Property
+
+        Public Function IsEmailIndexNull() As Boolean
+            Return Me.IsNull("EmailIndex")
+        End Function
+
+        Public Property CompanyIndex() As Integer
+            Get
+                Return CType(Me("CompanyIndex"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("CompanyIndex") = value
+            End Set
+        End Property
+
+        Public Function IsCompanyIndexNull() As Boolean
+            Return Me.IsNull("CompanyIndex")
+        End Function
+
+        Public Property PhoneIndex() As Integer
+            Get
+                Return CType(Me("PhoneIndex"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("PhoneIndex") = value
+            End Set
+        End Property
+
+        Public Function IsPhoneIndexNull() As Boolean
+            Return Me.IsNull("PhoneIndex")
+        End Function
+
+        Public Property AddressIndex() As Integer
+            Get
+                Return CType(Me("AddressIndex"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("AddressIndex") = value
+            End Set
+        End Property
+
+        Public Function IsAddressIndexNull() As Boolean
+            Return Me.IsNull("AddressIndex")
+        End Function
+
+        Public Property RoleIndex() As Integer
+            Get
+                Return CType(Me("RoleIndex"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("RoleIndex") = value
+            End Set
+        End Property
+
+        Public Function IsRoleIndexNull() As Boolean
+            Return Me.IsNull("RoleIndex")
+        End Function
+
+        Public Property ContactIndex() As Integer
+            Get
+                Return CType(Me("ContactIndex"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("ContactIndex") = value
+            End Set
+        End Property
+
+        Public Function IsContactIndexNull() As Boolean
+            Return Me.IsNull("ContactIndex")
+        End Function
+
+        Public Property SalesAnalysis1() As String
+            Get
+                Return CType(Me("SalesAnalysis1"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("SalesAnalysis1") = value
+            End Set
+        End Property
+
+        Public Function IsSalesAnalysis1Null() As Boolean
+            Return Me.IsNull("SalesAnalysis1")
+        End Function
+
+        Public Property SalesAnalysis2() As String
+            Get
+                Return CType(Me("SalesAnalysis2"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("SalesAnalysis2") = value
+            End Set
+        End Property
+
+        Public Function IsSalesAnalysis2Null() As Boolean
+            Return Me.IsNull("SalesAnalysis2")
+        End Function
+
+        Public Property SalesAnalysis3() As String
+            Get
+                Return CType(Me("SalesAnalysis3"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("SalesAnalysis3") = value
+            End Set
+        End Property
+
+        Public Function IsSalesAnalysis3Null() As Boolean
+            Return Me.IsNull("SalesAnalysis3")
+        End Function
+
+        Public Property SalesAnalysis4() As String
+            Get
+                Return CType(Me("SalesAnalysis4"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("SalesAnalysis4") = value
+            End Set
+        End Property
+
+        Public Function IsSalesAnalysis4Null() As Boolean
+            Return Me.IsNull("SalesAnalysis4")
+        End Function
+
+        Public Property SalesAnalysis5() As String
+            Get
+                Return CType(Me("SalesAnalysis5"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("SalesAnalysis5") = value
+            End Set
+        End Property
+
+        Public Function IsSalesAnalysis5Null() As Boolean
+            Return Me.IsNull("SalesAnalysis5")
+        End Function
+
+        Public Property SalesAnalysis6() As String
+            Get
+                Return CType(Me("SalesAnalysis6"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("SalesAnalysis6") = value
+            End Set
+        End Property
+
+        Public Function IsSalesAnalysis6Null() As Boolean
+            Return Me.IsNull("SalesAnalysis6")
+        End Function
+
+        Public Property SalesAnalysis7() As String
+            Get
+                Return CType(Me("SalesAnalysis7"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("SalesAnalysis7") = value
+            End Set
+        End Property
+
+        Public Function IsSalesAnalysis7Null() As Boolean
+            Return Me.IsNull("SalesAnalysis7")
+        End Function
+
+        Public Property SalesAnalysis8() As String
+            Get
+                Return CType(Me("SalesAnalysis8"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("SalesAnalysis8") = value
+            End Set
+        End Property
+
+        Public Function IsSalesAnalysis8Null() As Boolean
+            Return Me.IsNull("SalesAnalysis8")
+        End Function
+
+        Public Property SalesAnalysis9() As String
+            Get
+                Return CType(Me("SalesAnalysis9"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("SalesAnalysis9") = value
+            End Set
+        End Property
+
+        Public Function IsSalesAnalysis9Null() As Boolean
+            Return Me.IsNull("SalesAnalysis9")
+        End Function
+
+        Public Property SalesAnalysis10() As String
+            Get
+                Return CType(Me("SalesAnalysis10"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("SalesAnalysis10") = value
+            End Set
+        End Property
+
+        Public Function IsSalesAnalysis10Null() As Boolean
+            Return Me.IsNull("SalesAnalysis10")
+        End Function
+
+        Public Property SalesAnalysis11() As String
+            Get
+                Return CType(Me("SalesAnalysis11"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("SalesAnalysis11") = value
+            End Set
+        End Property
+
+        Public Function IsSalesAnalysis11Null() As Boolean
+            Return Me.IsNull("SalesAnalysis11")
+        End Function
+
+        Public Property SalesAnalysis12() As String
+            Get
+                Return CType(Me("SalesAnalysis12"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("SalesAnalysis12") = value
+            End Set
+        End Property
+
+        Public Function IsSalesAnalysis12Null() As Boolean
+            Return Me.IsNull("SalesAnalysis12")
+        End Function
+
+        Public Property SalesAnalysis13() As String
+            Get
+                Return CType(Me("SalesAnalysis13"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("SalesAnalysis13") = value
+            End Set
+        End Property
+
+        Public Function IsSalesAnalysis13Null() As Boolean
+            Return Me.IsNull("SalesAnalysis13")
+        End Function
+
+        Public Property SalesAnalysis14() As String
+            Get
+                Return CType(Me("SalesAnalysis14"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("SalesAnalysis14") = value
+            End Set
+        End Property
+
+        Public Function IsSalesAnalysis14Null() As Boolean
+            Return Me.IsNull("SalesAnalysis14")
+        End Function
+
+        Public Property SalesAnalysis15() As String
+            Get
+                Return CType(Me("SalesAnalysis15"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("SalesAnalysis15") = value
+            End Set
+        End Property
+
+        Public Function IsSalesAnalysis15Null() As Boolean
+            Return Me.IsNull("SalesAnalysis15")
+        End Function
+
+        Public Property SalesAnalysisWeight1() As Double
+            Get
+                Return CType(Me("SalesAnalysisWeight1"), Double)
+            End Get
+            Set(ByVal value As Double)
+                Me("SalesAnalysisWeight1") = value
+            End Set
+        End Property
+
+        Public Function IsSalesAnalysisWeight1Null() As Boolean
+            Return Me.IsNull("SalesAnalysisWeight1")
+        End Function
+
+        Public Property SalesAnalysisWeight2() As Double
+            Get
+                Return CType(Me("SalesAnalysisWeight2"), Double)
+            End Get
+            Set(ByVal value As Double)
+                Me("SalesAnalysisWeight2") = value
+            End Set
+        End Property
+
+        Public Function IsSalesAnalysisWeight2Null() As Boolean
+            Return Me.IsNull("SalesAnalysisWeight2")
+        End Function
+
+        Public Property SalesAnalysisWeight3() As Double
+            Get
+                Return CType(Me("SalesAnalysisWeight3"), Double)
+            End Get
+            Set(ByVal value As Double)
+                Me("SalesAnalysisWeight3") = value
+            End Set
+        End Property
+
+        Public Function IsSalesAnalysisWeight3Null() As Boolean
+            Return Me.IsNull("SalesAnalysisWeight3")
+        End Function
+
+        Public Property SalesAnalysisWeight4() As Double
+            Get
+                Return CType(Me("SalesAnalysisWeight4"), Double)
+            End Get
+            Set(ByVal value As Double)
+                Me("SalesAnalysisWeight4") = value
+            End Set
+        End Property
+
+        Public Function IsSalesAnalysisWeight4Null() As Boolean
+            Return Me.IsNull("SalesAnalysisWeight4")
+        End Function
+
+        Public Property SalesAnalysisWeight5() As Double
+            Get
+                Return CType(Me("SalesAnalysisWeight5"), Double)
+            End Get
+            Set(ByVal value As Double)
+                Me("SalesAnalysisWeight5") = value
+            End Set
+        End Property
+
+        Public Function IsSalesAnalysisWeight5Null() As Boolean
+            Return Me.IsNull("SalesAnalysisWeight5")
+        End Function
+
+        Public Property SalesAnalysisWeight6() As Double
+            Get
+                Return CType(Me("SalesAnalysisWeight6"), Double)
+            End Get
+            Set(ByVal value As Double)
+                Me("SalesAnalysisWeight6") = value
+            End Set
+        End Property
+
+        Public Function IsSalesAnalysisWeight6Null() As Boolean
+            Return Me.IsNull("SalesAnalysisWeight6")
+        End Function
+
+        Public Property SalesAnalysisWeight7() As Double
+            Get
+                Return CType(Me("SalesAnalysisWeight7"), Double)
+            End Get
+            Set(ByVal value As Double)
+                Me("SalesAnalysisWeight7") = value
+            End Set
+        End Property
+
+        Public Function IsSalesAnalysisWeight7Null() As Boolean
+            Return Me.IsNull("SalesAnalysisWeight7")
+        End Function
+
+        Public Property SalesAnalysisWeight8() As Double
+            Get
+                Return CType(Me("SalesAnalysisWeight8"), Double)
+            End Get
+            Set(ByVal value As Double)
+                Me("SalesAnalysisWeight8") = value
+            End Set
+        End Property
+
+        Public Function IsSalesAnalysisWeight8Null() As Boolean
+            Return Me.IsNull("SalesAnalysisWeight8")
+        End Function
+
+        Public Property SalesAnalysisWeight9() As Double
+            Get
+                Return CType(Me("SalesAnalysisWeight9"), Double)
+            End Get
+            Set(ByVal value As Double)
+                Me("SalesAnalysisWeight9") = value
+            End Set
+        End Property
+
+        Public Function IsSalesAnalysisWeight9Null() As Boolean
+            Return Me.IsNull("SalesAnalysisWeight9")
+        End Function
+
+        Public Property SalesAnalysisWeight10() As Double
+            Get
+                Return CType(Me("SalesAnalysisWeight10"), Double)
+            End Get
+            Set(ByVal value As Double)
+                Me("SalesAnalysisWeight10") = value
+            End Set
+        End Property
+
+        Public Function IsSalesAnalysisWeight10Null() As Boolean
+            Return Me.IsNull("SalesAnalysisWeight10")
+        End Function
+
+        Public Property SalesAnalysisWeight11() As Double
+            Get
+                Return CType(Me("SalesAnalysisWeight11"), Double)
+            End Get
+            Set(ByVal value As Double)
+                Me("SalesAnalysisWeight11") = value
+            End Set
+        End Property
+
+        Public Function IsSalesAnalysisWeight11Null() As Boolean
+            Return Me.IsNull("SalesAnalysisWeight11")
+        End Function
+
+        Public Property SalesAnalysisWeight12() As Double
+            Get
+                Return CType(Me("SalesAnalysisWeight12"), Double)
+            End Get
+            Set(ByVal value As Double)
+                Me("SalesAnalysisWeight12") = value
+            End Set
+        End Property
+
+        Public Function IsSalesAnalysisWeight12Null() As Boolean
+            Return Me.IsNull("SalesAnalysisWeight12")
+        End Function
+
+        Public Property SalesAnalysisWeight13() As Double
+            Get
+                Return CType(Me("SalesAnalysisWeight13"), Double)
+            End Get
+            Set(ByVal value As Double)
+                Me("SalesAnalysisWeight13") = value
+            End Set
+        End Property
+
+        Public Function IsSalesAnalysisWeight13Null() As Boolean
+            Return Me.IsNull("SalesAnalysisWeight13")
+        End Function
+
+        Public Property SalesAnalysisWeight14() As Double
+            Get
+                Return CType(Me("SalesAnalysisWeight14"), Double)
+            End Get
+            Set(ByVal value As Double)
+                Me("SalesAnalysisWeight14") = value
+            End Set
+        End Property
+
+        Public Function IsSalesAnalysisWeight14Null() As Boolean
+            Return Me.IsNull("SalesAnalysisWeight14")
+        End Function
+
+        Public Property SalesAnalysisWeight15() As Double
+            Get
+                Return CType(Me("SalesAnalysisWeight15"), Double)
+            End Get
+            Set(ByVal value As Double)
+                Me("SalesAnalysisWeight15") = value
+            End Set
+        End Property
+
+        Public Function IsSalesAnalysisWeight15Null() As Boolean
+            Return Me.IsNull("SalesAnalysisWeight15")
+        End Function
+    End Class
+
+    Public Class AuthorDataTable
+        Inherits Global.System.Data.DataTable
+        Implements Global.System.Collections.IEnumerable
+
+        Public Sub New()
+            MyBase.New("Author")
+            Me.Columns.Add("AuthorName", GetType(String))
+            Me.Columns.Add("TemplateTitle", GetType(String))
+            Me.Columns.Add("RevisionDate", GetType(Date))
+            Me.Columns.Add("Version", GetType(String))
+            Me.Columns.Add("Copyright", GetType(String))
+            Me.Columns.Add("AuthorURL", GetType(String))
+        End Sub
+
+        Public Function NewAuthorRow() As AuthorRow
+            Return CType(Me.NewRow, AuthorRow)
+        End Function
+
+        Public Sub AddAuthorRow(ByVal row As AuthorRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
+            Return Me.Rows.GetEnumerator
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New AuthorDataTable
+        End Function
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New AuthorRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(AuthorRow)
+        End Function
+    End Class
+
+    Public Class AuthorRow
+        Inherits Global.System.Data.DataRow
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+
+        Public Property AuthorName() As String
+            Get
+                Return CType(Me("AuthorName"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("AuthorName") = value
+            End Set
+        End Property
+
+        Public Function IsAuthorNameNull() As Boolean
+            Return Me.IsNull("AuthorName")
+        End Function
+
+        Public Property TemplateTitle() As String
+            Get
+                Return CType(Me("TemplateTitle"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("TemplateTitle") = value
+            End Set
+        End Property
+
+        Public Function IsTemplateTitleNull() As Boolean
+            Return Me.IsNull("TemplateTitle")
+        End Function
+
+        Public Property RevisionDate() As Date
+            Get
+                Return CType(Me("RevisionDate"), Date)
+            End Get
+            Set(ByVal value As Date)
+                Me("RevisionDate") = value
+            End Set
+        End Property
+
+        Public Function IsRevisionDateNull() As Boolean
+            Return Me.IsNull("RevisionDate")
+        End Function
+
+        Public Property Version() As String
+            Get
+                Return CType(Me("Version"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Version") = value
+            End Set
+        End Property
+
+        Public Function IsVersionNull() As Boolean
+            Return Me.IsNull("Version")
+        End Function
+
+        Public Property Copyright() As String
+            Get
+                Return CType(Me("Copyright"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Copyright") = value
+            End Set
+        End Property
+
+        Public Function IsCopyrightNull() As Boolean
+            Return Me.IsNull("Copyright")
+        End Function
+
+        Public Property AuthorURL() As String
+            Get
+                Return CType(Me("AuthorURL"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("AuthorURL") = value
+            End Set
+        End Property
+
+        Public Function IsAuthorURLNull() As Boolean
+            Return Me.IsNull("AuthorURL")
+        End Function
+    End Class
+End Class
