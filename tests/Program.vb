@@ -1,0 +1,82 @@
+Imports System.Threading
+
+''' <summary>
+''' Runs the program as its start does (the licence check, then the main window) on a UI thread of
+''' its own, and runs each test's steps there. Dialogs are answered in code with Answer.
+''' </summary>
+Friend Module Program
+
+    Private myMain As formMain
+    Private ReadOnly myReady As New ManualResetEvent(False)
+
+    Friend ReadOnly Property Main() As formMain
+        Get
+            Start()
+            Return myMain
+        End Get
+    End Property
+
+    Private Sub Start()
+        If myMain IsNot Nothing Then Return
+        Dim ui As New Thread(Sub()
+                                 If Not Desktop_Sales_Manager.My.MyApplication.LicenseAllowsStart() Then Throw New InvalidOperationException("the trial check refused the start")
+                                 myMain = New formMain
+                                 AddHandler myMain.Shown, Sub() myReady.Set()
+                                 Application.Run(myMain)
+                             End Sub)
+        ui.SetApartmentState(ApartmentState.STA)
+        ui.IsBackground = True
+        ui.Start()
+        If Not myReady.WaitOne(60000) Then Throw New TimeoutException("the main window did not open")
+    End Sub
+
+    ''' <summary>Runs steps on the program's UI thread and passes on what they throw.</summary>
+    Friend Sub Run(ByVal steps As Action)
+        Dim failure As Exception = Nothing
+        Main.Invoke(Sub()
+                        Try
+                            steps()
+                        Catch ex As Exception
+                            failure = ex
+                        End Try
+                    End Sub)
+        If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
+    End Sub
+
+    ''' <summary>Answers the next window of type T that opens (a dialog) with the given steps.</summary>
+    Friend Sub Answer(Of T As Form)(ByVal steps As Action(Of T), Optional ByVal typeName As String = "")
+        Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
+        AddHandler timer.Tick, Sub()
+                                   For Each f As Form In Application.OpenForms
+                                       If TypeOf f Is T AndAlso f.Visible AndAlso f.GetType.Name.Contains(typeName) AndAlso f.Modal Then
+                                           timer.Dispose()
+                                           steps(CType(f, T))
+                                           Return
+                                       End If
+                                   Next
+                               End Sub
+        timer.Start()
+    End Sub
+
+    ''' <summary>Answers the next message box with the given button.</summary>
+    Friend Sub AnswerMessage(ByVal result As DialogResult)
+        Answer(Of Form)(Sub(f) f.DialogResult = result, "MessageBox")
+    End Sub
+
+    ''' <summary>A pipeline window opened in the main window, with the given opportunities (field 1 = name).</summary>
+    Friend Function NewPipelineWindow(ByVal ParamArray names() As String) As formPipeline
+        Dim p As New Pipeline
+        For Each name As String In names
+            Dim o As New Opportunity
+            o.Data(1) = name
+            p.Opportunities.Add(o, o.Key)
+        Next
+        Main.PipelineOpen(p)
+        Return Main.ActivePipelineWindow
+    End Function
+
+    Friend Function TempFile(ByVal extension As String) As String
+        Return Path.Combine(Path.GetTempPath, Guid.NewGuid.ToString & extension)
+    End Function
+
+End Module

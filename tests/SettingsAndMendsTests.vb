@@ -1,0 +1,44 @@
+''' <summary>
+''' The rules restored by the mends: the settings store, a formula field, mail-merge lines.
+''' </summary>
+<Collection("Program")>
+Public Class SettingsAndMendsTests
+
+    <Fact>
+    Public Sub A_setting_saved_twice_reads_back_its_newer_value_at_the_next_start()
+        Run(Sub()
+                common.globalSettings.PO_Name = "North"
+                common.globalSettings.SaveSettings()
+                common.globalSettings.PO_Name = "South"
+                common.globalSettings.SaveSettings()
+            End Sub)
+        Assert.Equal("South", New RegistrySettings().PO_Name)
+    End Sub
+
+    <Fact>
+    Public Sub A_formula_field_is_computed_from_the_opportunitys_fields()
+        Dim o As New Opportunity
+        Dim amount As String = common.globalLabels.Label(common.globalLabels.AmountIndex)
+        o.Data(common.globalLabels.AmountIndex) = "1500"
+        o.Data(common.globalLabels.QuantityIndex) = "3"
+        Assert.Equal("4500", common.globalLabels.Calculation.EvaluateExpression("[" & amount & "] * [" & common.globalLabels.QuantityIndex & "]", o))
+        Assert.Equal("", common.globalLabels.Calculation.EvaluateExpression("[" & amount & "] *", o))
+    End Sub
+
+    <Fact>
+    Public Sub Mail_merge_puts_the_labels_and_one_line_per_selected_opportunity_on_the_clipboard()
+        Run(Sub()
+                Dim w As formPipeline = NewPipelineWindow("Acme deal", "Globex deal", "Initech deal")
+                w.ListView1.Items(0).Selected = True
+                w.ListView1.Items(2).Selected = True
+                Answer(Of formJournalEntry)(Sub(f) f.DialogResult = DialogResult.OK)
+                w.Opportunity_MailMerge_Contacts(False)
+                Dim lines() As String = Split(Clipboard.GetText, vbCrLf)
+                Assert.Equal(3, lines.Length)
+                Assert.Equal(New Opportunity().Mailmerge_Contact_Labels(","), lines(0))
+                w.Pipeline.Dirty = False
+                w.Close()
+            End Sub)
+    End Sub
+
+End Class
