@@ -7,6 +7,10 @@ Imports System.Threading
 Friend Module Program
 
     Private myMain As formMain
+    Private ReadOnly myAnswered As New List(Of Form)
+
+    ''' <summary>The text of the last message box answered.</summary>
+    Friend LastMessage As String = ""
     Private ReadOnly myReady As New ManualResetEvent(False)
 
     Friend ReadOnly Property Main() As formMain
@@ -48,8 +52,9 @@ Friend Module Program
         Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
         AddHandler timer.Tick, Sub()
                                    For Each f As Form In Application.OpenForms
-                                       If TypeOf f Is T AndAlso f.Visible AndAlso f.GetType.Name.Contains(typeName) AndAlso f.Modal Then
+                                       If TypeOf f Is T AndAlso f.Visible AndAlso f.GetType.Name.Contains(typeName) AndAlso f.Modal AndAlso Not myAnswered.Contains(f) Then
                                            timer.Dispose()
+                                           myAnswered.Add(f)
                                            steps(CType(f, T))
                                            Return
                                        End If
@@ -60,8 +65,19 @@ Friend Module Program
 
     ''' <summary>Answers the next message box with the given button.</summary>
     Friend Sub AnswerMessage(ByVal result As DialogResult)
-        Answer(Of Form)(Sub(f) f.DialogResult = result, "MessageBox")
+        Answer(Of Form)(Sub(f)
+                            LastMessage = MessageText(f)
+                            f.DialogResult = result
+                        End Sub, "MessageBox")
     End Sub
+
+    Private Function MessageText(ByVal c As Control) As String
+        Dim text As String = ""
+        For Each child As Control In c.Controls
+            text &= child.Text & " " & MessageText(child)
+        Next
+        Return text
+    End Function
 
     ''' <summary>A pipeline window opened in the main window, with the given opportunities (field 1 = name).</summary>
     Friend Function NewPipelineWindow(ByVal ParamArray names() As String) As formPipeline
