@@ -41,6 +41,7 @@ Partial Public Class formMain
     rib_Filter_Dates.Text = "Filter By Date: " & globalSettings.Filter_Which_Date
     Search.TextBox.Text = globalSettings.FieldFilter_Text
     lblVersion.Text = Application.ProductVersion
+    globalCanUsePocketPC = global_IsPocketPCSafe()
 
     If globalSettings.LastLocation.Length > 0 AndAlso File.Exists(globalSettings.LastLocation) Then
       PipelineOpenFile(globalSettings.LastLocation)
@@ -305,6 +306,63 @@ Partial Public Class formMain
     Me.Close()
 
   End Sub
+
+  Private Sub PocketOpen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
+      Handles rbtn_Pipeline_Pocket_Open.Click, rbtn_File_Open_Pocket.Click, rbtn_Pipeline_Open_PDA.Click
+
+    If Not global_IsPocketPCSafe() Then
+      MessageBox.Show(PocketMissing, "Open From Pocket PC...", MessageBoxButtons.OK, MessageBoxIcon.Information)
+      Return
+    End If
+    Dim myDialog As New formPPCDialog
+    If myDialog.ShowDialog(Me) = DialogResult.OK Then
+      Dim myNames As Array = myDialog.FileNames
+      Dim myCopies As Array = myDialog.SavedFileNames
+      For i As Integer = 0 To myCopies.Length - 1
+        Dim myPipeline As New Pipeline
+        If myPipeline.Load(CStr(myCopies(i))) Then
+          ' The copy from the device is kept among the user's pipelines under the device's name.
+          myPipeline.Location = Path.Combine(globalPipelinePath, CStr(myNames(i)))
+          PipelineOpen(myPipeline)
+        End If
+        globalSafeDelete(CStr(myCopies(i)))
+      Next
+    End If
+    myDialog.Dispose()
+
+  End Sub
+
+  ''' <summary>
+  ''' Copies the active pipeline to the Pocket PC's My Documents folder, under its window name.
+  ''' </summary>
+  Private Sub PocketSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
+      Handles rbtn_Pipeline_Pocket_Save.Click, rbtn_File_Save_Pocket.Click, rbtn_Pipeline_Save_PDA.Click
+
+    Dim myWindow As formPipeline = ActivePipelineWindow()
+    If myWindow Is Nothing Then Return
+    If Not global_IsPocketPCSafe() Then
+      MessageBox.Show(PocketMissing, "Save To Pocket PC...", MessageBoxButtons.OK, MessageBoxIcon.Information)
+      Return
+    End If
+
+    Dim myCopy As String = Path.GetTempFileName
+    Dim myDevice As New OpenNETCF.Desktop.Communication.RAPI
+    Try
+      File.WriteAllText(myCopy, myWindow.Pipeline.xmlString())
+      myDevice.Connect(True, 10)
+      myDevice.CopyFileToDevice(myCopy, "My Documents\" & myWindow.Pipeline.WindowName & ".xml")
+      MessageBox.Show(myWindow.Pipeline.WindowName & " has been copied to the Pocket PC.", "Save To Pocket PC...", MessageBoxButtons.OK, MessageBoxIcon.Information)
+    Catch ex As Exception
+      MessageBox.Show("Unable to copy the pipeline to the Pocket PC: " & ex.Message, "Save To Pocket PC...", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+    Finally
+      myDevice.Disconnect()
+      myDevice.Dispose()
+      globalSafeDelete(myCopy)
+    End Try
+
+  End Sub
+
+  Private Const PocketMissing As String = "Microsoft ActiveSync is not installed on this computer, so no Pocket PC can be reached."
 
 #End Region
 
