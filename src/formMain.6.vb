@@ -761,7 +761,7 @@ Partial Public Class formMain
 #Region " Reports "
 
   ''' <summary>
-  ''' Opens the report of a report button for the active pipeline: Reports\group\question.rpt
+  ''' Opens the report of a report button for the active pipeline: Reports/group/question.rpt
   ''' beside the program.
   ''' </summary>
   Friend Sub ShowReport(ByVal theItem As BaseItem, ByVal theGroup As String)
@@ -772,7 +772,7 @@ Partial Public Class formMain
       Return
     End If
 
-    Dim myReportFile As String = Path.Combine(Path.Combine(Path.Combine(Application.StartupPath, "Reports"), theGroup), _
+    Dim myReportFile As String = Path.Combine(Path.Combine(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Reports"), theGroup), _
                                               theItem.Text.Replace("?", "").Trim & ".rpt")
     Dim myReport As New formReport
     myReport.Pipeline = myWindow.Pipeline
