@@ -366,6 +366,76 @@ Partial Public Class formMain
 
 #End Region
 
+#Region " Post office "
+
+  Private Sub DataCenter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
+      Handles rbtn_Tools_DataCenter.Click, rbtn_Pipeline_DataCenter.Click
+
+    Dim myManager As New formDataCenterManager
+    myManager.ShowDialog(Me)
+    myManager.Dispose()
+
+  End Sub
+
+  ''' <summary>
+  ''' Opens the pipelines chosen in a mailbox of the post office.
+  ''' </summary>
+  Private Sub MailboxOpen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
+      Handles rbtn_File_Open_Mailbox.Click, rbtn_Pipeline_Mailbox_Open.Click, rbtn_Pipeline_Open_Mailbox.Click, rbtn_Tools_DataCenter_Mailbox_Open.Click
+
+    Dim myDialog As New formMailboxOpen
+    If myDialog.ShowDialog(Me) = DialogResult.OK Then
+      Dim myCenter As New DataCenter.DataCenter
+      Dim myPass As New clsPassword
+      myCenter.Proxy = System.Net.WebProxy.GetDefaultProxy()
+      With myDialog.ClsMailboxManager1
+        For Each mySummary As clsPipelineSummary In .Selected_Pipeline_Summaries
+          Dim myXml As String = myCenter.Mailbox_Pipeline_Get(myPass.Tergo("Pipeline_Get"), .Post_Office_Name, .Mailbox_Number, .Mailbox_Password, mySummary.PipelineGUID)
+          If InStr(myXml, "not successful") > 0 Then
+            MessageBox.Show(myXml, "Mailbox Open...", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+          Else
+            Dim myPipeline As New Pipeline
+            myPipeline.xmlString(myXml)
+            myPipeline.Location = Path.Combine(globalPipelinePath, mySummary.Name & ".xml")
+            PipelineOpen(myPipeline)
+          End If
+        Next
+      End With
+    End If
+    myDialog.Dispose()
+
+  End Sub
+
+  ''' <summary>
+  ''' Posts the active pipeline into a mailbox of the post office, under the name and comment given.
+  ''' </summary>
+  Private Sub MailboxSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
+      Handles rbtn_File_Save_Mailbox.Click, rbtn_Pipeline_Mailbox_Save.Click, rbtn_Pipeline_Save_Mailbox1.Click, rbtn_Tools_DataCenter_Mailbox_Save.Click
+
+    Dim myWindow As formPipeline = ActivePipelineWindow()
+    If myWindow Is Nothing Then Return
+    Dim myDialog As New formMailboxSave
+    myDialog.txtPipelineName.TextBox.Text = myWindow.Pipeline.WindowName
+    If myDialog.ShowDialog(Me) = DialogResult.OK Then
+      Dim myCenter As New DataCenter.DataCenter
+      Dim myPass As New clsPassword
+      myCenter.Proxy = System.Net.WebProxy.GetDefaultProxy()
+      With myDialog.ClsMailboxManager1
+        Dim myReply As String = myCenter.Mailbox_Pipeline_Save(myPass.Tergo("Pipeline_Save"), .Post_Office_Name, .Mailbox_Number, .Mailbox_Password, _
+                                                               myDialog.txtPipelineName.TextBox.Text, myDialog.txtComments.TextBox.Text, myWindow.Pipeline.xmlString())
+        If InStr(myReply, "not successful") > 0 Then
+          MessageBox.Show(myReply, "Mailbox Save...", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+        Else
+          MessageBox.Show(myWindow.Pipeline.WindowName & " has been saved in mailbox " & .Mailbox_Number.ToString & ".", "Mailbox Save...", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End If
+      End With
+    End If
+    myDialog.Dispose()
+
+  End Sub
+
+#End Region
+
 #Region " Filters "
 
   ''' <summary>

@@ -85,8 +85,9 @@ Namespace DataCenter
                                                   row("Parent").ToString, CStr(row("Message")), CStr(row("ID")), CStr(row("Region"))})
         End Function
 
+        ''' <summary>A new mailbox starts with the post office's password, which the postmaster hands on.</summary>
         Private Sub AddMailbox(ByVal po As String, ByVal box As Integer)
-            myData.Tables("Mailbox").Rows.Add(po, box, "Mailbox " & box, "", "", 0, "", Guid.NewGuid.ToString, "United_States")
+            myData.Tables("Mailbox").Rows.Add(po, box, "Mailbox " & box, "", PostOffice(po)("Password"), 0, "", Guid.NewGuid.ToString, "United_States")
         End Sub
 
         Public Function DataCenter_Verify() As String
@@ -183,14 +184,14 @@ Namespace DataCenter
             Return "Mailbox " & box & " was changed."
         End Function
 
-        ''' <summary>Empties a mailbox (and, when asked, the mailboxes under it): no name, password, e-mail or pipelines.</summary>
+        ''' <summary>Empties a mailbox (and, when asked, the mailboxes under it) as it was new: no name, e-mail or pipelines.</summary>
         Public Function Mailbox_Reset(ByVal token As String, ByVal po As String, ByVal box As Integer, ByVal children As Boolean) As String
             Dim row As DataRow = Mailbox(po, box)
             If row Is Nothing Then Return Failed("mailbox " & box & " does not exist in the post office " & po & ".")
             Dim boxes As New List(Of DataRow) From {row}
             If children Then boxes.AddRange(Rows("Mailbox", "PO = {0} AND Parent = {1}", po, box))
             For Each b As DataRow In boxes
-                b("Name") = "Mailbox " & b("Number").ToString : b("Email") = "" : b("Password") = "" : b("Message") = ""
+                b("Name") = "Mailbox " & b("Number").ToString : b("Email") = "" : b("Password") = PostOffice(po)("Password") : b("Message") = ""
                 For Each p As DataRow In Rows("Pipeline", "PO = {0} AND Number = {1}", po, b("Number"))
                     p.Delete()
                 Next
@@ -199,11 +200,14 @@ Namespace DataCenter
             Return boxes.Count & " mailboxes were reset."
         End Function
 
-        ''' <summary>The pipelines of a mailbox: "|" records of name^PO^mailbox^comment^time^count^GUID^ID^created^mailbox name^number.</summary>
+        ''' <summary>
+        ''' The pipelines of a mailbox: "|" records of name^PO^mailbox^comment^time^count^GUID^ID^created^mailbox
+        ''' name^number. A mailbox that is not there, or whose password is wrong, shows nothing ("").
+        ''' </summary>
         Public Function Mailbox_Get_Pipeline_List(ByVal token As String, ByVal po As String, ByVal box As Integer, ByVal password As String) As String
             Dim why As String = ""
             Dim mbox As DataRow = MailboxChecked(po, box, password, why)
-            If mbox Is Nothing Then Return why
+            If mbox Is Nothing Then Return ""
             Return String.Join("|", Array.ConvertAll(Rows("Pipeline", "PO = {0} AND Number = {1}", po, box), _
                 Function(p) String.Join("^", New String() {CStr(p("Name")), po, CStr(mbox("ID")), CStr(p("Comment")), CDate(p("Timestamp")).ToString, _
                     p("Count").ToString, CStr(p("PipelineGUID")), CStr(p("PipelineID")), CDate(p("Created")).ToString, CStr(mbox("Name")), box.ToString})))

@@ -66,7 +66,7 @@ Friend Module Program
     ''' <summary>Answers the next message box with the given button.</summary>
     Friend Sub AnswerMessage(ByVal result As DialogResult)
         Answer(Of Form)(Sub(f)
-                            LastMessage = MessageText(f)
+                            LastMessage = f.Text & " " & MessageText(f)
                             f.DialogResult = result
                         End Sub, "MessageBox")
     End Sub
