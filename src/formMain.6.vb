@@ -251,10 +251,12 @@ Partial Public Class formMain
     openFile_Import.FileName = ""
     If openFile_Import.ShowDialog(Me) <> DialogResult.OK Then Return
 
+    ' The preview binds the window's grid before the window shows: under Mono a grid without data
+    ' throws when it loses the focus.
     Dim myImport As New formImport
     myImport.MdiParent = Me
-    myImport.Show()
     myImport.Preview_TextFile_In_DataGrid(openFile_Import.FileName)
+    myImport.Show()
 
   End Sub
 
