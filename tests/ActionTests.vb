@@ -163,4 +163,22 @@ Public Class ActionTests
             End Sub)
     End Sub
 
+    <Fact>
+    Public Sub The_options_keep_the_user_and_the_summary_shows_the_dashboard()
+        Run(Sub()
+                Dim w As formPipeline = NewPipelineWindow("One")
+                Answer(Of formOptions)(Sub(f)
+                                           f.MultiField1.Text = "Pat"
+                                           f.btnSave.RaiseClick()
+                                       End Sub)
+                Main.rbtn_Tools_Config_Options.RaiseClick()
+                Assert.Equal("Pat", common.globalSettings.UserInfo(1))
+                Dim shown As Boolean = Main.barMgr.Bars("dockDashboard").Visible
+                Main.rbtn_Tools_Config_ShowDashboard.RaiseClick()
+                Assert.NotEqual(shown, Main.barMgr.Bars("dockDashboard").Visible)
+                Main.rbtn_Tools_Config_ShowDashboard.RaiseClick()
+                Done(w)
+            End Sub)
+    End Sub
+
 End Class
