@@ -13,8 +13,7 @@ Partial Public Class dataSetRegistry
     End Sub
 
     Public Class SettingsDataTable
-        Inherits Global.System.Data.DataTable
-        Implements Global.System.Collections.IEnumerable
+        Inherits TypedDataTable(Of SettingsRow)
 
         Public Sub New()
             MyBase.New("Settings")
@@ -29,22 +28,6 @@ Partial Public Class dataSetRegistry
         Public Sub AddSettingsRow(ByVal row As SettingsRow)
             Me.Rows.Add(row)
         End Sub
-
-        Public Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
-            Return Me.Rows.GetEnumerator
-        End Function
-
-        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New SettingsDataTable
-        End Function
-
-        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
-            Return New SettingsRow(builder)
-        End Function
-
-        Protected Overrides Function GetRowType() As Global.System.Type
-            Return GetType(SettingsRow)
-        End Function
     End Class
 
     Public Class SettingsRow

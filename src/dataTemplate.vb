@@ -17,8 +17,7 @@ Partial Public Class dataTemplate
     End Sub
 
     Public Class LabelDefinitionsDataTable
-        Inherits Global.System.Data.DataTable
-        Implements Global.System.Collections.IEnumerable
+        Inherits TypedDataTable(Of LabelDefinitionsRow)
 
         Public Sub New()
             MyBase.New("LabelDefinitions")
@@ -38,22 +37,6 @@ Partial Public Class dataTemplate
         Public Sub AddLabelDefinitionsRow(ByVal row As LabelDefinitionsRow)
             Me.Rows.Add(row)
         End Sub
-
-        Public Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
-            Return Me.Rows.GetEnumerator
-        End Function
-
-        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New LabelDefinitionsDataTable
-        End Function
-
-        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
-            Return New LabelDefinitionsRow(builder)
-        End Function
-
-        Protected Overrides Function GetRowType() As Global.System.Type
-            Return GetType(LabelDefinitionsRow)
-        End Function
     End Class
 
     Public Class LabelDefinitionsRow
@@ -156,8 +139,7 @@ Partial Public Class dataTemplate
     End Class
 
     Public Class EnvironmentDataTable
-        Inherits Global.System.Data.DataTable
-        Implements Global.System.Collections.IEnumerable
+        Inherits TypedDataTable(Of EnvironmentRow)
 
         Public Sub New()
             MyBase.New("Environment")
@@ -224,22 +206,6 @@ Partial Public Class dataTemplate
         Public Sub AddEnvironmentRow(ByVal row As EnvironmentRow)
             Me.Rows.Add(row)
         End Sub
-
-        Public Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
-            Return Me.Rows.GetEnumerator
-        End Function
-
-        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New EnvironmentDataTable
-        End Function
-
-        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
-            Return New EnvironmentRow(builder)
-        End Function
-
-        Protected Overrides Function GetRowType() As Global.System.Type
-            Return GetType(EnvironmentRow)
-        End Function
     End Class
 
     Public Class EnvironmentRow
@@ -953,8 +919,7 @@ Partial Public Class dataTemplate
     End Class
 
     Public Class AuthorDataTable
-        Inherits Global.System.Data.DataTable
-        Implements Global.System.Collections.IEnumerable
+        Inherits TypedDataTable(Of AuthorRow)
 
         Public Sub New()
             MyBase.New("Author")
@@ -973,22 +938,6 @@ Partial Public Class dataTemplate
         Public Sub AddAuthorRow(ByVal row As AuthorRow)
             Me.Rows.Add(row)
         End Sub
-
-        Public Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
-            Return Me.Rows.GetEnumerator
-        End Function
-
-        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New AuthorDataTable
-        End Function
-
-        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
-            Return New AuthorRow(builder)
-        End Function
-
-        Protected Overrides Function GetRowType() As Global.System.Type
-            Return GetType(AuthorRow)
-        End Function
     End Class
 
     Public Class AuthorRow

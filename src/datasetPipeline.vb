@@ -18,8 +18,7 @@ Partial Public Class datasetPipeline
     End Sub
 
     Public Class PipelineDataTable
-        Inherits Global.System.Data.DataTable
-        Implements Global.System.Collections.IEnumerable
+        Inherits TypedDataTable(Of PipelineRow)
 
         Public Sub New()
             MyBase.New("Pipeline")
@@ -35,22 +34,6 @@ Partial Public Class datasetPipeline
         Public Sub AddPipelineRow(ByVal row As PipelineRow)
             Me.Rows.Add(row)
         End Sub
-
-        Public Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
-            Return Me.Rows.GetEnumerator
-        End Function
-
-        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New PipelineDataTable
-        End Function
-
-        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
-            Return New PipelineRow(builder)
-        End Function
-
-        Protected Overrides Function GetRowType() As Global.System.Type
-            Return GetType(PipelineRow)
-        End Function
     End Class
 
     Public Class PipelineRow
@@ -101,8 +84,7 @@ Partial Public Class datasetPipeline
     End Class
 
     Public Class SODataTable
-        Inherits Global.System.Data.DataTable
-        Implements Global.System.Collections.IEnumerable
+        Inherits TypedDataTable(Of SORow)
 
         Public Sub New()
             MyBase.New("SO")
@@ -159,22 +141,6 @@ Partial Public Class datasetPipeline
         Public Sub AddSORow(ByVal row As SORow)
             Me.Rows.Add(row)
         End Sub
-
-        Public Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
-            Return Me.Rows.GetEnumerator
-        End Function
-
-        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New SODataTable
-        End Function
-
-        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
-            Return New SORow(builder)
-        End Function
-
-        Protected Overrides Function GetRowType() As Global.System.Type
-            Return GetType(SORow)
-        End Function
     End Class
 
     Public Class SORow
@@ -602,8 +568,7 @@ Partial Public Class datasetPipeline
     End Class
 
     Public Class UsersDataTable
-        Inherits Global.System.Data.DataTable
-        Implements Global.System.Collections.IEnumerable
+        Inherits TypedDataTable(Of UsersRow)
 
         Public Sub New()
             MyBase.New("Users")
@@ -621,22 +586,6 @@ Partial Public Class datasetPipeline
         Public Sub AddUsersRow(ByVal row As UsersRow)
             Me.Rows.Add(row)
         End Sub
-
-        Public Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
-            Return Me.Rows.GetEnumerator
-        End Function
-
-        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New UsersDataTable
-        End Function
-
-        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
-            Return New UsersRow(builder)
-        End Function
-
-        Protected Overrides Function GetRowType() As Global.System.Type
-            Return GetType(UsersRow)
-        End Function
     End Class
 
     Public Class UsersRow

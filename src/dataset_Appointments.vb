@@ -13,8 +13,7 @@ Partial Public Class dataset_Appointments
     End Sub
 
     Public Class AppointmentDataTable
-        Inherits Global.System.Data.DataTable
-        Implements Global.System.Collections.IEnumerable
+        Inherits TypedDataTable(Of AppointmentRow)
 
         Public Sub New()
             MyBase.New("Appointment")
@@ -50,22 +49,6 @@ Partial Public Class dataset_Appointments
         Public Sub AddAppointmentRow(ByVal row As AppointmentRow)
             Me.Rows.Add(row)
         End Sub
-
-        Public Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
-            Return Me.Rows.GetEnumerator
-        End Function
-
-        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New AppointmentDataTable
-        End Function
-
-        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
-            Return New AppointmentRow(builder)
-        End Function
-
-        Protected Overrides Function GetRowType() As Global.System.Type
-            Return GetType(AppointmentRow)
-        End Function
     End Class
 
     Public Class AppointmentRow
