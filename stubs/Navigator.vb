@@ -138,24 +138,33 @@ Namespace PureComponents.Navigator
         End Sub
     End Class
 
-    Public Class NodeEnumerator
-        Private ReadOnly myNodes As List(Of Node)
+    ''' <summary>Walks a list of nodes or groups, as the program's loops over them expect.</summary>
+    Public Class ListEnumerator(Of T)
+        Private ReadOnly myItems As List(Of T)
         Private myIndex As Integer = -1
 
-        Friend Sub New(ByVal nodes As List(Of Node))
-            myNodes = nodes
+        Friend Sub New(ByVal items As List(Of T))
+            myItems = items
         End Sub
 
         Public Function MoveNext() As Boolean
             myIndex += 1
-            Return myIndex < myNodes.Count
+            Return myIndex < myItems.Count
         End Function
 
-        Public ReadOnly Property Current() As Node
+        Public ReadOnly Property Current() As T
             Get
-                Return myNodes(myIndex)
+                Return myItems(myIndex)
             End Get
         End Property
+    End Class
+
+    Public Class NodeEnumerator
+        Inherits ListEnumerator(Of Node)
+
+        Friend Sub New(ByVal nodes As List(Of Node))
+            MyBase.New(nodes)
+        End Sub
     End Class
 
     ''' <summary>The nodes of a group (shown in the navigator's tree when the group is selected) or of a node.</summary>
@@ -294,23 +303,11 @@ Namespace PureComponents.Navigator
     End Class
 
     Public Class GroupEnumerator
-        Private ReadOnly myGroups As List(Of Group)
-        Private myIndex As Integer = -1
+        Inherits ListEnumerator(Of Group)
 
         Friend Sub New(ByVal groups As List(Of Group))
-            myGroups = groups
+            MyBase.New(groups)
         End Sub
-
-        Public Function MoveNext() As Boolean
-            myIndex += 1
-            Return myIndex < myGroups.Count
-        End Function
-
-        Public ReadOnly Property Current() As Group
-            Get
-                Return myGroups(myIndex)
-            End Get
-        End Property
     End Class
 
     Public Class GroupCollection
