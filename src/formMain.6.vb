@@ -265,19 +265,13 @@ Partial Public Class formMain
     Dim myWindow As formPipeline = ActivePipelineWindow()
     Dim myCombine As New formOptionsCombine
 
-    If myWindow Is Nothing Then myCombine.MergedPipeline = New Pipeline Else myCombine.MergedPipeline = myWindow.Pipeline
+    ' The dialog combines the chosen pipelines into its own; that one opens or goes into the active one.
     If myCombine.ShowDialog(Me) = DialogResult.OK Then
       If myWindow Is Nothing OrElse myCombine.CreateNewPipeline Then
-        If Not myWindow Is Nothing Then
-          ' A new pipeline holds the active one's opportunities and the combined ones.
-          Dim myNew As New Pipeline
-          myNew.Merge(myWindow.Pipeline, True, True)
-          myNew.Merge(myCombine.MergedPipeline, myCombine.Duplicates, True)
-          myCombine.MergedPipeline = myNew
-        End If
         myCombine.MergedPipeline.Dirty = True
         PipelineOpen(myCombine.MergedPipeline)
       Else
+        myWindow.Pipeline.Merge(myCombine.MergedPipeline, myCombine.Duplicates, myCombine.SalesOwnerStays)
         myWindow.Pipeline.Dirty = True
         Refresh_Child_Window(myWindow)
       End If
