@@ -64,6 +64,52 @@ Namespace Redemption
             End Get
         End Property
 
+        Public Property [To]() As Object
+            Get
+                Return GetValue("To")
+            End Get
+            Set(ByVal value As Object)
+                SetValue("To", value)
+            End Set
+        End Property
+
+        Public Property CC() As Object
+            Get
+                Return GetValue("CC")
+            End Get
+            Set(ByVal value As Object)
+                SetValue("CC", value)
+            End Set
+        End Property
+
+        Public Property BCC() As Object
+            Get
+                Return GetValue("BCC")
+            End Get
+            Set(ByVal value As Object)
+                SetValue("BCC", value)
+            End Set
+        End Property
+
+        Public Property HTMLBody() As Object
+            Get
+                Return GetValue("HTMLBody")
+            End Get
+            Set(ByVal value As Object)
+                SetValue("HTMLBody", value)
+            End Set
+        End Property
+
+        Public ReadOnly Property Recipients() As Object
+            Get
+                Return GetValue("Recipients")
+            End Get
+        End Property
+
+        Public Sub Send()
+            Item.Send()
+        End Sub
+
         Public Sub Save()
             Item.Save()
         End Sub

@@ -1,0 +1,65 @@
+''' <summary>
+''' Outlook jobs against the Outlook stand-in, whose folders lie under DSM_OUTLOOK_DIR.
+''' </summary>
+<Collection("Program")>
+Public Class OutlookTests
+
+    <Fact>
+    Public Sub A_group_email_to_two_opportunities_is_one_mail_with_both_addresses()
+        Dim outlook As String = TempFile("")
+        Environment.SetEnvironmentVariable("DSM_OUTLOOK_DIR", outlook)
+        Run(Sub()
+                Dim w As formPipeline = NewPipelineWindow("One", "Two", "Three")
+                Dim email As Integer = common.globalLabels.EmailIndex
+                CType(w.Pipeline.Opportunities(1), Opportunity).Data(email) = "one@example.com"
+                CType(w.Pipeline.Opportunities(2), Opportunity).Data(email) = "two@example.com"
+                w.RefreshWindow()
+                w.ActiveControl = w.ListView1
+                For Each item As ListViewItem In w.ListView1.Items
+                    item.Selected = item.Text <> "Three"
+                Next
+                Main.rbtn_Action_Communicate_Outlook.RaiseClick()
+                w.Pipeline.Dirty = False
+                w.Close()
+            End Sub)
+        Dim mails() As String = Directory.GetFiles(Path.Combine(outlook, "Drafts"))
+        Assert.Equal(1, mails.Length)
+        Dim text As String = IO.File.ReadAllText(mails(0))
+        Assert.Contains("one@example.com", text)
+        Assert.Contains("two@example.com", text)
+    End Sub
+
+    <Fact>
+    Public Sub A_group_email_with_journal_is_sent_and_leaves_a_journal_line_in_each_opportunity()
+        Dim outlook As String = TempFile("")
+        Environment.SetEnvironmentVariable("DSM_OUTLOOK_DIR", outlook)
+        Run(Sub()
+                Dim w As formPipeline = NewPipelineWindow("One", "Two")
+                Dim email As Integer = common.globalLabels.EmailIndex
+                CType(w.Pipeline.Opportunities(1), Opportunity).Data(email) = "one@example.com"
+                CType(w.Pipeline.Opportunities(2), Opportunity).Data(email) = "two@example.com"
+                w.ActiveControl = w.ListView1
+                For Each item As ListViewItem In w.ListView1.Items
+                    item.Selected = True
+                Next
+                Answer(Of form_JournalMessage)(Sub(f)
+                                                   f.Subject.Text = "Offer"
+                                                   f.Journal.Text = "Sent the offer"
+                                                   AnswerMessage(DialogResult.OK)
+                                                   f.DialogResult = DialogResult.OK
+                                               End Sub)
+                Main.rbtn_Action_Communicate_Email_Journal.RaiseClick()
+                For Each o As Opportunity In w.Pipeline.Opportunities
+                    Assert.Contains("Sent the offer", o.Journal)
+                Next
+                w.Pipeline.Dirty = False
+                w.Close()
+            End Sub)
+        Dim mails() As String = Directory.GetFiles(Path.Combine(outlook, "Sent Items"))
+        Assert.Equal(1, mails.Length)
+        Dim text As String = IO.File.ReadAllText(mails(0))
+        Assert.Contains("one@example.com;two@example.com", text)
+        Assert.Contains("Offer", text)
+    End Sub
+
+End Class
