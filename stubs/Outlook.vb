@@ -5,6 +5,7 @@
 Imports System.IO
 Imports System.Runtime.InteropServices
 Imports System.Xml
+Imports System.Linq
 
 Namespace Microsoft.Office.Interop.Outlook
     Public Enum OlItemType : olMailItem = 0 : olAppointmentItem = 1 : olContactItem = 2 : olTaskItem = 3 : End Enum
@@ -143,7 +144,7 @@ Namespace Microsoft.Office.Interop.Outlook
             Dim view As New Form With {.Text = Name & " - Outlook", .Width = 500, .Height = 300}
             Dim box As New ListBox With {.Dock = DockStyle.Fill}
             For Each item As OutlookItem In CType(Items, ItemList)
-                box.Items.Add(CStr(item.Subject))
+                box.Items.Add(CStr(item.Field("Subject")))
             Next
             view.Controls.Add(box)
             view.Show()
@@ -195,17 +196,66 @@ Namespace Microsoft.Office.Interop.Outlook
         End Function
     End Class
 
-    ''' <summary>An item (mail, contact, appointment or task) kept as an XML file of its fields.</summary>
+    ''' <summary>A user-defined field of an item.</summary>
+    Public Class UserProperty
+        Private ReadOnly myItem As OutlookItem
+        Public ReadOnly Name As String
+
+        Friend Sub New(ByVal item As OutlookItem, ByVal propertyName As String)
+            myItem = item
+            Name = propertyName
+        End Sub
+
+        Public Property Value() As Object
+            Get
+                Return myItem.Field("User." & Name)
+            End Get
+            Set(ByVal v As Object)
+                myItem.Field("User." & Name) = v
+            End Set
+        End Property
+    End Class
+
+    Public Class UserProperties
+        Private ReadOnly myItem As OutlookItem
+
+        Friend Sub New(ByVal item As OutlookItem)
+            myItem = item
+        End Sub
+
+        Public Function Add(ByVal name As String, ByVal type As OlUserPropertyType) As UserProperty
+            Return New UserProperty(myItem, name)
+        End Function
+
+        Default Public ReadOnly Property Item(ByVal name As String) As UserProperty
+            Get
+                Return Find(name)
+            End Get
+        End Property
+
+        Public Function Find(ByVal name As String) As UserProperty
+            If myItem.HasField("User." & name) Then Return New UserProperty(myItem, name)
+            Return Nothing
+        End Function
+    End Class
+
+    ''' <summary>
+    ''' An item (mail, contact, appointment or task) kept as an XML file of its fields. Any field the program
+    ''' names (Subject, To, Email1Address, Start, ...) is kept; a field never set reads as "".
+    ''' </summary>
     Public Class OutlookItem
-        Private ReadOnly myFields As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
+        Inherits System.Dynamic.DynamicObject
+        Private ReadOnly myFields As New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase)
         Private myFolder As MAPIFolder
         Private myFile As String
         Public ReadOnly Recipients As New Recipients
-        Public ReadOnly Attachments As New OneBasedList(Of String)
+        Public ReadOnly Attachments As New Attachments
+        Public ReadOnly UserProperties As UserProperties
 
         Friend Sub New(ByVal type As OlItemType, ByVal folder As MAPIFolder)
             myFolder = folder
-            myFields("Type") = CInt(type).ToString
+            UserProperties = New UserProperties(Me)
+            myFields("Type") = CInt(type)
         End Sub
 
         Friend Shared Function Load(ByVal file As String) As OutlookItem
@@ -214,75 +264,39 @@ Namespace Microsoft.Office.Interop.Outlook
             Dim item As New OutlookItem(OlItemType.olMailItem, New MAPIFolder(Path.GetDirectoryName(file)))
             item.myFile = file
             For Each e As XmlElement In doc.DocumentElement.ChildNodes.OfType(Of XmlElement)()
-                item.myFields(e.Name) = e.InnerText
+                If e.Name = "Attachment" Then
+                    item.Attachments.Add(e.GetAttribute("name"), e.InnerText)
+                Else
+                    item.myFields(XmlConvert.DecodeName(e.Name)) = e.InnerText
+                End If
             Next
             Return item
         End Function
 
-        Private Property Field(ByVal name As String) As String
+        Friend Property Field(ByVal name As String) As Object
             Get
-                Dim value As String = ""
+                Dim value As Object = ""
                 myFields.TryGetValue(name, value)
                 Return value
             End Get
-            Set(ByVal value As String)
-                myFields(name) = If(value, "")
+            Set(ByVal value As Object)
+                myFields(name) = value
             End Set
         End Property
 
-        Public Property Subject() As String
-            Get
-                Return Field("Subject")
-            End Get
-            Set(ByVal value As String)
-                Field("Subject") = value
-            End Set
-        End Property
+        Friend Function HasField(ByVal name As String) As Boolean
+            Return myFields.ContainsKey(name)
+        End Function
 
-        Public Property Body() As String
-            Get
-                Return Field("Body")
-            End Get
-            Set(ByVal value As String)
-                Field("Body") = value
-            End Set
-        End Property
+        Public Overrides Function TryGetMember(ByVal binder As System.Dynamic.GetMemberBinder, ByRef result As Object) As Boolean
+            result = Field(binder.Name)
+            Return True
+        End Function
 
-        Public Property HTMLBody() As String
-            Get
-                Return Field("HTMLBody")
-            End Get
-            Set(ByVal value As String)
-                Field("HTMLBody") = value
-            End Set
-        End Property
-
-        Public Property [To]() As String
-            Get
-                Return Field("To")
-            End Get
-            Set(ByVal value As String)
-                Field("To") = value
-            End Set
-        End Property
-
-        Public Property CC() As String
-            Get
-                Return Field("CC")
-            End Get
-            Set(ByVal value As String)
-                Field("CC") = value
-            End Set
-        End Property
-
-        Public Property BCC() As String
-            Get
-                Return Field("BCC")
-            End Get
-            Set(ByVal value As String)
-                Field("BCC") = value
-            End Set
-        End Property
+        Public Overrides Function TrySetMember(ByVal binder As System.Dynamic.SetMemberBinder, ByVal value As Object) As Boolean
+            Field(binder.Name) = value
+            Return True
+        End Function
 
         Public ReadOnly Property EntryID() As String
             Get
@@ -295,10 +309,16 @@ Namespace Microsoft.Office.Interop.Outlook
             If myFile Is Nothing Then myFile = Path.Combine(myFolder.EntryID, Guid.NewGuid.ToString & ".xml")
             Using w As XmlWriter = XmlWriter.Create(myFile, New XmlWriterSettings With {.Indent = True})
                 w.WriteStartElement("item")
-                For Each f As KeyValuePair(Of String, String) In myFields
-                    w.WriteElementString(f.Key, f.Value)
+                For Each f As KeyValuePair(Of String, Object) In myFields
+                    w.WriteElementString(XmlConvert.EncodeName(f.Key), Convert.ToString(f.Value, Globalization.CultureInfo.CurrentCulture))
                 Next
                 If Recipients.Count > 0 Then w.WriteElementString("Recipients", String.Join(";", Recipients.ToArray))
+                For Each a As KeyValuePair(Of String, String) In Attachments.Files
+                    w.WriteStartElement("Attachment")
+                    w.WriteAttributeString("name", a.Key)
+                    w.WriteString(a.Value)
+                    w.WriteEndElement()
+                Next
                 w.WriteEndElement()
             End Using
         End Sub
@@ -310,10 +330,64 @@ Namespace Microsoft.Office.Interop.Outlook
 
         ''' <summary>A sent mail lands in Sent Items.</summary>
         Public Sub Send()
-            If myFile IsNot Nothing Then File.Delete(myFile)
-            myFile = Nothing
+            Delete()
             myFolder = [NameSpace].DefaultFolder(OlDefaultFolders.olFolderSentMail)
             Save()
+        End Sub
+
+        Public Sub Delete()
+            If myFile IsNot Nothing AndAlso File.Exists(myFile) Then File.Delete(myFile)
+            myFile = Nothing
+        End Sub
+    End Class
+
+    ''' <summary>The files attached to an item: each its name and its content as Base64.</summary>
+    Public Class Attachments
+        Friend ReadOnly Files As New List(Of KeyValuePair(Of String, String))
+
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Files.Count
+            End Get
+        End Property
+
+        Default Public ReadOnly Property Item(ByVal index As Integer) As Attachment
+            Get
+                Return New Attachment(Files(index - 1))
+            End Get
+        End Property
+
+        Friend Sub Add(ByVal name As String, ByVal base64 As String)
+            Files.Add(New KeyValuePair(Of String, String)(name, base64))
+        End Sub
+
+        ''' <summary>Attaches a file of this machine.</summary>
+        Public Sub Add(ByVal source As String, Optional ByVal type As Object = Nothing, Optional ByVal position As Object = Nothing, Optional ByVal displayName As Object = Nothing)
+            Add(Path.GetFileName(source), Convert.ToBase64String(File.ReadAllBytes(source)))
+        End Sub
+    End Class
+
+    Public Class Attachment
+        Private ReadOnly myFile As KeyValuePair(Of String, String)
+
+        Friend Sub New(ByVal file As KeyValuePair(Of String, String))
+            myFile = file
+        End Sub
+
+        Public ReadOnly Property FileName() As String
+            Get
+                Return myFile.Key
+            End Get
+        End Property
+
+        Public ReadOnly Property DisplayName() As String
+            Get
+                Return myFile.Key
+            End Get
+        End Property
+
+        Public Sub SaveAsFile(ByVal path As String)
+            File.WriteAllBytes(path, Convert.FromBase64String(myFile.Value))
         End Sub
     End Class
 End Namespace
