@@ -62,4 +62,35 @@ Public Class OutlookTests
         Assert.Contains("Offer", text)
     End Sub
 
+    <Fact>
+    Public Sub A_task_and_an_appointment_from_the_editor_land_in_Outlook_and_in_the_journal()
+        Dim outlook As String = TempFile("")
+        Environment.SetEnvironmentVariable("DSM_OUTLOOK_DIR", outlook)
+        Run(Sub()
+                Dim w As formPipeline = NewPipelineWindow("Acme deal")
+                w.ActiveControl = w.ListView1
+                w.ListView1.Items(0).Selected = True
+                Answer(Of formOpportunity)(Sub(f)
+                                               For Each kind As String In New String() {"Call Acme", "Meet Acme"}
+                                                   Dim subject As String = kind
+                                                   Answer(Of form_JournalAppointment)(Sub(t)
+                                                                                          t.Subject.Text = subject
+                                                                                          AnswerMessage(DialogResult.OK)
+                                                                                          t.DialogResult = DialogResult.OK
+                                                                                      End Sub)
+                                                   If kind = "Call Acme" Then f.btn_Task_Journal.RaiseClick() Else f.btn_Appointment_Journal.RaiseClick()
+                                               Next
+                                               f.dnbManager.Bars("barStatus").Items("btnSave").RaiseClick()
+                                           End Sub)
+                Main.rbtn_Opp_Edit.RaiseClick()
+                Dim o As Opportunity = CType(w.Pipeline.Opportunities(1), Opportunity)
+                Assert.Contains("Call Acme", o.Journal)
+                Assert.Contains("Meet Acme", o.Journal)
+                w.Pipeline.Dirty = False
+                w.Close()
+            End Sub)
+        Assert.Contains("Call Acme", IO.File.ReadAllText(Directory.GetFiles(Path.Combine(outlook, "Tasks"))(0)))
+        Assert.Contains("Meet Acme", IO.File.ReadAllText(Directory.GetFiles(Path.Combine(outlook, "Calendar"))(0)))
+    End Sub
+
 End Class
