@@ -311,21 +311,34 @@ Partial Public Class formMain
       Return
     End If
     Dim myDialog As New formPPCDialog
-    If myDialog.ShowDialog(Me) = DialogResult.OK Then
-      Dim myNames As Array = myDialog.FileNames
-      Dim myCopies As Array = myDialog.SavedFileNames
-      For i As Integer = 0 To myCopies.Length - 1
-        Dim myPipeline As New Pipeline
-        If myPipeline.Load(CStr(myCopies(i))) Then
-          ' The copy from the device is kept among the user's pipelines under the device's name.
-          myPipeline.Location = Path.Combine(globalPipelinePath, CStr(myNames(i)))
-          PipelineOpen(myPipeline)
-        End If
-        globalSafeDelete(CStr(myCopies(i)))
-      Next
-    End If
+    If myDialog.ShowDialog(Me) = DialogResult.OK Then PipelineOpenCopies(myDialog.FileNames, myDialog.SavedFileNames)
     myDialog.Dispose()
 
+  End Sub
+
+  Private Sub OutlookOpen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
+      Handles rbtn_File_Open_Outlook.Click, rbtn_Pipeline_Open_Outlook.Click
+
+    Dim myDialog As New formOutlookDialog
+    If myDialog.ShowDialog(Me) = DialogResult.OK Then PipelineOpenCopies(myDialog.FileNames, myDialog.SavedFileNames)
+    myDialog.Dispose()
+
+  End Sub
+
+  ''' <summary>
+  ''' Opens the local copies of pipelines taken from elsewhere (a device, a mail); each is kept among
+  ''' the user's pipelines under its own name, and the copy is deleted.
+  ''' </summary>
+  Private Sub PipelineOpenCopies(ByVal theNames As Array, ByVal theCopies As Array)
+    If theCopies Is Nothing Then Return
+    For i As Integer = 0 To theCopies.Length - 1
+      Dim myPipeline As New Pipeline
+      If myPipeline.Load(CStr(theCopies(i))) Then
+        myPipeline.Location = Path.Combine(globalPipelinePath, CStr(theNames(i)))
+        PipelineOpen(myPipeline)
+      End If
+      globalSafeDelete(CStr(theCopies(i)))
+    Next
   End Sub
 
   ''' <summary>

@@ -343,7 +343,12 @@ Namespace Microsoft.Office.Interop.Outlook
 
     ''' <summary>The files attached to an item: each its name and its content as Base64.</summary>
     Public Class Attachments
+        Implements IEnumerable
         Friend ReadOnly Files As New List(Of KeyValuePair(Of String, String))
+
+        Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
+            Return Files.ConvertAll(Function(f) New Attachment(f)).GetEnumerator
+        End Function
 
         Public ReadOnly Property Count() As Integer
             Get

@@ -93,4 +93,35 @@ Public Class OutlookTests
         Assert.Contains("Meet Acme", IO.File.ReadAllText(Directory.GetFiles(Path.Combine(outlook, "Calendar"))(0)))
     End Sub
 
+    <Fact>
+    Public Sub A_pipeline_attached_to_a_mail_in_the_inbox_opens()
+        Dim outlook As String = TempFile("")
+        Environment.SetEnvironmentVariable("DSM_OUTLOOK_DIR", outlook)
+        Dim p As New Pipeline
+        For Each name As String In New String() {"Acme deal", "Globex deal"}
+            Dim o As New Opportunity
+            o.Data(1) = name
+            p.Opportunities.Add(o, o.Key)
+        Next
+        Dim inbox As String = Path.Combine(outlook, "Inbox")
+        Directory.CreateDirectory(inbox)
+        IO.File.WriteAllText(Path.Combine(inbox, "mail.xml"), "<item><Subject>Team pipeline</Subject><SenderName>Sam</SenderName>" & _
+            "<Attachment name=""Team.xml"">" & Convert.ToBase64String(Text.Encoding.UTF8.GetBytes(p.xmlString())) & "</Attachment></item>")
+        Run(Sub()
+                Answer(Of formOutlookDialog)(Sub(f)
+                                                 Dim tree As TreeView = CType(f.Controls.Find("treeInBox", True)(0), TreeView)
+                                                 tree.SelectedNode = tree.Nodes(0)
+                                                 For Each item As ListViewItem In f.listOutlookItems.Items
+                                                     item.Checked = True
+                                                 Next
+                                                 f.btnOpen.RaiseClick()
+                                             End Sub)
+                Main.rbtn_Pipeline_Open_Outlook.RaiseClick()
+                Dim w As formPipeline = Main.ActivePipelineWindow
+                Assert.Equal("Team", w.Pipeline.WindowName)
+                Assert.Equal(2, w.Pipeline.Opportunities.Count)
+                w.Close()
+            End Sub)
+    End Sub
+
 End Class
