@@ -51,6 +51,8 @@ Friend Module Program
     Friend Sub Answer(Of T As Form)(ByVal steps As Action(Of T), Optional ByVal typeName As String = "")
         Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
         AddHandler timer.Tick, Sub()
+                                   ' A window answered before and shown again (the editor is one window) is answered anew.
+                                   myAnswered.RemoveAll(Function(answered) Not answered.Visible)
                                    For Each f As Form In Application.OpenForms
                                        If TypeOf f Is T AndAlso f.Visible AndAlso f.GetType.Name.Contains(typeName) AndAlso f.Modal AndAlso Not myAnswered.Contains(f) Then
                                            timer.Dispose()
