@@ -174,9 +174,32 @@ Namespace Microsoft.Office.Interop.Outlook
 
     Public Class ItemList
         Inherits OneBasedList(Of OutlookItem)
+        Private myNext As Integer
 
+        ''' <summary>The items that meet every condition "[Field] =, &lt; or &gt; 'text'" of the filter.</summary>
         Public Function Restrict(ByVal filter As String) As ItemList
-            Return Me
+            Dim conditions As Text.RegularExpressions.MatchCollection = Text.RegularExpressions.Regex.Matches(filter, "\[(\w+)\]\s*([=<>])\s*'([^']*)'")
+            Dim result As New ItemList
+            For Each item As OutlookItem In Me
+                Dim meets As Boolean = True
+                For Each c As Text.RegularExpressions.Match In conditions
+                    Dim order As Integer = String.Compare(CStr(item.Field(c.Groups(1).Value)), c.Groups(3).Value, StringComparison.OrdinalIgnoreCase)
+                    meets = meets AndAlso (order = 0 AndAlso c.Groups(2).Value = "=" OrElse order < 0 AndAlso c.Groups(2).Value = "<" OrElse order > 0 AndAlso c.Groups(2).Value = ">")
+                Next
+                If meets Then result.Add(item)
+            Next
+            Return result
+        End Function
+
+        Public Function GetFirst() As OutlookItem
+            myNext = 0
+            Return GetNext()
+        End Function
+
+        Public Function GetNext() As OutlookItem
+            myNext += 1
+            If myNext > Count Then Return Nothing
+            Return Item(myNext)
         End Function
 
         Public Sub Sort(ByVal field As String, Optional ByVal descending As Boolean = False)
@@ -255,7 +278,7 @@ Namespace Microsoft.Office.Interop.Outlook
         Friend Sub New(ByVal type As OlItemType, ByVal folder As MAPIFolder)
             myFolder = folder
             UserProperties = New UserProperties(Me)
-            myFields("Type") = CInt(type)
+            myFields("MessageClass") = New String() {"IPM.Note", "IPM.Appointment", "IPM.Contact", "IPM.Task"}(type)
         End Sub
 
         Friend Shared Function Load(ByVal file As String) As OutlookItem

@@ -1,5 +1,5 @@
 ' Stand-in for Redemption (a library of "safe" wrappers around Outlook items; Outlook can't be had here): each Safe
-' item reads and writes the Outlook item given to its Item property.
+' item reads and writes the Outlook item given to its Item property, any field of it.
 Namespace Redemption
 
     Public Interface MAPIFolder
@@ -12,7 +12,19 @@ Namespace Redemption
     End Interface
 
     Public Class SafeItem
+        Inherits System.Dynamic.DynamicObject
         Public Item As Object
+
+        ''' <summary>Any other field of the item is read and written through as it is.</summary>
+        Public Overrides Function TryGetMember(ByVal binder As System.Dynamic.GetMemberBinder, ByRef result As Object) As Boolean
+            result = GetValue(binder.Name)
+            Return True
+        End Function
+
+        Public Overrides Function TrySetMember(ByVal binder As System.Dynamic.SetMemberBinder, ByVal value As Object) As Boolean
+            SetValue(binder.Name, value)
+            Return True
+        End Function
 
         Protected Function GetValue(ByVal name As String) As Object
             Return CallByName(Item, name, CallType.Get)
@@ -122,9 +134,10 @@ Namespace Redemption
     Public Class SafeContactItem
         Inherits SafeItem
 
+        ''' <summary>The contact's full name and its company.</summary>
         Public ReadOnly Property FullNameAndCompany() As Object
             Get
-                Return GetValue("FullNameAndCompany")
+                Return (CStr(GetValue("FullName")) & " " & CStr(GetValue("CompanyName"))).Trim
             End Get
         End Property
 

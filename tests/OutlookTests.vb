@@ -124,4 +124,43 @@ Public Class OutlookTests
             End Sub)
     End Sub
 
+    Private Shared Sub ClickOn(ByVal c As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, New Object() {EventArgs.Empty})
+    End Sub
+
+    <Fact>
+    Public Sub A_contact_found_by_name_fills_the_opportunity()
+        Dim outlook As String = TempFile("")
+        Environment.SetEnvironmentVariable("DSM_OUTLOOK_DIR", outlook)
+        Dim contacts As String = Path.Combine(outlook, "Contacts")
+        Directory.CreateDirectory(contacts)
+        IO.File.WriteAllText(Path.Combine(contacts, "jane.xml"), "<item><MessageClass>IPM.Contact</MessageClass><FullName>Jane Doe</FullName>" & _
+            "<FirstName>Jane</FirstName><LastName>Doe</LastName><CompanyName>Acme</CompanyName><Email1Address>jane@acme.com</Email1Address></item>")
+        Run(Sub()
+                Dim w As formPipeline = NewPipelineWindow("Acme deal")
+                w.ActiveControl = w.ListView1
+                w.ListView1.Items(0).Selected = True
+                Answer(Of formOpportunity)(Sub(f)
+                                               f.rib_Contacts.RaiseClick()
+                                               Dim tree As TreeView = CType(f.ClsOutlookSelector1.Controls.Find("TreeView1", True)(0), TreeView)
+                                               For Each n As TreeNode In tree.Nodes
+                                                   If n.Text = "Contacts" Then tree.SelectedNode = n
+                                               Next
+                                               f.ClsOutlookSelector1.Controls.Find("txtSearch", True)(0).Text = "Doe"
+                                               ClickOn(f.ClsOutlookSelector1.btnFindIt)
+                                               Dim list As ListView = CType(f.ClsOutlookSelector1.Controls.Find("listContacts", True)(0), ListView)
+                                               Assert.Equal(1, list.Items.Count)
+                                               list.Items(0).Selected = True
+                                               ClickOn(list)
+                                               f.dnbManager.Bars("barStatus").Items("btnSave").RaiseClick()
+                                           End Sub)
+                Main.rbtn_Opp_Edit.RaiseClick()
+                Dim o As Opportunity = CType(w.Pipeline.Opportunities(1), Opportunity)
+                Assert.Equal("Acme", o.Data(2))
+                Assert.Equal("jane@acme.com", o.Data(common.globalLabels.EmailIndex))
+                w.Pipeline.Dirty = False
+                w.Close()
+            End Sub)
+    End Sub
+
 End Class
