@@ -362,6 +362,14 @@ Namespace Microsoft.Office.Interop.Outlook
             If myFile IsNot Nothing AndAlso File.Exists(myFile) Then File.Delete(myFile)
             myFile = Nothing
         End Sub
+
+        ''' <summary>Moves the item into another folder.</summary>
+        Public Function Move(ByVal folder As MAPIFolder) As OutlookItem
+            Delete()
+            myFolder = folder
+            Save()
+            Return Me
+        End Function
     End Class
 
     ''' <summary>The files attached to an item: each its name and its content as Base64.</summary>

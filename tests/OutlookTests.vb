@@ -163,4 +163,37 @@ Public Class OutlookTests
             End Sub)
     End Sub
 
+    <Fact>
+    Public Sub The_Outlook_button_shows_the_inbox()
+        Environment.SetEnvironmentVariable("DSM_OUTLOOK_DIR", TempFile(""))
+        Run(Sub()
+                Main.rbtn_Outlook.RaiseClick()
+                Dim inbox As Form = Nothing
+                For Each f As Form In Application.OpenForms
+                    If f.Text = "Inbox - Outlook" Then inbox = f
+                Next
+                Assert.NotNull(inbox)
+                inbox.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub An_appointment_kept_in_Outlook_lands_in_its_calendar_and_leaves_it_when_deleted()
+        Dim outlook As String = TempFile("")
+        Environment.SetEnvironmentVariable("DSM_OUTLOOK_DIR", outlook)
+        Run(Sub()
+                Dim appointment As New cls_Appointment
+                appointment.Type = cls_Appointment.AppointmentType.Appointment
+                appointment.Subject = "Quarterly review"
+                appointment.Start = Now
+                appointment.EndTime = Now.AddHours(1)
+                appointment.Storage = common.Calendars_Supported.Outlook
+                Assert.True(appointment.Add(), appointment.ErrorMessage)
+                Dim calendar As String = Path.Combine(outlook, "Calendar")
+                Assert.Contains("Quarterly review", IO.File.ReadAllText(Directory.GetFiles(calendar)(0)))
+                Assert.True(appointment.Delete())
+                Assert.Empty(Directory.GetFiles(calendar))
+            End Sub)
+    End Sub
+
 End Class
