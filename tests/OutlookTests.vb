@@ -4,20 +4,32 @@
 <Collection("Program")>
 Public Class OutlookTests
 
-    <Fact>
-    Public Sub A_group_email_to_two_opportunities_is_one_mail_with_both_addresses()
+    ''' <summary>A new Outlook folder for the test (DSM_OUTLOOK_DIR).</summary>
+    Private Shared Function NewOutlook() As String
         Dim outlook As String = TempFile("")
         Environment.SetEnvironmentVariable("DSM_OUTLOOK_DIR", outlook)
+        Return outlook
+    End Function
+
+    ''' <summary>A pipeline window whose opportunities One and Two have e-mail addresses, selected, and Three has none.</summary>
+    Private Shared Function WindowWithAddresses() As formPipeline
+        Dim w As formPipeline = NewPipelineWindow("One", "Two", "Three")
+        Dim email As Integer = common.globalLabels.EmailIndex
+        CType(w.Pipeline.Opportunities(1), Opportunity).Data(email) = "one@example.com"
+        CType(w.Pipeline.Opportunities(2), Opportunity).Data(email) = "two@example.com"
+        w.RefreshWindow()
+        w.ActiveControl = w.ListView1
+        For Each item As ListViewItem In w.ListView1.Items
+            item.Selected = item.Text <> "Three"
+        Next
+        Return w
+    End Function
+
+    <Fact>
+    Public Sub A_group_email_to_two_opportunities_is_one_mail_with_both_addresses()
+        Dim outlook As String = NewOutlook()
         Run(Sub()
-                Dim w As formPipeline = NewPipelineWindow("One", "Two", "Three")
-                Dim email As Integer = common.globalLabels.EmailIndex
-                CType(w.Pipeline.Opportunities(1), Opportunity).Data(email) = "one@example.com"
-                CType(w.Pipeline.Opportunities(2), Opportunity).Data(email) = "two@example.com"
-                w.RefreshWindow()
-                w.ActiveControl = w.ListView1
-                For Each item As ListViewItem In w.ListView1.Items
-                    item.Selected = item.Text <> "Three"
-                Next
+                Dim w As formPipeline = WindowWithAddresses()
                 Main.rbtn_Action_Communicate_Outlook.RaiseClick()
                 w.Pipeline.Dirty = False
                 w.Close()
@@ -31,17 +43,9 @@ Public Class OutlookTests
 
     <Fact>
     Public Sub A_group_email_with_journal_is_sent_and_leaves_a_journal_line_in_each_opportunity()
-        Dim outlook As String = TempFile("")
-        Environment.SetEnvironmentVariable("DSM_OUTLOOK_DIR", outlook)
+        Dim outlook As String = NewOutlook()
         Run(Sub()
-                Dim w As formPipeline = NewPipelineWindow("One", "Two")
-                Dim email As Integer = common.globalLabels.EmailIndex
-                CType(w.Pipeline.Opportunities(1), Opportunity).Data(email) = "one@example.com"
-                CType(w.Pipeline.Opportunities(2), Opportunity).Data(email) = "two@example.com"
-                w.ActiveControl = w.ListView1
-                For Each item As ListViewItem In w.ListView1.Items
-                    item.Selected = True
-                Next
+                Dim w As formPipeline = WindowWithAddresses()
                 Answer(Of form_JournalMessage)(Sub(f)
                                                    f.Subject.Text = "Offer"
                                                    f.Journal.Text = "Sent the offer"
@@ -50,7 +54,7 @@ Public Class OutlookTests
                                                End Sub)
                 Main.rbtn_Action_Communicate_Email_Journal.RaiseClick()
                 For Each o As Opportunity In w.Pipeline.Opportunities
-                    Assert.Contains("Sent the offer", o.Journal)
+                    Assert.Equal(o.Data(1) <> "Three", o.Journal.Contains("Sent the offer"))
                 Next
                 w.Pipeline.Dirty = False
                 w.Close()
@@ -64,8 +68,7 @@ Public Class OutlookTests
 
     <Fact>
     Public Sub A_task_and_an_appointment_from_the_editor_land_in_Outlook_and_in_the_journal()
-        Dim outlook As String = TempFile("")
-        Environment.SetEnvironmentVariable("DSM_OUTLOOK_DIR", outlook)
+        Dim outlook As String = NewOutlook()
         Run(Sub()
                 Dim w As formPipeline = NewPipelineWindow("Acme deal")
                 w.ActiveControl = w.ListView1
@@ -95,8 +98,7 @@ Public Class OutlookTests
 
     <Fact>
     Public Sub A_pipeline_attached_to_a_mail_in_the_inbox_opens()
-        Dim outlook As String = TempFile("")
-        Environment.SetEnvironmentVariable("DSM_OUTLOOK_DIR", outlook)
+        Dim outlook As String = NewOutlook()
         Dim p As New Pipeline
         For Each name As String In New String() {"Acme deal", "Globex deal"}
             Dim o As New Opportunity
@@ -130,8 +132,7 @@ Public Class OutlookTests
 
     <Fact>
     Public Sub A_contact_found_by_name_fills_the_opportunity()
-        Dim outlook As String = TempFile("")
-        Environment.SetEnvironmentVariable("DSM_OUTLOOK_DIR", outlook)
+        Dim outlook As String = NewOutlook()
         Dim contacts As String = Path.Combine(outlook, "Contacts")
         Directory.CreateDirectory(contacts)
         IO.File.WriteAllText(Path.Combine(contacts, "jane.xml"), "<item><MessageClass>IPM.Contact</MessageClass><FullName>Jane Doe</FullName>" & _
@@ -165,7 +166,7 @@ Public Class OutlookTests
 
     <Fact>
     Public Sub The_Outlook_button_shows_the_inbox()
-        Environment.SetEnvironmentVariable("DSM_OUTLOOK_DIR", TempFile(""))
+        NewOutlook()
         Run(Sub()
                 Main.rbtn_Outlook.RaiseClick()
                 Dim inbox As Form = Nothing
@@ -179,8 +180,7 @@ Public Class OutlookTests
 
     <Fact>
     Public Sub An_appointment_kept_in_Outlook_lands_in_its_calendar_and_leaves_it_when_deleted()
-        Dim outlook As String = TempFile("")
-        Environment.SetEnvironmentVariable("DSM_OUTLOOK_DIR", outlook)
+        Dim outlook As String = NewOutlook()
         Run(Sub()
                 Dim appointment As New cls_Appointment
                 appointment.Type = cls_Appointment.AppointmentType.Appointment
