@@ -6,7 +6,7 @@ Namespace My
     Partial Friend Class MyApplication
 
         Protected Overrides Function OnStartup(ByVal eventArgs As Microsoft.VisualBasic.ApplicationServices.StartupEventArgs) As Boolean
-            eventArgs.Cancel = Not LicenseAllowsStart()
+            If Not LicenseAllowsStart() Then Return False
             Return MyBase.OnStartup(eventArgs)
         End Function
 

@@ -116,7 +116,7 @@ Public Class MainWindowTests
         Run(Sub()
                 Answer(Of Form)(Sub(f)
                                     For Each c As Control In f.Controls
-                                        If TypeOf c Is TextBox Then c.Text = "AAAAADAAAAAXAAAAAAAAAAAAA"
+                                        If TypeOf c Is TextBox Then c.Text = "my-made-up-key"
                                     Next
                                     AnswerMessage(DialogResult.OK)
                                     f.DialogResult = DialogResult.OK

@@ -1,8 +1,8 @@
 Imports System.Threading
 
 ''' <summary>
-''' Runs the program as its start does (the licence check, then the main window) on a UI thread of
-''' its own, and runs each test's steps there. Dialogs are answered in code with Answer.
+''' Runs the program through its start (My.MyApplication: the licence check, then the main window) on a
+''' UI thread of its own, and runs each test's steps there. Dialogs are answered in code with Answer.
 ''' </summary>
 Friend Module Program
 
@@ -22,17 +22,28 @@ Friend Module Program
 
     Private Sub Start()
         If myMain IsNot Nothing Then Return
-        Dim ui As New Thread(Sub()
-                                 If Not Desktop_Sales_Manager.My.MyApplication.LicenseAllowsStart() Then Throw New InvalidOperationException("the trial check refused the start")
-                                 myMain = New formMain
-                                 AddHandler myMain.Shown, Sub() myReady.Set()
-                                 Application.Run(myMain)
-                             End Sub)
+        Dim ui As New Thread(Sub() Call New ProgramStart().Run(New String() {}))
         ui.SetApartmentState(ApartmentState.STA)
         ui.IsBackground = True
         ui.Start()
         If Not myReady.WaitOne(60000) Then Throw New TimeoutException("the main window did not open")
     End Sub
+
+    ''' <summary>The program's start (My.MyApplication), handing the main window it creates to the tests.</summary>
+    Friend Class ProgramStart
+        Inherits Desktop_Sales_Manager.My.MyApplication
+
+        Protected Overrides Sub OnCreateMainForm()
+            MyBase.OnCreateMainForm()
+            myMain = CType(MainForm, formMain)
+            AddHandler myMain.Shown, Sub() myReady.Set()
+        End Sub
+
+        ''' <summary>The start's first step as Run takes it: False when the start ends there.</summary>
+        Friend Function Starts() As Boolean
+            Return OnStartup(New ApplicationServices.StartupEventArgs(New ObjectModel.ReadOnlyCollection(Of String)(New String() {})))
+        End Function
+    End Class
 
     ''' <summary>Runs steps on the program's UI thread and passes on what they throw.</summary>
     Friend Sub Run(ByVal steps As Action)
