@@ -295,7 +295,6 @@ Public Class RegistrySettings
         Registry.SaveSetting(myAppName, "DateTimeStampStateChange", "StateChange", DateTimeStampStateChange.ToString)
         ' this covers journaling
         Registry.SaveSetting(myAppName, "Journal", "Uses", Prefers_Journal.ToString)
-        Registry.SaveSetting(myAppName, "Journal", "IncludeMessage", Email_Prefers_Include_Message.ToString)
         Registry.SaveSetting(myAppName, "FY", "Month", FY_Start_Month.ToString)
         Registry.SaveSetting(myAppName, "FY", "DayOfMonth", FY_Start_Day.ToString)
         Registry.SaveSetting(myAppName, "Post Office", "Name", PO_Name)
@@ -315,12 +314,6 @@ Public Class RegistrySettings
             Registry.SaveSetting(myAppName, "Filter", "Use" + Counter.ToString, Me.FieldFilter(Counter).ToString)
         Next Counter
         Registry.SaveSetting(myAppName, "Filter", "Text", FieldFilter_Text)
-        Registry.SaveSetting(myAppName, "Calendar", "OutlookFolderEntryID", Calendar_Outlook_FolderEntryID)
-        Registry.SaveSetting(myAppName, "Calendar", "DaysBefore", Calendar_DaysBefore)
-        Registry.SaveSetting(myAppName, "Calendar", "DaysAfter", Calendar_DaysAfter)
-        Registry.SaveSetting(myAppName, "Calendar", "UsesDesktop", Calendar_Uses_Desktop.ToString)
-        Registry.SaveSetting(myAppName, "Calendar", "UsesGoogle", Calendar_Uses_Google.ToString)
-        Registry.SaveSetting(myAppName, "Calendar", "UsesOutlook", Calendar_Uses_Outlook.ToString)
         Registry.SaveSettingsToFile()
 
     End Sub
@@ -391,7 +384,6 @@ Public Class RegistrySettings
         DateTimeStampName = Boolean.Parse(Registry.GetSetting(myAppName, "DateTimeStamp", "UseName", "True"))
         DateTimeStampStateChange = Boolean.Parse(Registry.GetSetting(myAppName, "DateTimeStampStateChange", "StateChange", "True"))
         Prefers_Journal = Boolean.Parse(Registry.GetSetting(myAppName, "Journal", "Uses", "True"))
-        Email_Prefers_Include_Message = Boolean.Parse(Registry.GetSetting(myAppName, "Journal", "IncludeMessage", "True"))
         FY_Start_Month = CInt(Registry.GetSetting(myAppName, "FY", "Month", "1"))
         FY_Start_Day = CInt(Registry.GetSetting(myAppName, "FY", "DayOfMonth", "1"))
         FY_Start_Of_Year = FY_Year.SetFYStart(FY_Start_Month, FY_Start_Day)
@@ -417,12 +409,6 @@ Public Class RegistrySettings
             Me.FieldFilter(Counter) = Boolean.Parse(Registry.GetSetting(myAppName, "Filter", "Use" + Counter.ToString, "True"))
         Next Counter
         Me.FieldFilter_Text = Registry.GetSetting(myAppName, "Filter", "Text", "")
-        Calendar_Outlook_FolderEntryID = CStr(Registry.GetSetting(myAppName, "Calendar", "OutlookFolderEntryID", ""))
-        Calendar_DaysBefore = Registry.GetSetting(myAppName, "Calendar", "DaysBefore", 30)
-        Calendar_DaysAfter = Registry.GetSetting(myAppName, "Calendar", "DaysAfter", 90)
-        Calendar_Uses_Desktop = Boolean.Parse(Registry.GetSetting(myAppName, "Calendar", "UsesDesktop", "True"))
-        Calendar_Uses_Google = Boolean.Parse(Registry.GetSetting(myAppName, "Calendar", "UsesGoogle", "False"))
-        Calendar_Uses_Outlook = Boolean.Parse(Registry.GetSetting(myAppName, "Calendar", "UsesOutlook", "False"))
 
     End Sub
     Private Function StringToIndex(ByVal theRegistryString As String, ByVal thedefaultOrder As Integer) As Integer

@@ -29,14 +29,6 @@ Partial Public Class dataTemplate
             Me.Columns.Add("DefaultValue", GetType(String))
             Me.Columns.Add("OutlookMap", GetType(String))
         End Sub
-
-        Public Function NewLabelDefinitionsRow() As LabelDefinitionsRow
-            Return CType(Me.NewRow, LabelDefinitionsRow)
-        End Function
-
-        Public Sub AddLabelDefinitionsRow(ByVal row As LabelDefinitionsRow)
-            Me.Rows.Add(row)
-        End Sub
     End Class
 
     Public Class LabelDefinitionsRow
@@ -55,10 +47,6 @@ Partial Public Class dataTemplate
             End Set
         End Property
 
-        Public Function IsIndexNull() As Boolean
-            Return Me.IsNull("Index")
-        End Function
-
         Public Property Control() As String
             Get
                 Return CType(Me("Control"), String)
@@ -67,10 +55,6 @@ Partial Public Class dataTemplate
                 Me("Control") = value
             End Set
         End Property
-
-        Public Function IsControlNull() As Boolean
-            Return Me.IsNull("Control")
-        End Function
 
         Public Property Validation() As String
             Get
@@ -81,10 +65,6 @@ Partial Public Class dataTemplate
             End Set
         End Property
 
-        Public Function IsValidationNull() As Boolean
-            Return Me.IsNull("Validation")
-        End Function
-
         Public Property Label() As String
             Get
                 Return CType(Me("Label"), String)
@@ -93,10 +73,6 @@ Partial Public Class dataTemplate
                 Me("Label") = value
             End Set
         End Property
-
-        Public Function IsLabelNull() As Boolean
-            Return Me.IsNull("Label")
-        End Function
 
         Public Property Values() As String
             Get
@@ -107,10 +83,6 @@ Partial Public Class dataTemplate
             End Set
         End Property
 
-        Public Function IsValuesNull() As Boolean
-            Return Me.IsNull("Values")
-        End Function
-
         Public Property DefaultValue() As String
             Get
                 Return CType(Me("DefaultValue"), String)
@@ -120,10 +92,6 @@ Partial Public Class dataTemplate
             End Set
         End Property
 
-        Public Function IsDefaultValueNull() As Boolean
-            Return Me.IsNull("DefaultValue")
-        End Function
-
         Public Property OutlookMap() As String
             Get
                 Return CType(Me("OutlookMap"), String)
@@ -132,10 +100,6 @@ Partial Public Class dataTemplate
                 Me("OutlookMap") = value
             End Set
         End Property
-
-        Public Function IsOutlookMapNull() As Boolean
-            Return Me.IsNull("OutlookMap")
-        End Function
     End Class
 
     Public Class EnvironmentDataTable
@@ -198,14 +162,6 @@ Partial Public Class dataTemplate
             Me.Columns.Add("SalesAnalysisWeight14", GetType(Double))
             Me.Columns.Add("SalesAnalysisWeight15", GetType(Double))
         End Sub
-
-        Public Function NewEnvironmentRow() As EnvironmentRow
-            Return CType(Me.NewRow, EnvironmentRow)
-        End Function
-
-        Public Sub AddEnvironmentRow(ByVal row As EnvironmentRow)
-            Me.Rows.Add(row)
-        End Sub
     End Class
 
     Public Class EnvironmentRow
@@ -224,10 +180,6 @@ Partial Public Class dataTemplate
             End Set
         End Property
 
-        Public Function IsHelpFileNameNull() As Boolean
-            Return Me.IsNull("HelpFileName")
-        End Function
-
         Public Property GroupName1() As String
             Get
                 Return CType(Me("GroupName1"), String)
@@ -236,10 +188,6 @@ Partial Public Class dataTemplate
                 Me("GroupName1") = value
             End Set
         End Property
-
-        Public Function IsGroupName1Null() As Boolean
-            Return Me.IsNull("GroupName1")
-        End Function
 
         Public Property GroupName2() As String
             Get
@@ -250,10 +198,6 @@ Partial Public Class dataTemplate
             End Set
         End Property
 
-        Public Function IsGroupName2Null() As Boolean
-            Return Me.IsNull("GroupName2")
-        End Function
-
         Public Property GroupName3() As String
             Get
                 Return CType(Me("GroupName3"), String)
@@ -263,10 +207,6 @@ Partial Public Class dataTemplate
             End Set
         End Property
 
-        Public Function IsGroupName3Null() As Boolean
-            Return Me.IsNull("GroupName3")
-        End Function
-
         Public Property GroupName4() As String
             Get
                 Return CType(Me("GroupName4"), String)
@@ -275,10 +215,6 @@ Partial Public Class dataTemplate
                 Me("GroupName4") = value
             End Set
         End Property
-
-        Public Function IsGroupName4Null() As Boolean
-            Return Me.IsNull("GroupName4")
-        End Function
 
         Public Property Journal1Name() As String
             Get
@@ -341,10 +277,6 @@ Partial Public Class dataTemplate
             End Set
         End Property
 
-        Public Function IsDiscountIndexNull() As Boolean
-            Return Me.IsNull("DiscountIndex")
-        End Function
-
         Public Property QuantityIndex() As Integer
             Get
                 Return CType(Me("QuantityIndex"), Integer)
@@ -353,10 +285,6 @@ Partial Public Class dataTemplate
                 Me("QuantityIndex") = value
             End Set
         End Property
-
-        Public Function IsQuantityIndexNull() As Boolean
-            Return Me.IsNull("QuantityIndex")
-        End Function
 
         Public Property AmountIndex() As Integer
             Get
@@ -367,10 +295,6 @@ Partial Public Class dataTemplate
             End Set
         End Property
 
-        Public Function IsAmountIndexNull() As Boolean
-            Return Me.IsNull("AmountIndex")
-        End Function
-
         Public Property BookDateIndex() As Integer
             Get
                 Return CType(Me("BookDateIndex"), Integer)
@@ -379,10 +303,6 @@ Partial Public Class dataTemplate
                 Me("BookDateIndex") = value
             End Set
         End Property
-
-        Public Function IsBookDateIndexNull() As Boolean
-            Return Me.IsNull("BookDateIndex")
-        End Function
 
         Public Property ProductIndex() As Integer
             Get
@@ -393,10 +313,6 @@ Partial Public Class dataTemplate
             End Set
         End Property
 
-        Public Function IsProductIndexNull() As Boolean
-            Return Me.IsNull("ProductIndex")
-        End Function
-
         Public Property StageIndex() As Integer
             Get
                 Return CType(Me("StageIndex"), Integer)
@@ -405,10 +321,6 @@ Partial Public Class dataTemplate
                 Me("StageIndex") = value
             End Set
         End Property
-
-        Public Function IsStageIndexNull() As Boolean
-            Return Me.IsNull("StageIndex")
-        End Function
 
         Public Property ProbabilityIndex() As Integer
             Get
@@ -419,10 +331,6 @@ Partial Public Class dataTemplate
             End Set
         End Property
 
-        Public Function IsProbabilityIndexNull() As Boolean
-            Return Me.IsNull("ProbabilityIndex")
-        End Function
-
         Public Property TypeIndex() As Integer
             Get
                 Return CType(Me("TypeIndex"), Integer)
@@ -431,10 +339,6 @@ Partial Public Class dataTemplate
                 Me("TypeIndex") = value
             End Set
         End Property
-
-        Public Function IsTypeIndexNull() As Boolean
-            Return Me.IsNull("TypeIndex")
-        End Function
 
         Public Property TerritoryIndex() As Integer
             Get
@@ -445,10 +349,6 @@ Partial Public Class dataTemplate
             End Set
         End Property
 
-        Public Function IsTerritoryIndexNull() As Boolean
-            Return Me.IsNull("TerritoryIndex")
-        End Function
-
         Public Property EmailIndex() As Integer
             Get
                 Return CType(Me("EmailIndex"), Integer)
@@ -457,10 +357,6 @@ Partial Public Class dataTemplate
                 Me("EmailIndex") = value
             End Set
         End Property
-
-        Public Function IsEmailIndexNull() As Boolean
-            Return Me.IsNull("EmailIndex")
-        End Function
 
         Public Property CompanyIndex() As Integer
             Get
@@ -471,10 +367,6 @@ Partial Public Class dataTemplate
             End Set
         End Property
 
-        Public Function IsCompanyIndexNull() As Boolean
-            Return Me.IsNull("CompanyIndex")
-        End Function
-
         Public Property PhoneIndex() As Integer
             Get
                 Return CType(Me("PhoneIndex"), Integer)
@@ -483,10 +375,6 @@ Partial Public Class dataTemplate
                 Me("PhoneIndex") = value
             End Set
         End Property
-
-        Public Function IsPhoneIndexNull() As Boolean
-            Return Me.IsNull("PhoneIndex")
-        End Function
 
         Public Property AddressIndex() As Integer
             Get
@@ -497,10 +385,6 @@ Partial Public Class dataTemplate
             End Set
         End Property
 
-        Public Function IsAddressIndexNull() As Boolean
-            Return Me.IsNull("AddressIndex")
-        End Function
-
         Public Property RoleIndex() As Integer
             Get
                 Return CType(Me("RoleIndex"), Integer)
@@ -509,10 +393,6 @@ Partial Public Class dataTemplate
                 Me("RoleIndex") = value
             End Set
         End Property
-
-        Public Function IsRoleIndexNull() As Boolean
-            Return Me.IsNull("RoleIndex")
-        End Function
 
         Public Property ContactIndex() As Integer
             Get
@@ -523,10 +403,6 @@ Partial Public Class dataTemplate
             End Set
         End Property
 
-        Public Function IsContactIndexNull() As Boolean
-            Return Me.IsNull("ContactIndex")
-        End Function
-
         Public Property SalesAnalysis1() As String
             Get
                 Return CType(Me("SalesAnalysis1"), String)
@@ -535,10 +411,6 @@ Partial Public Class dataTemplate
                 Me("SalesAnalysis1") = value
             End Set
         End Property
-
-        Public Function IsSalesAnalysis1Null() As Boolean
-            Return Me.IsNull("SalesAnalysis1")
-        End Function
 
         Public Property SalesAnalysis2() As String
             Get
@@ -549,10 +421,6 @@ Partial Public Class dataTemplate
             End Set
         End Property
 
-        Public Function IsSalesAnalysis2Null() As Boolean
-            Return Me.IsNull("SalesAnalysis2")
-        End Function
-
         Public Property SalesAnalysis3() As String
             Get
                 Return CType(Me("SalesAnalysis3"), String)
@@ -561,10 +429,6 @@ Partial Public Class dataTemplate
                 Me("SalesAnalysis3") = value
             End Set
         End Property
-
-        Public Function IsSalesAnalysis3Null() As Boolean
-            Return Me.IsNull("SalesAnalysis3")
-        End Function
 
         Public Property SalesAnalysis4() As String
             Get
@@ -575,10 +439,6 @@ Partial Public Class dataTemplate
             End Set
         End Property
 
-        Public Function IsSalesAnalysis4Null() As Boolean
-            Return Me.IsNull("SalesAnalysis4")
-        End Function
-
         Public Property SalesAnalysis5() As String
             Get
                 Return CType(Me("SalesAnalysis5"), String)
@@ -587,10 +447,6 @@ Partial Public Class dataTemplate
                 Me("SalesAnalysis5") = value
             End Set
         End Property
-
-        Public Function IsSalesAnalysis5Null() As Boolean
-            Return Me.IsNull("SalesAnalysis5")
-        End Function
 
         Public Property SalesAnalysis6() As String
             Get
@@ -601,10 +457,6 @@ Partial Public Class dataTemplate
             End Set
         End Property
 
-        Public Function IsSalesAnalysis6Null() As Boolean
-            Return Me.IsNull("SalesAnalysis6")
-        End Function
-
         Public Property SalesAnalysis7() As String
             Get
                 Return CType(Me("SalesAnalysis7"), String)
@@ -613,10 +465,6 @@ Partial Public Class dataTemplate
                 Me("SalesAnalysis7") = value
             End Set
         End Property
-
-        Public Function IsSalesAnalysis7Null() As Boolean
-            Return Me.IsNull("SalesAnalysis7")
-        End Function
 
         Public Property SalesAnalysis8() As String
             Get
@@ -627,10 +475,6 @@ Partial Public Class dataTemplate
             End Set
         End Property
 
-        Public Function IsSalesAnalysis8Null() As Boolean
-            Return Me.IsNull("SalesAnalysis8")
-        End Function
-
         Public Property SalesAnalysis9() As String
             Get
                 Return CType(Me("SalesAnalysis9"), String)
@@ -639,10 +483,6 @@ Partial Public Class dataTemplate
                 Me("SalesAnalysis9") = value
             End Set
         End Property
-
-        Public Function IsSalesAnalysis9Null() As Boolean
-            Return Me.IsNull("SalesAnalysis9")
-        End Function
 
         Public Property SalesAnalysis10() As String
             Get
@@ -653,10 +493,6 @@ Partial Public Class dataTemplate
             End Set
         End Property
 
-        Public Function IsSalesAnalysis10Null() As Boolean
-            Return Me.IsNull("SalesAnalysis10")
-        End Function
-
         Public Property SalesAnalysis11() As String
             Get
                 Return CType(Me("SalesAnalysis11"), String)
@@ -665,10 +501,6 @@ Partial Public Class dataTemplate
                 Me("SalesAnalysis11") = value
             End Set
         End Property
-
-        Public Function IsSalesAnalysis11Null() As Boolean
-            Return Me.IsNull("SalesAnalysis11")
-        End Function
 
         Public Property SalesAnalysis12() As String
             Get
@@ -679,10 +511,6 @@ Partial Public Class dataTemplate
             End Set
         End Property
 
-        Public Function IsSalesAnalysis12Null() As Boolean
-            Return Me.IsNull("SalesAnalysis12")
-        End Function
-
         Public Property SalesAnalysis13() As String
             Get
                 Return CType(Me("SalesAnalysis13"), String)
@@ -691,10 +519,6 @@ Partial Public Class dataTemplate
                 Me("SalesAnalysis13") = value
             End Set
         End Property
-
-        Public Function IsSalesAnalysis13Null() As Boolean
-            Return Me.IsNull("SalesAnalysis13")
-        End Function
 
         Public Property SalesAnalysis14() As String
             Get
@@ -705,10 +529,6 @@ Partial Public Class dataTemplate
             End Set
         End Property
 
-        Public Function IsSalesAnalysis14Null() As Boolean
-            Return Me.IsNull("SalesAnalysis14")
-        End Function
-
         Public Property SalesAnalysis15() As String
             Get
                 Return CType(Me("SalesAnalysis15"), String)
@@ -717,10 +537,6 @@ Partial Public Class dataTemplate
                 Me("SalesAnalysis15") = value
             End Set
         End Property
-
-        Public Function IsSalesAnalysis15Null() As Boolean
-            Return Me.IsNull("SalesAnalysis15")
-        End Function
 
         Public Property SalesAnalysisWeight1() As Double
             Get
@@ -731,10 +547,6 @@ Partial Public Class dataTemplate
             End Set
         End Property
 
-        Public Function IsSalesAnalysisWeight1Null() As Boolean
-            Return Me.IsNull("SalesAnalysisWeight1")
-        End Function
-
         Public Property SalesAnalysisWeight2() As Double
             Get
                 Return CType(Me("SalesAnalysisWeight2"), Double)
@@ -743,10 +555,6 @@ Partial Public Class dataTemplate
                 Me("SalesAnalysisWeight2") = value
             End Set
         End Property
-
-        Public Function IsSalesAnalysisWeight2Null() As Boolean
-            Return Me.IsNull("SalesAnalysisWeight2")
-        End Function
 
         Public Property SalesAnalysisWeight3() As Double
             Get
@@ -757,10 +565,6 @@ Partial Public Class dataTemplate
             End Set
         End Property
 
-        Public Function IsSalesAnalysisWeight3Null() As Boolean
-            Return Me.IsNull("SalesAnalysisWeight3")
-        End Function
-
         Public Property SalesAnalysisWeight4() As Double
             Get
                 Return CType(Me("SalesAnalysisWeight4"), Double)
@@ -769,10 +573,6 @@ Partial Public Class dataTemplate
                 Me("SalesAnalysisWeight4") = value
             End Set
         End Property
-
-        Public Function IsSalesAnalysisWeight4Null() As Boolean
-            Return Me.IsNull("SalesAnalysisWeight4")
-        End Function
 
         Public Property SalesAnalysisWeight5() As Double
             Get
@@ -783,10 +583,6 @@ Partial Public Class dataTemplate
             End Set
         End Property
 
-        Public Function IsSalesAnalysisWeight5Null() As Boolean
-            Return Me.IsNull("SalesAnalysisWeight5")
-        End Function
-
         Public Property SalesAnalysisWeight6() As Double
             Get
                 Return CType(Me("SalesAnalysisWeight6"), Double)
@@ -795,10 +591,6 @@ Partial Public Class dataTemplate
                 Me("SalesAnalysisWeight6") = value
             End Set
         End Property
-
-        Public Function IsSalesAnalysisWeight6Null() As Boolean
-            Return Me.IsNull("SalesAnalysisWeight6")
-        End Function
 
         Public Property SalesAnalysisWeight7() As Double
             Get
@@ -809,10 +601,6 @@ Partial Public Class dataTemplate
             End Set
         End Property
 
-        Public Function IsSalesAnalysisWeight7Null() As Boolean
-            Return Me.IsNull("SalesAnalysisWeight7")
-        End Function
-
         Public Property SalesAnalysisWeight8() As Double
             Get
                 Return CType(Me("SalesAnalysisWeight8"), Double)
@@ -821,10 +609,6 @@ Partial Public Class dataTemplate
                 Me("SalesAnalysisWeight8") = value
             End Set
         End Property
-
-        Public Function IsSalesAnalysisWeight8Null() As Boolean
-            Return Me.IsNull("SalesAnalysisWeight8")
-        End Function
 
         Public Property SalesAnalysisWeight9() As Double
             Get
@@ -835,10 +619,6 @@ Partial Public Class dataTemplate
             End Set
         End Property
 
-        Public Function IsSalesAnalysisWeight9Null() As Boolean
-            Return Me.IsNull("SalesAnalysisWeight9")
-        End Function
-
         Public Property SalesAnalysisWeight10() As Double
             Get
                 Return CType(Me("SalesAnalysisWeight10"), Double)
@@ -847,10 +627,6 @@ Partial Public Class dataTemplate
                 Me("SalesAnalysisWeight10") = value
             End Set
         End Property
-
-        Public Function IsSalesAnalysisWeight10Null() As Boolean
-            Return Me.IsNull("SalesAnalysisWeight10")
-        End Function
 
         Public Property SalesAnalysisWeight11() As Double
             Get
@@ -861,10 +637,6 @@ Partial Public Class dataTemplate
             End Set
         End Property
 
-        Public Function IsSalesAnalysisWeight11Null() As Boolean
-            Return Me.IsNull("SalesAnalysisWeight11")
-        End Function
-
         Public Property SalesAnalysisWeight12() As Double
             Get
                 Return CType(Me("SalesAnalysisWeight12"), Double)
@@ -873,10 +645,6 @@ Partial Public Class dataTemplate
                 Me("SalesAnalysisWeight12") = value
             End Set
         End Property
-
-        Public Function IsSalesAnalysisWeight12Null() As Boolean
-            Return Me.IsNull("SalesAnalysisWeight12")
-        End Function
 
         Public Property SalesAnalysisWeight13() As Double
             Get
@@ -887,10 +655,6 @@ Partial Public Class dataTemplate
             End Set
         End Property
 
-        Public Function IsSalesAnalysisWeight13Null() As Boolean
-            Return Me.IsNull("SalesAnalysisWeight13")
-        End Function
-
         Public Property SalesAnalysisWeight14() As Double
             Get
                 Return CType(Me("SalesAnalysisWeight14"), Double)
@@ -900,10 +664,6 @@ Partial Public Class dataTemplate
             End Set
         End Property
 
-        Public Function IsSalesAnalysisWeight14Null() As Boolean
-            Return Me.IsNull("SalesAnalysisWeight14")
-        End Function
-
         Public Property SalesAnalysisWeight15() As Double
             Get
                 Return CType(Me("SalesAnalysisWeight15"), Double)
@@ -912,10 +672,6 @@ Partial Public Class dataTemplate
                 Me("SalesAnalysisWeight15") = value
             End Set
         End Property
-
-        Public Function IsSalesAnalysisWeight15Null() As Boolean
-            Return Me.IsNull("SalesAnalysisWeight15")
-        End Function
     End Class
 
     Public Class AuthorDataTable
@@ -929,14 +685,6 @@ Partial Public Class dataTemplate
             Me.Columns.Add("Version", GetType(String))
             Me.Columns.Add("Copyright", GetType(String))
             Me.Columns.Add("AuthorURL", GetType(String))
-        End Sub
-
-        Public Function NewAuthorRow() As AuthorRow
-            Return CType(Me.NewRow, AuthorRow)
-        End Function
-
-        Public Sub AddAuthorRow(ByVal row As AuthorRow)
-            Me.Rows.Add(row)
         End Sub
     End Class
 
@@ -956,10 +704,6 @@ Partial Public Class dataTemplate
             End Set
         End Property
 
-        Public Function IsAuthorNameNull() As Boolean
-            Return Me.IsNull("AuthorName")
-        End Function
-
         Public Property TemplateTitle() As String
             Get
                 Return CType(Me("TemplateTitle"), String)
@@ -968,10 +712,6 @@ Partial Public Class dataTemplate
                 Me("TemplateTitle") = value
             End Set
         End Property
-
-        Public Function IsTemplateTitleNull() As Boolean
-            Return Me.IsNull("TemplateTitle")
-        End Function
 
         Public Property RevisionDate() As Date
             Get
@@ -982,10 +722,6 @@ Partial Public Class dataTemplate
             End Set
         End Property
 
-        Public Function IsRevisionDateNull() As Boolean
-            Return Me.IsNull("RevisionDate")
-        End Function
-
         Public Property Version() As String
             Get
                 Return CType(Me("Version"), String)
@@ -994,10 +730,6 @@ Partial Public Class dataTemplate
                 Me("Version") = value
             End Set
         End Property
-
-        Public Function IsVersionNull() As Boolean
-            Return Me.IsNull("Version")
-        End Function
 
         Public Property Copyright() As String
             Get
@@ -1008,10 +740,6 @@ Partial Public Class dataTemplate
             End Set
         End Property
 
-        Public Function IsCopyrightNull() As Boolean
-            Return Me.IsNull("Copyright")
-        End Function
-
         Public Property AuthorURL() As String
             Get
                 Return CType(Me("AuthorURL"), String)
@@ -1020,9 +748,5 @@ Partial Public Class dataTemplate
                 Me("AuthorURL") = value
             End Set
         End Property
-
-        Public Function IsAuthorURLNull() As Boolean
-            Return Me.IsNull("AuthorURL")
-        End Function
     End Class
 End Class

@@ -30,10 +30,6 @@ Partial Public Class datasetPipeline
         Public Function NewPipelineRow() As PipelineRow
             Return CType(Me.NewRow, PipelineRow)
         End Function
-
-        Public Sub AddPipelineRow(ByVal row As PipelineRow)
-            Me.Rows.Add(row)
-        End Sub
     End Class
 
     Public Class PipelineRow
@@ -65,10 +61,6 @@ Partial Public Class datasetPipeline
             End Set
         End Property
 
-        Public Function IsTimestampNull() As Boolean
-            Return Me.IsNull("Timestamp")
-        End Function
-
         Public Property Value1() As String
             Get
                 Return CType(Me("Value1"), String)
@@ -77,10 +69,6 @@ Partial Public Class datasetPipeline
                 Me("Value1") = value
             End Set
         End Property
-
-        Public Function IsValue1Null() As Boolean
-            Return Me.IsNull("Value1")
-        End Function
     End Class
 
     Public Class SODataTable
