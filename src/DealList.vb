@@ -253,10 +253,10 @@ Public Class DealList
         Listview.Columns.Clear()
         Listview.Columns.Clear()
         ' The upper bound is inclusive. Visibility is indexed by position in globalLabels.Column,
-        ' but width is indexed by the field index that Name2Index returns.
+        ' but width is indexed by the field index the column shows.
         For cnt = 0 To globalLabels.FieldCount
             If globalSettings.ColumnVisible(cnt) Then
-                index = globalLabels.Name2Index(globalLabels.Column(cnt))
+                index = globalSettings.ColumnOrder(cnt)
                 Listview.Columns.Add(globalLabels.Column(cnt), globalSettings.ColumnWidth(index), HorizontalAlignment.Left)
             End If
         Next

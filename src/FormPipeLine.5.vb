@@ -89,7 +89,7 @@ Partial Public Class formPipeline
         For intCounter = 0 To ListView1.Columns.Count - 1
             ' Widths are stored by field index rather than column position, so they follow the
             ' field if the columns are reordered.
-            columnIndex = common.globalLabels.Name2Index(ListView1.Columns.Item(intCounter).Text)
+            columnIndex = ListView1.Columns.Item(intCounter).Tag
             common.globalSettings.ColumnWidth(columnIndex) = ListView1.Columns(intCounter).Width
         Next
 

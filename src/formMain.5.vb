@@ -470,7 +470,7 @@ Partial Public Class formMain
     Dim myEnd As Date
 
     myStart = globalSettings.FY_Year.Start_Of_The_Month(Today)
-    myEnd = DateAdd(DateInterval.Month, 1, DateAdd(DateInterval.Minute, -1, myStart))
+    myEnd = DateAdd(DateInterval.Minute, -1, DateAdd(DateInterval.Month, 1, myStart))
 
     _SetDateControls(myStart, myEnd)
 
@@ -482,7 +482,7 @@ Partial Public Class formMain
     Dim myEnd As Date
 
     myStart = globalSettings.FY_Year.Start_Of_The_Quarter(Today)
-    myEnd = DateAdd(DateInterval.Quarter, 1, DateAdd(DateInterval.Minute, -1, myStart))
+    myEnd = DateAdd(DateInterval.Minute, -1, DateAdd(DateInterval.Quarter, 1, myStart))
 
     _SetDateControls(myStart, myEnd)
 
@@ -494,7 +494,7 @@ Partial Public Class formMain
     Dim myEnd As Date
 
     myStart = DateAdd(DateInterval.Month, -1, globalSettings.FY_Year.Start_Of_The_Month(Today))
-    myEnd = DateAdd(DateInterval.Month, 1, DateAdd(DateInterval.Minute, -1, myStart))
+    myEnd = DateAdd(DateInterval.Minute, -1, DateAdd(DateInterval.Month, 1, myStart))
 
     _SetDateControls(myStart, myEnd)
 
@@ -506,7 +506,7 @@ Partial Public Class formMain
     Dim myEnd As Date
 
     myStart = DateAdd(DateInterval.Quarter, -1, globalSettings.FY_Year.Start_Of_The_Quarter(Today))
-    myEnd = DateAdd(DateInterval.Quarter, 1, DateAdd(DateInterval.Minute, -1, myStart))
+    myEnd = DateAdd(DateInterval.Minute, -1, DateAdd(DateInterval.Quarter, 1, myStart))
 
     _SetDateControls(myStart, myEnd)
 

@@ -37,7 +37,8 @@ Public Class formNavigationOptions
             lstGroups.Items.Add("Pipeline", .NavigationPipeline)
             For position As Integer = 1 To 80
                 Dim index As Integer = .NavigationOrder(position)
-                If common.globalLabels.Label_There(index) AndAlso Not myIndexes.Contains(index) Then
+                ' Fields that share a caption (Stage is 12 and 51) are listed once, as the first of them in the order.
+                If common.globalLabels.Label_There(index) AndAlso Not myIndexes.Contains(index) AndAlso Not lstGroups.Items.Contains(common.globalLabels.Label(index)) Then
                     myIndexes.Add(index)
                     lstGroups.Items.Add(common.globalLabels.Label(index), .NavigationVisible(index))
                 End If

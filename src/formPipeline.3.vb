@@ -435,8 +435,8 @@ Partial Public Class formPipeline
         For i = 0 To globalLabels.FieldCount 'index into the type-safe collection of column titles
             If (globalSettings.ColumnVisible(i)) Then
                 ' Widths are stored by field index, which can differ from the column position i.
-                nIndex = globalLabels.Name2Index(globalLabels.Column(i))
-                ListView1.Columns.Add(globalLabels.Column(i), globalSettings.ColumnWidth(nIndex), HorizontalAlignment.Left)
+                nIndex = globalSettings.ColumnOrder(i)
+                ListView1.Columns.Add(globalLabels.Column(i), globalSettings.ColumnWidth(nIndex), HorizontalAlignment.Left).Tag = nIndex
             End If
         Next
     End Sub

@@ -10,7 +10,7 @@ Namespace DevComponents.DotNetBar
 
     ''' <summary>Shows item models as ToolStrip items.</summary>
     Friend Module Hosts
-        Friend Sub Fill(ByVal target As ToolStripItemCollection, ByVal items As ItemCollection, ByVal sink As Action(Of BaseItem), ByVal inMenu As Boolean)
+        Friend Sub Fill(ByVal target As ToolStripItemCollection, ByVal items As IEnumerable(Of BaseItem), ByVal sink As Action(Of BaseItem), ByVal inMenu As Boolean)
             For Each item As BaseItem In items
                 item.ClickSink = sink
                 If item.BeginGroup AndAlso target.Count > 0 Then target.Add(New ToolStripSeparator)
@@ -93,15 +93,31 @@ Namespace DevComponents.DotNetBar
         Public ItemSpacing, PaddingLeft, PaddingTop As Integer
         Public DockOrientation As eOrientation
         Friend Manager As DotNetBarManager
+        Private myShown As New List(Of BaseItem)
 
         Public Sub New()
             MyBase.New(New ToolStripItem() {})
             Items.Changed = AddressOf Rebuild
         End Sub
 
+        ''' <summary>Items added at the end get views of their own; any other change makes all the views anew.
+        ''' A bar hosting controls shows each under the item before it and is as high as the two.</summary>
         Friend Sub Rebuild()
-            MyBase.Items.Clear()
-            Hosts.Fill(MyBase.Items, Items, AddressOf ItemClicked, False)
+            Dim shown As Integer = myShown.Count
+            If Items.Count <= shown OrElse Not Items.Take(shown).SequenceEqual(myShown) Then
+                MyBase.Items.Clear()
+                shown = 0
+            End If
+            If Items.OfType(Of ControlContainerItem).Any Then
+                LayoutStyle = ToolStripLayoutStyle.Flow
+                CType(LayoutSettings, FlowLayoutSettings).FlowDirection = FlowDirection.TopDown
+                AutoSize = False
+            End If
+            Hosts.Fill(MyBase.Items, Items.Skip(shown), AddressOf ItemClicked, False)
+            myShown = Items.ToList
+            Dim hosted As List(Of ToolStripControlHost) = MyBase.Items.OfType(Of ToolStripControlHost).ToList
+            If hosted.Count > 0 Then Height = Padding.Vertical + hosted.Max(Function(v) v.Height + v.Margin.Vertical) + _
+                MyBase.Items.Cast(Of ToolStripItem).Except(hosted).Select(Function(v) v.GetPreferredSize(Size.Empty).Height + v.Margin.Vertical).DefaultIfEmpty.Max
         End Sub
 
         Private Sub ItemClicked(ByVal item As BaseItem)

@@ -22,6 +22,12 @@ Public Class ActionTests
         Return String.Join(",", list)
     End Function
 
+    Private Shared Function GroupCount(ByVal w As formPipeline, ByVal text As String) As Integer
+        For i As Integer = 0 To w.Navigator.Groups.Count - 1
+            If w.Navigator.Groups(i).Text = text Then GroupCount += 1
+        Next
+    End Function
+
     Private Shared Sub Done(ByVal w As formPipeline)
         w.Pipeline.Dirty = False
         w.Close()
@@ -126,6 +132,58 @@ Public Class ActionTests
     End Sub
 
     <Fact>
+    Public Sub The_fiscal_month_filter_keeps_a_deal_dated_the_last_day_of_the_month()
+        Run(Sub()
+                Dim w As formPipeline = NewPipelineWindow("Last day", "Next month")
+                Dim lastDay As Date = common.globalSettings.FY_Year.Start_Of_The_Month(Today).AddMonths(1).AddDays(-1)
+                CType(w.Pipeline.Opportunities(1), Opportunity).Data(common.globalLabels.BookDateIndex) = lastDay.ToShortDateString
+                CType(w.Pipeline.Opportunities(2), Opportunity).Data(common.globalLabels.BookDateIndex) = lastDay.AddDays(1).ToShortDateString
+                common.globalSettings.Filter_Which_Date = "Booking"
+                Main.rbtn_Opp_Dates_This_FY_Month.RaiseClick()
+                Assert.Equal("Last day", Names(w, True))
+                common.globalSettings.Filter_Which_Date = "None"
+                Main.rbtn_Filter_No_Filter.RaiseClick()
+                Done(w)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Hide_on_the_navigator_menu_removes_the_group_pointed_at_whose_caption_another_field_shares()
+        Run(Sub()
+                Dim w As formPipeline = NewPipelineWindow("One")
+                Dim stage As String = common.globalLabels.Label(common.globalLabels.StageIndex)
+                Main.rbtn_Opp_Cat_Stage.RaiseClick()
+                For Each headers As Control In w.Navigator.Controls
+                    For Each header As Control In headers.Controls
+                        If header.Text = stage Then GetType(Control).GetMethod("OnMouseEnter", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(header, New Object() {EventArgs.Empty})
+                    Next
+                Next
+                w.cmnuNavHide.PerformClick()
+                Assert.Equal(0, GroupCount(w, stage))
+                Done(w)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub The_categories_dialog_lists_a_shared_caption_once_and_shows_it_once()
+        Run(Sub()
+                Dim w As formPipeline = NewPipelineWindow("One")
+                Dim stage As String = common.globalLabels.Label(common.globalLabels.StageIndex)
+                Dim captions As New List(Of String)
+                Answer(Of formNavigationOptions)(Sub(f)
+                                                     captions.AddRange(f.lstGroups.Items.Cast(Of String))
+                                                     f.lstGroups.SetItemChecked(f.lstGroups.Items.IndexOf(stage), True)
+                                                     f.btnOK.PerformClick()
+                                                 End Sub)
+                Main.OptionsNavigation()
+                Assert.Equal(captions.Distinct.Count, captions.Count)
+                Assert.Equal(1, GroupCount(w, stage))
+                Main.rbtn_Opp_Cat_Stage.RaiseClick()
+                Done(w)
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub A_category_toggled_off_leaves_the_navigator()
         Run(Sub()
                 Dim w As formPipeline = NewPipelineWindow("One")
@@ -176,6 +234,9 @@ Public Class ActionTests
                 Dim shown As Boolean = Main.barMgr.Bars("dockDashboard").Visible
                 Main.rbtn_Tools_Config_ShowDashboard.RaiseClick()
                 Assert.NotEqual(shown, Main.barMgr.Bars("dockDashboard").Visible)
+                For Each list As Control In Main.barMgr.Bars("dockDashboard").Controls
+                    Assert.True(list.Width > 0 AndAlso list.Bottom <= list.Parent.Height)
+                Next
                 Main.rbtn_Tools_Config_ShowDashboard.RaiseClick()
                 Done(w)
             End Sub)
