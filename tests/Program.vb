@@ -8,6 +8,7 @@ Friend Module Program
 
     Private myMain As formMain
     Private ReadOnly myAnswered As New List(Of Form)
+    Private myAnswerFailure As Exception
 
     ''' <summary>The text of the last message box answered.</summary>
     Friend LastMessage As String = ""
@@ -55,6 +56,8 @@ Friend Module Program
                             failure = ex
                         End Try
                     End Sub)
+        If failure Is Nothing Then failure = myAnswerFailure
+        myAnswerFailure = Nothing
         If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
     End Sub
 
@@ -68,7 +71,13 @@ Friend Module Program
                                        If TypeOf f Is T AndAlso f.Visible AndAlso f.GetType.Name.Contains(typeName) AndAlso f.Modal AndAlso Not myAnswered.Contains(f) Then
                                            timer.Dispose()
                                            myAnswered.Add(f)
-                                           steps(CType(f, T))
+                                           Try
+                                               steps(CType(f, T))
+                                           Catch ex As Exception
+                                               ' A failed answer closes its dialog, and Run fails with it, rather than leave the test waiting.
+                                               myAnswerFailure = ex
+                                               f.DialogResult = DialogResult.Cancel
+                                           End Try
                                            Return
                                        End If
                                    Next
