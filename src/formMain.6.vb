@@ -856,12 +856,11 @@ Partial Public Class formMain
     Dim myReport As New formReport
     myReport.Pipeline = myWindow.Pipeline
     myReport.MdiParent = Me
-    If myReport.InitializeReport(myReportFile) Then
-      myReport.Text = theItem.Text
-      myReport.Show()
-    Else
+    myReport.Text = theItem.Text
+    myReport.Show()
+    If Not myReport.InitializeReport(myReportFile) Then
       MessageBox.Show(myReport.ReportErrorMessage, "Reports...", MessageBoxButtons.OK, MessageBoxIcon.Warning)
-      myReport.Dispose()
+      myReport.Close()
     End If
 
   End Sub

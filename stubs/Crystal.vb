@@ -83,7 +83,7 @@ Namespace CrystalDecisions.Windows.Forms
         ''' <summary>
         ''' Shows the report's title and the rows of its first table. A second table with one row of
         ''' labels captions the columns: its column Ln captions Dn (n up to 20), Ln_Some_Name captions
-        ''' SomeName or SomeNameString; the columns without a caption stay hidden.
+        ''' SomeName or SomeNameString; every column is shown.
         ''' </summary>
         Public Sub RefreshReport()
             Dim report As CrystalReports.Engine.ReportDocument = TryCast(ReportSource, CrystalReports.Engine.ReportDocument)
@@ -99,18 +99,12 @@ Namespace CrystalDecisions.Windows.Forms
             If report Is Nothing OrElse report.DataSource Is Nothing OrElse report.DataSource.Tables.Count < 2 OrElse report.DataSource.Tables(1).Rows.Count = 0 Then Return
             Dim rows As DataTable = report.DataSource.Tables(0)
             Dim labels As DataRow = report.DataSource.Tables(1).Rows(0)
-            For Each c As DataGridViewColumn In myGrid.Columns
-                c.Visible = False
-            Next
             For Each l As DataColumn In labels.Table.Columns
                 Dim m As System.Text.RegularExpressions.Match = System.Text.RegularExpressions.Regex.Match(l.ColumnName, "^L(\d+)(?:_(\w+))?$")
                 If Not m.Success OrElse labels.IsNull(l) Then Continue For
                 Dim target As String = If(m.Groups(2).Success, m.Groups(2).Value.Replace("_", ""), "D" & m.Groups(1).Value)
                 If Not rows.Columns.Contains(target) Then target &= "String"
-                If rows.Columns.Contains(target) Then
-                    myGrid.Columns(target).HeaderText = CStr(labels(l))
-                    myGrid.Columns(target).Visible = True
-                End If
+                If rows.Columns.Contains(target) Then myGrid.Columns(target).HeaderText = CStr(labels(l))
             Next
         End Sub
     End Class

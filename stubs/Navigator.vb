@@ -399,6 +399,7 @@ Namespace PureComponents.Navigator
                 Return mySelected
             End Get
             Set(ByVal value As Group)
+                If value Is mySelected Then Return
                 mySelected = value
                 ShowSelected()
                 If value IsNot Nothing Then RaiseEvent AfterGroupExpand(value)
@@ -422,7 +423,8 @@ Namespace PureComponents.Navigator
 
         ''' <summary>Lays out a header button for each group, in the order of the groups.</summary>
         Friend Sub Arrange()
-            If mySelected IsNot Nothing AndAlso Not Groups.Contains(mySelected) Then SelectedGroup = Nothing
+            ' A selected group that is removed leaves the selection to the first group left.
+            If mySelected IsNot Nothing AndAlso Not Groups.Contains(mySelected) Then SelectedGroup = If(Groups.Count > 0, Groups(0), Nothing)
             myHeaders.SuspendLayout()
             myHeaders.Controls.Clear()
             For i As Integer = Groups.Count - 1 To 0 Step -1

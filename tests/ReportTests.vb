@@ -5,23 +5,19 @@
 Public Class ReportTests
 
     <Fact>
-    Public Sub A_report_shows_a_row_for_each_visible_opportunity_with_the_labels_of_the_template()
+    Public Sub A_report_by_salesperson_opens_grouped_by_sales_owner_and_a_click_on_another_group_regroups_it()
         Run(Sub()
-                Dim w As formPipeline = NewPipelineWindow("One", "Two", "Three")
-                CType(w.Pipeline.Opportunities(2), Opportunity).IsVisibleInList = False
-                Main.rbtn_Reports_Deals_Overview.RaiseClick()
-                Dim report As formReport = Nothing
-                For Each f As Form In Main.MdiChildren
-                    If TypeOf f Is formReport Then report = CType(f, formReport)
-                Next
-                Assert.NotNull(report)
-                Dim grid As DataGridView = report.cr2.Grid
-                Assert.Equal(2, grid.Rows.Count)
-                Dim captions As New List(Of String)
-                For Each c As DataGridViewColumn In grid.Columns
-                    If c.Visible Then captions.Add(c.HeaderText)
-                Next
-                Assert.Contains(common.globalLabels.Label(1), captions)
+                Dim w As formPipeline = NewPipelineWindow("One", "Two")
+                Main.rbtn_Reports_Executive_Revenue.RaiseClick()
+                Dim report As formReport = CType(Main.ActiveMdiChild, formReport)
+                Assert.Equal("Sales Owner", report.myXMLdataset.XO(0).GroupedByString)
+                ' Options puts the user's categories into the navigator.
+                Answer(Of formNavigationOptions)(Sub(f) f.btnCancel.PerformClick())
+                report.cmnuNavOptions.PerformClick()
+                Dim pipelineGroup As PureComponents.Navigator.Group = report.Navigator.Groups(1)
+                report.Navigator.SelectedGroup = pipelineGroup
+                Assert.Equal("Pipeline", report.myXMLdataset.SO(0).GroupLabelString)
+                Assert.Equal("There are 2 opportunities", pipelineGroup.Panel.Controls(2).Text)
                 report.Close()
                 w.Pipeline.Dirty = False
                 w.Close()
