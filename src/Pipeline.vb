@@ -586,7 +586,7 @@ Imports System.Xml
             ' Only opportunities visible in the list are exported.
             For Each myLocalOpp In Me.Opportunities
                 If myLocalOpp.IsVisibleInList Then
-                    myString = myLocalOpp.Data(1)
+                    myString = BuildDelimitedString("", ",", myLocalOpp.Data(1)).Substring(1)
                     For i = 2 To globalLabels.FieldCount
                         ' The caret separator in any of these fields is written as " & ". The
                         ' address columns are appended afterwards and are not changed.

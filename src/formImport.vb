@@ -625,7 +625,7 @@ Public Class formImport
     'itmDrag represents the item we are dragging from listColumns
     itmDrag = CType(e.Item, ListViewItem)
     'Begining of the drag and drop.... 
-    dragResult = Me.ListLabels.DoDragDrop(e.Item, DragDropEffects.Copy)
+    dragResult = Me.ListLabels.DoDragDrop(New DataObject(DataFormats.Serializable, e.Item), DragDropEffects.Copy)
 
     'At this stage, the mouse activity is OFF 
     'Convert the Screen coordinates of where the item was dropped to the client's coordinate system, 

@@ -47,8 +47,15 @@ Partial Public Class formMain
       PipelineOpenFile(globalSettings.LastLocation)
     End If
 
-    frmSplash.Kill_Splash()
-    frmSplash = Nothing
+  End Sub
+
+  Private Sub formMain_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+
+    ' The main window is open: once its fade-in is done, the splash fades out and closes itself.
+    Do While frmSplash.Opacity < 1
+      Application.DoEvents()
+    Loop
+    frmSplash.fadeout(100, 0.1)
 
   End Sub
 

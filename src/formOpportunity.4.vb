@@ -199,6 +199,7 @@ Partial Public Class formOpportunity
 		myDate = Now
 		myClosedDate = myDate
 		myOppStatus = Desktop_Sales_Manager.Opportunity.OpportunityState.Unknown
+		MyOriginalState = myOppStatus
 		
 		Opportunity.SetAnalysisNeutral(myAnalysisItem)
 		Opportunity.SetAnalysisNeutral(myAnalysisCompetitiveItem)
@@ -206,11 +207,11 @@ Partial Public Class formOpportunity
 		txtJournal.Text = ""
 		rib_Opp.RaiseClick()
 		
-		meterRating.Judgement_Neutral()
-		meterCompetitiveSales.Judgement_Neutral()
-		meterCompetiveSolution.Judgement_Neutral()
-		meterOurSales.Judgement_Neutral()
-		meterOurSolution.Judgement_Neutral()
+		meterRating.Meter_Load(myAnalysisItem)
+		meterCompetitiveSales.Meter_Load(myAnalysisCompetitiveItem)
+		meterCompetiveSolution.Meter_Load(myAnalysisCompetitiveItem)
+		meterOurSales.Meter_Load(myAnalysisItem)
+		meterOurSolution.Meter_Load(myAnalysisItem)
 		
 		cboStatus.SelectedIndex = 0
 		Watched = False

@@ -105,6 +105,7 @@ Partial Public Class formPipeline
         Dim myListItem As ListViewItem
         Dim myJournalizer As New clsJournalizer
         Dim J As Integer
+        Dim myTimeline As New List(Of String)
 
         For Each myListItem In ListView1.SelectedItems
 
@@ -115,12 +116,15 @@ Partial Public Class formPipeline
 
             If myJournalized_Dates.Count > 0 Then
                 For J = 1 To myJournalized_Dates.Count
-
+                    myTimeline.Add(Format(myJournalized_Dates(J), "yyyy-MM-dd") & "  " & myLocalOpp.Data(1))
                 Next
             End If
 
         Next
 
+        ' The ISO dates sort as text, so the list reads in date order.
+        myTimeline.Sort()
+        MessageBox.Show(String.Join(vbNewLine, myTimeline.ToArray), "Timeline", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
     End Sub
 

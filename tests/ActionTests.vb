@@ -103,6 +103,23 @@ Public Class ActionTests
     End Sub
 
     <Fact>
+    Public Sub The_timeline_lists_the_journal_dates_of_the_selected_opportunities_in_order()
+        Run(Sub()
+                Dim w As formPipeline = NewPipelineWindow("One", "Two", "Three")
+                Dim day As Func(Of Integer, String) = Function(n) Format(Today.AddDays(-n), "yyyy-MM-dd")
+                CType(w.Pipeline.Opportunities(1), Opportunity).Journal = day(1) & " : Called" & vbCrLf & day(9) & " : Met" & vbCrLf
+                CType(w.Pipeline.Opportunities(2), Opportunity).Journal = day(5) & " : Mailed" & vbCrLf
+                CType(w.Pipeline.Opportunities(3), Opportunity).Journal = day(3) & " : Called" & vbCrLf
+                SelectInList(w, "One", "Two")
+                AnswerMessage(DialogResult.OK)
+                Main.rbtn_Action_Timeline.RaiseClick()
+                Assert.Contains(day(9) & "  One" & vbNewLine & day(5) & "  Two" & vbNewLine & day(1) & "  One", LastMessage)
+                Assert.DoesNotContain("Three", LastMessage)
+                Done(w)
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Text_status_and_date_filters_leave_the_right_opportunities_visible()
         Run(Sub()
                 Dim w As formPipeline = NewPipelineWindow("Acme deal", "Globex deal", "Acme renewal")

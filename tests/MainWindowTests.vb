@@ -30,6 +30,32 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
+    Public Sub A_new_opportunity_keeps_just_the_journal_and_the_ratings_the_user_gave_it()
+        Run(Sub()
+                Dim w As formPipeline = NewPipelineWindow()
+                Dim raise As Action(Of Control, String, EventArgs) = Sub(c, handler, e) GetType(Control).GetMethod(handler, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, New Object() {e})
+                Answer(Of formOpportunity)(Sub(f)
+                                               f.MultiField1.Text = "Acme deal"
+                                               f.txtJournal.Text = "Met the buyer"
+                                               ' The rating meter's Edit: the first slider raised to 80 and let go, then OK.
+                                               Answer(Of clsJudgementPopUp)(Sub(p)
+                                                                                p.jdg1.JudgementValue = 80
+                                                                                raise(p.jdg1.Splitter1, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
+                                                                                p.DialogResult = DialogResult.OK
+                                                                            End Sub)
+                                               raise(f.meterRating.Edit, "OnClick", EventArgs.Empty)
+                                               f.dnbManager.Bars("barStatus").Items("btnSave").RaiseClick()
+                                           End Sub)
+                Main.rbtn_Opp_New.RaiseClick()
+                Dim o As Opportunity = CType(w.Pipeline.Opportunities(1), Opportunity)
+                Assert.Equal("Met the buyer", o.Journal)
+                Assert.Equal(80, o.AnalysisItem(0))
+                w.Pipeline.Dirty = False
+                w.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Save_as_writes_the_pipeline_to_a_new_file_and_the_window_takes_its_name()
         Dim file As String = TempFile(".xml")
         Run(Sub()
@@ -45,10 +71,10 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
-    Public Sub Export_writes_a_csv_line_for_each_opportunity()
+    Public Sub Export_writes_a_csv_line_for_each_opportunity_with_the_columns_of_the_header()
         Dim file As String = TempFile(".csv")
         Run(Sub()
-                Dim w As formPipeline = NewPipelineWindow("One", "Two")
+                Dim w As formPipeline = NewPipelineWindow("One", "Acme, phase 2")
                 AnswerMessage(DialogResult.OK)
                 Assert.True(Main.PipelineSave(True, file, False), LastMessage)
                 w.Pipeline.Dirty = False
@@ -56,7 +82,10 @@ Public Class MainWindowTests
             End Sub)
         Dim lines() As String = IO.File.ReadAllLines(file)
         Assert.Equal(3, lines.Length)
-        Assert.Contains("Two", lines(2))
+        ' A quoted field counts as one column, whatever commas it holds.
+        Dim columns As Func(Of String, Integer) = Function(line) Text.RegularExpressions.Regex.Replace(line, """[^""]*""", "").Split(","c).Length
+        Assert.Contains("""Acme, phase 2""", lines(2))
+        Assert.Equal(columns(lines(0)), columns(lines(2)))
     End Sub
 
     <Fact>

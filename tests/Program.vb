@@ -50,6 +50,7 @@ Friend Module Program
     ''' <summary>Answers the next window of type T that opens (a dialog) with the given steps.</summary>
     Friend Sub Answer(Of T As Form)(ByVal steps As Action(Of T), Optional ByVal typeName As String = "")
         Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
+        myAnswered.RemoveAll(Function(answered) Not answered.Visible)
         AddHandler timer.Tick, Sub()
                                    ' A window answered before and shown again (the editor is one window) is answered anew.
                                    myAnswered.RemoveAll(Function(answered) Not answered.Visible)
@@ -68,7 +69,8 @@ Friend Module Program
     ''' <summary>Answers the next message box with the given button.</summary>
     Friend Sub AnswerMessage(ByVal result As DialogResult)
         Answer(Of Form)(Sub(f)
-                            LastMessage = f.Text & " " & MessageText(f)
+                            ' Mono's message box draws its text itself and keeps it in msgbox_text.
+                            LastMessage = f.Text & " " & MessageText(f) & f.GetType.GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f)
                             f.DialogResult = result
                         End Sub, "MessageBox")
     End Sub
