@@ -19,7 +19,14 @@ Public Class formDataCenterManager
     Private Mailbox As clsMailbox = New clsMailbox
     Private MailboxesChanged As Boolean = False
     Private Mailbox_Password_Original As String = ""
-    Private Mailbox_Keystroked As Boolean = False
+    Private Property Mailbox_Keystroked() As Boolean
+        Get
+            Return ClsMailboxManager1.Mailbox_Changed
+        End Get
+        Set(ByVal value As Boolean)
+            ClsMailboxManager1.Mailbox_Changed = value
+        End Set
+    End Property
 
     Dim PostOffice_Summary As New clsPostOfficeSummary
     Private m_AlertOnLoad As clsDataCenter_Alert
@@ -589,6 +596,7 @@ Public Class formDataCenterManager
         Me.ClsMailboxManager1.Mailbox_Password = common.globalSettings.Mailbox_Password.Replace(Chr(39), "")
         Me.Mailbox_Password_Original = common.globalSettings.Mailbox_Password.Replace(Chr(39), "")
         Me.ClsMailboxManager1.Post_Office_Name = common.globalSettings.PO_Name.Replace(Chr(39), "")
+        Me.Mailbox_Keystroked = False
     End Sub
 
     Private Sub User_Settings_Save(ByVal SavePO As Boolean, ByVal SaveMail As Boolean)

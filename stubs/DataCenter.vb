@@ -189,7 +189,7 @@ Namespace DataCenter
             Dim row As DataRow = Mailbox(po, box)
             If row Is Nothing Then Return Failed("mailbox " & box & " does not exist in the post office " & po & ".")
             Dim boxes As New List(Of DataRow) From {row}
-            If children Then boxes.AddRange(Rows("Mailbox", "PO = {0} AND Parent = {1}", po, box))
+            If children Then boxes.AddRange(Rows("Mailbox", "PO = {0} AND [Parent] = {1}", po, box))
             For Each b As DataRow In boxes
                 b("Name") = "Mailbox " & b("Number").ToString : b("Email") = "" : b("Password") = PostOffice(po)("Password") : b("Message") = ""
                 For Each p As DataRow In Rows("Pipeline", "PO = {0} AND Number = {1}", po, b("Number"))

@@ -268,7 +268,7 @@ Namespace DevComponents.DotNetBar
         Inherits BaseItem
         Public ReadOnly TextBox As New System.Windows.Forms.TextBox
         Public AlwaysShowCaption As Boolean
-        Public ControlText, SelectedText As String
+        Public SelectedText As String
         Public SelectionStart, SelectionLength As Integer
         Public MenuVisibility As eMenuVisibility
         Public RecentlyUsed As Boolean
@@ -282,7 +282,7 @@ Namespace DevComponents.DotNetBar
             End Set
         End Property
 
-        Public Overrides Property Text() As String
+        Public Property ControlText() As String
             Get
                 Return TextBox.Text
             End Get
@@ -423,6 +423,12 @@ Namespace DevComponents.DotNetBar
                 If ExpandedChanged IsNot Nothing Then ExpandedChanged()
             End Set
         End Property
+
+        ''' <summary>A new Text shows in the group's header as well.</summary>
+        Public Overrides Sub Refresh()
+            MyBase.Refresh()
+            If ExpandedChanged IsNot Nothing Then ExpandedChanged()
+        End Sub
     End Class
 
     Public Class TabItem

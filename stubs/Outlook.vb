@@ -264,7 +264,8 @@ Namespace Microsoft.Office.Interop.Outlook
 
     ''' <summary>
     ''' An item (mail, contact, appointment or task) kept as an XML file of its fields. Any field the program
-    ''' names (Subject, To, Email1Address, Start, ...) is kept; a field never set reads as "".
+    ''' names (Subject, To, Email1Address, Start, ...) is kept; a field never set reads as "", but a contact's
+    ''' FullName and LastNameAndFirstName, which are made from its FirstName and LastName.
     ''' </summary>
     Public Class OutlookItem
         Inherits System.Dynamic.DynamicObject
@@ -298,9 +299,13 @@ Namespace Microsoft.Office.Interop.Outlook
 
         Friend Property Field(ByVal name As String) As Object
             Get
-                Dim value As Object = ""
-                myFields.TryGetValue(name, value)
-                Return value
+                Dim value As Object = Nothing
+                If myFields.TryGetValue(name, value) Then Return value
+                Select Case name.ToLowerInvariant
+                    Case "fullname" : Return (Field("FirstName") & " " & Field("LastName")).Trim
+                    Case "lastnameandfirstname" : Return String.Join(", ", New String() {Field("LastName"), Field("FirstName")}.Where(Function(n) n <> ""))
+                End Select
+                Return ""
             End Get
             Set(ByVal value As Object)
                 myFields(name) = value

@@ -5,7 +5,7 @@
 Public Class OutlookTests
 
     ''' <summary>A new Outlook folder for the test (DSM_OUTLOOK_DIR).</summary>
-    Private Shared Function NewOutlook() As String
+    Friend Shared Function NewOutlook() As String
         Dim outlook As String = TempFile("")
         Environment.SetEnvironmentVariable("DSM_OUTLOOK_DIR", outlook)
         Return outlook

@@ -92,4 +92,104 @@ Public Class PostOfficeTests
             End Sub)
     End Sub
 
+    ''' <summary>Opens the Data Center manager as the program does, runs the steps in it, then leaves it with Cancel.</summary>
+    Private Shared Sub InDataCenterManager(ByVal steps As Action(Of formDataCenterManager))
+        Answer(Of formDataCenterManager)(Sub(m)
+                                             steps(m)
+                                             m.btnCancel.RaiseClick()
+                                         End Sub)
+        Main.rbtn_Tools_DataCenter.RaiseClick()
+    End Sub
+
+    ''' <summary>A new Data Center file with the post office North (password "secret", five mailboxes), made
+    ''' from the Data Center manager; this user is its postmaster and the owner of mailbox 1.</summary>
+    Private Shared Sub NewPostOffice()
+        Environment.SetEnvironmentVariable("DSM_DATACENTER_FILE", TempFile(".xml"))
+        InDataCenterManager(Sub(m)
+                                Answer(Of formPostOfficeOptions)(Sub(f)
+                                                                     f.PO_Name.Text = "North"
+                                                                     f.PO_Password.Text = "secret"
+                                                                     f.rdo5.Checked = True
+                                                                     f.btnSave.RaiseClick()
+                                                                 End Sub)
+                                Answer(Of formPostOfficeConfirmation)(Sub(f) f.btnSave.RaiseClick())
+                                m.btnPO_Create.RaiseClick()
+                            End Sub)
+        common.globalSettings.PO_Name = "North"
+        common.globalSettings.PO_Password = "secret"
+        common.globalSettings.Mailbox_Password = "secret"
+    End Sub
+
+    ''' <summary>Saves a pipeline into a mailbox with File › Save To › Mailbox.</summary>
+    Private Shared Sub SaveToMailbox(ByVal box As Integer)
+        common.globalSettings.Mailbox_Number = box
+        Dim w As formPipeline = NewPipelineWindow("Acme deal")
+        Answer(Of formMailboxSave)(Sub(f) f.btnSave.RaiseClick())
+        AnswerMessage(DialogResult.OK)
+        Main.rbtn_Pipeline_Mailbox_Save.RaiseClick()
+        w.Pipeline.Dirty = False
+        w.Close()
+    End Sub
+
+    ''' <summary>The number of pipelines the Data Center lists in a mailbox of North for the password.</summary>
+    Private Shared Function Listed(ByVal box As Integer, ByVal password As String) As Integer
+        Dim list As String = New DataCenter.DataCenter().Mailbox_Get_Pipeline_List("", "North", box, password)
+        Return If(list = "", 0, list.Split("|"c).Length)
+    End Function
+
+    <Fact>
+    Public Sub An_email_to_a_mailbox_owner_lands_in_Outlooks_Sent_Items()
+        Dim outlook As String = OutlookTests.NewOutlook()
+        Run(Sub()
+                NewPostOffice()
+                InDataCenterManager(Sub(m)
+                                        m.btnPO_Mailbox_List.RaiseClick()
+                                        m.TreeView1.SelectedNode = m.TreeView1.Nodes(0).Nodes(0)
+                                        CType(m.PropertyGrid1.SelectedObject, clsMailbox).EmailAddress = "owner@example.com"
+                                        Answer(Of formAddMessage)(Sub(f) f.btnContinue.RaiseClick())
+                                        AnswerMessage(DialogResult.OK)
+                                        m.btnEmail_BoxOwner.RaiseClick()
+                                    End Sub)
+            End Sub)
+        Assert.Contains("owner@example.com", IO.File.ReadAllText(Directory.GetFiles(Path.Combine(outlook, "Sent Items")).Single))
+    End Sub
+
+    <Fact>
+    Public Sub A_mailbox_reset_empties_that_mailbox_only()
+        Run(Sub()
+                NewPostOffice()
+                SaveToMailbox(1)
+                SaveToMailbox(2)
+                InDataCenterManager(Sub(m)
+                                        m.btnPO_Mailbox_List.RaiseClick()
+                                        m.TreeView1.SelectedNode = m.TreeView1.Nodes(0).Nodes(0)
+                                        AnswerMessage(DialogResult.Yes)
+                                        AnswerMessage(DialogResult.OK)
+                                        m.btnMailbox_Reset.RaiseClick()
+                                    End Sub)
+            End Sub)
+        Assert.Equal(0, Listed(1, "secret"))
+        Assert.Equal(1, Listed(2, "secret"))
+    End Sub
+
+    <Fact>
+    Public Sub An_owners_new_mailbox_password_is_the_one_the_Data_Center_checks()
+        Run(Sub()
+                NewPostOffice()
+                SaveToMailbox(1)
+                InDataCenterManager(Sub(m)
+                                        m.RibbonControl1.SelectedRibbonTabItem = m.ribMailbox
+                                        m.ClsMailboxManager1.Mailbox_Password = "changed"
+                                        Answer(Of formPassword)(Sub(f)
+                                                                    f.txtOldPassword.Text = "secret"
+                                                                    f.DialogResult = DialogResult.OK
+                                                                End Sub)
+                                        AnswerMessage(DialogResult.OK)
+                                        m.btnSave.RaiseClick()
+                                    End Sub)
+            End Sub)
+        Assert.Equal(1, Listed(1, "changed"))
+        Assert.Equal(0, Listed(1, "secret"))
+    End Sub
+
 End Class
