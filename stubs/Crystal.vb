@@ -71,12 +71,6 @@ Namespace CrystalDecisions.Windows.Forms
             AddHandler myGrid.DataBindingComplete, Sub() Captions()
         End Sub
 
-        Public ReadOnly Property Grid() As DataGridView
-            Get
-                Return myGrid
-            End Get
-        End Property
-
         Public Sub Zoom(ByVal level As Integer)
         End Sub
 

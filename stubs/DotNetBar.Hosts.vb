@@ -40,31 +40,28 @@ Namespace DevComponents.DotNetBar
     ''' <summary>The style of panels: colours that carry a scheme part.</summary>
     Public Class ItemStyle
         Public BackColor1, BackColor2, BorderColor, ForeColor As New ColorEx
-        Public Alignment, LineAlignment As StringAlignment
-        Public GradientAngle, CornerDiameter, BorderWidth As Integer
+        Public Alignment As StringAlignment
+        Public GradientAngle, CornerDiameter As Integer
         Public Border As eBorderType
         Public BorderSide As eBorderSide
         Public CornerType As eCornerType
         Public BackgroundImagePosition As eBackgroundImagePosition
         Public Font As Font
-        Public WordWrap As Boolean
     End Class
 
     ''' <summary>The style of ribbon bars, containers and explorer bars: plain colours.</summary>
     Public Class ElementStyle
         Public BackColor, BackColor2, BorderColor, TextColor, TextShadowColor As Color
-        Public BorderBottomColor, BorderLeftColor, BorderRightColor, BorderTopColor As Color
         Public BackColorGradientAngle As Integer
         Public BackColorGradientType As eGradientType
         Public BackgroundImagePosition As eStyleBackgroundImage
         Public Border, BorderBottom, BorderLeft, BorderRight, BorderTop As eStyleBorderType
-        Public BorderWidth, BorderBottomWidth, BorderLeftWidth, BorderRightWidth, BorderTopWidth, CornerDiameter As Integer
-        Public CornerType, CornerTypeTopLeft, CornerTypeTopRight, CornerTypeBottomLeft, CornerTypeBottomRight As eCornerType
-        Public MarginLeft, MarginRight, MarginTop, MarginBottom As Integer
+        Public BorderBottomWidth, BorderLeftWidth, BorderRightWidth, BorderTopWidth, CornerDiameter As Integer
+        Public CornerTypeTopLeft, CornerTypeTopRight As eCornerType
+        Public MarginLeft, MarginRight As Integer
         Public PaddingBottom, PaddingLeft, PaddingRight, PaddingTop As Integer
         Public TextShadowOffset As Point
         Public TextAlignment, TextLineAlignment As eStyleTextAlignment
-        Public Font As Font
     End Class
 
     Public Class ColorScheme
@@ -539,7 +536,6 @@ Namespace DevComponents.DotNetBar
         Inherits System.Windows.Forms.TabControl
         Public ReadOnly Tabs As New TabItemList(Me)
         Public ReadOnly ColorScheme As New ColorScheme
-        Public Style As eTabStripStyle
         Public AutoHideSystemBox, CanReorderTabs, CloseButtonVisible, MdiAutoHide, ShowMdiChildIcon As Boolean
         Public SelectedTabFont As Font
         Public TabAlignment As eTabStripAlignment

@@ -59,7 +59,6 @@ Namespace DevComponents.DotNetBar
         Public BeginGroup As Boolean
         Public ItemAlignment As eItemAlignment
         Public Cursor As Cursor
-        Public Tag As Object
         Public ReadOnly SubItems As New ItemCollection
         Public Event Click As EventHandler
 

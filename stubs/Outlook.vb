@@ -5,7 +5,6 @@
 Imports System.IO
 Imports System.Runtime.InteropServices
 Imports System.Xml
-Imports System.Linq
 
 Namespace Microsoft.Office.Interop.Outlook
     Public Enum OlItemType : olMailItem = 0 : olAppointmentItem = 1 : olContactItem = 2 : olTaskItem = 3 : End Enum
@@ -416,12 +415,6 @@ Namespace Microsoft.Office.Interop.Outlook
         End Sub
 
         Public ReadOnly Property FileName() As String
-            Get
-                Return myFile.Key
-            End Get
-        End Property
-
-        Public ReadOnly Property DisplayName() As String
             Get
                 Return myFile.Key
             End Get

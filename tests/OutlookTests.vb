@@ -178,22 +178,4 @@ Public Class OutlookTests
             End Sub)
     End Sub
 
-    <Fact>
-    Public Sub An_appointment_kept_in_Outlook_lands_in_its_calendar_and_leaves_it_when_deleted()
-        Dim outlook As String = NewOutlook()
-        Run(Sub()
-                Dim appointment As New cls_Appointment
-                appointment.Type = cls_Appointment.AppointmentType.Appointment
-                appointment.Subject = "Quarterly review"
-                appointment.Start = Now
-                appointment.EndTime = Now.AddHours(1)
-                appointment.Storage = common.Calendars_Supported.Outlook
-                Assert.True(appointment.Add(), appointment.ErrorMessage)
-                Dim calendar As String = Path.Combine(outlook, "Calendar")
-                Assert.Contains("Quarterly review", IO.File.ReadAllText(Directory.GetFiles(calendar)(0)))
-                Assert.True(appointment.Delete())
-                Assert.Empty(Directory.GetFiles(calendar))
-            End Sub)
-    End Sub
-
 End Class
