@@ -363,10 +363,10 @@ Namespace DevComponents.DotNetBar
                 Dim body As New ToolStrip With {.Dock = DockStyle.Top, .LayoutStyle = ToolStripLayoutStyle.VerticalStackWithOverflow, .GripStyle = ToolStripGripStyle.Hidden, .AutoSize = True, .Visible = g.Expanded}
                 Hosts.Fill(body.Items, g.SubItems, Sub(i) RaiseEvent ItemClick(i, EventArgs.Empty), False)
                 AddHandler header.Click, Sub() group.Expanded = Not group.Expanded
-                g.ExpandedChanged = Sub()
-                                        body.Visible = group.Expanded
-                                        header.Text = group.Caption()
-                                    End Sub
+                g.Changed = Sub()
+                                body.Visible = group.Expanded
+                                header.Text = group.Caption()
+                            End Sub
                 g.SubItems.Changed = AddressOf RecalcLayout
                 Controls.Add(header)
                 Controls.Add(body)

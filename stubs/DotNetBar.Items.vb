@@ -411,7 +411,8 @@ Namespace DevComponents.DotNetBar
         Public StockStyle As eExplorerBarStockStyle
         Public ThemeAware, CanCustomize As Boolean
         Public ExpandBackColor, ExpandBorderColor, ExpandForeColor, ExpandHotBackColor, ExpandHotBorderColor As Color
-        Friend ExpandedChanged As Action
+        ''' <summary>Set by the explorer bar: shows the group's Text and Expanded anew.</summary>
+        Friend Changed As Action
 
         Public Property Expanded() As Boolean
             Get
@@ -419,14 +420,13 @@ Namespace DevComponents.DotNetBar
             End Get
             Set(ByVal value As Boolean)
                 myExpanded = value
-                If ExpandedChanged IsNot Nothing Then ExpandedChanged()
+                Refresh()
             End Set
         End Property
 
-        ''' <summary>A new Text shows in the group's header as well.</summary>
         Public Overrides Sub Refresh()
             MyBase.Refresh()
-            If ExpandedChanged IsNot Nothing Then ExpandedChanged()
+            If Changed IsNot Nothing Then Changed()
         End Sub
     End Class
 
