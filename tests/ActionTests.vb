@@ -172,7 +172,7 @@ Public Class ActionTests
                 Main.rbtn_Opp_Cat_Stage.RaiseClick()
                 For Each headers As Control In w.Navigator.Controls
                     For Each header As Control In headers.Controls
-                        If header.Text = stage Then GetType(Control).GetMethod("OnMouseEnter", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(header, New Object() {EventArgs.Empty})
+                        If header.Text = stage Then Raise(header, "OnMouseEnter", EventArgs.Empty)
                     Next
                 Next
                 w.cmnuNavHide.PerformClick()

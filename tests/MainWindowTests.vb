@@ -33,17 +33,16 @@ Public Class MainWindowTests
     Public Sub A_new_opportunity_keeps_just_the_journal_and_the_ratings_the_user_gave_it()
         Run(Sub()
                 Dim w As formPipeline = NewPipelineWindow()
-                Dim raise As Action(Of Control, String, EventArgs) = Sub(c, handler, e) GetType(Control).GetMethod(handler, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, New Object() {e})
                 Answer(Of formOpportunity)(Sub(f)
                                                f.MultiField1.Text = "Acme deal"
                                                f.txtJournal.Text = "Met the buyer"
                                                ' The rating meter's Edit: the first slider raised to 80 and let go, then OK.
                                                Answer(Of clsJudgementPopUp)(Sub(p)
                                                                                 p.jdg1.JudgementValue = 80
-                                                                                raise(p.jdg1.Splitter1, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
+                                                                                Raise(p.jdg1.Splitter1, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
                                                                                 p.DialogResult = DialogResult.OK
                                                                             End Sub)
-                                               raise(f.meterRating.Edit, "OnClick", EventArgs.Empty)
+                                               Raise(f.meterRating.Edit, "OnClick", EventArgs.Empty)
                                                f.dnbManager.Bars("barStatus").Items("btnSave").RaiseClick()
                                            End Sub)
                 Main.rbtn_Opp_New.RaiseClick()

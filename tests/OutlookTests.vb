@@ -126,10 +126,6 @@ Public Class OutlookTests
             End Sub)
     End Sub
 
-    Private Shared Sub ClickOn(ByVal c As Control)
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, New Object() {EventArgs.Empty})
-    End Sub
-
     <Fact>
     Public Sub A_contact_found_by_name_fills_the_opportunity()
         Dim outlook As String = NewOutlook()
@@ -148,11 +144,11 @@ Public Class OutlookTests
                                                    If n.Text = "Contacts" Then tree.SelectedNode = n
                                                Next
                                                f.ClsOutlookSelector1.Controls.Find("txtSearch", True)(0).Text = "Doe"
-                                               ClickOn(f.ClsOutlookSelector1.btnFindIt)
+                                               Raise(f.ClsOutlookSelector1.btnFindIt, "OnClick", EventArgs.Empty)
                                                Dim list As ListView = CType(f.ClsOutlookSelector1.Controls.Find("listContacts", True)(0), ListView)
                                                Assert.Equal(1, list.Items.Count)
                                                list.Items(0).Selected = True
-                                               ClickOn(list)
+                                               Raise(list, "OnClick", EventArgs.Empty)
                                                f.dnbManager.Bars("barStatus").Items("btnSave").RaiseClick()
                                            End Sub)
                 Main.rbtn_Opp_Edit.RaiseClick()

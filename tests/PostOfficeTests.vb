@@ -14,27 +14,12 @@ Public Class PostOfficeTests
 
     <Fact>
     Public Sub A_post_office_keeps_pipelines_in_its_mailboxes_behind_their_passwords()
-        Environment.SetEnvironmentVariable("DSM_DATACENTER_FILE", TempFile(".xml"))
         Run(Sub()
                 ' Create a post office from the Data Center manager: its mailboxes are listed.
-                Dim manager As New formDataCenterManager
-                manager.Show()
-                Answer(Of formPostOfficeOptions)(Sub(f)
-                                                     f.PO_Name.Text = "North"
-                                                     f.PO_Password.Text = "secret"
-                                                     f.PO_Email.Text = "postmaster@example.com"
-                                                     f.rdo5.Checked = True
-                                                     f.btnSave.RaiseClick()
-                                                 End Sub)
-                Answer(Of formPostOfficeConfirmation)(Sub(f) f.btnSave.RaiseClick())
-                manager.btnPO_Create.RaiseClick()
-                Assert.Equal(5, NodeCount(manager.TreeView1.Nodes(0).Nodes))
-                manager.Close()
+                Assert.Equal(5, NewPostOffice())
 
                 ' Save a pipeline into mailbox 1, list it and open it again.
-                common.globalSettings.PO_Name = "North"
                 common.globalSettings.Mailbox_Number = 1
-                common.globalSettings.Mailbox_Password = "secret"
                 Dim w As formPipeline = NewPipelineWindow("Acme deal", "Globex deal")
                 Answer(Of formMailboxSave)(Sub(f)
                                                f.txtPipelineName.TextBox.Text = "Team pipeline"
@@ -102,8 +87,10 @@ Public Class PostOfficeTests
     End Sub
 
     ''' <summary>A new Data Center file with the post office North (password "secret", five mailboxes), made
-    ''' from the Data Center manager; this user is its postmaster and the owner of mailbox 1.</summary>
-    Private Shared Sub NewPostOffice()
+    ''' from the Data Center manager; this user is its postmaster and the owner of mailbox 1. Returns the
+    ''' number of mailboxes the manager lists once the post office is created.</summary>
+    Private Shared Function NewPostOffice() As Integer
+        Dim boxes As Integer
         Environment.SetEnvironmentVariable("DSM_DATACENTER_FILE", TempFile(".xml"))
         InDataCenterManager(Sub(m)
                                 Answer(Of formPostOfficeOptions)(Sub(f)
@@ -114,11 +101,13 @@ Public Class PostOfficeTests
                                                                  End Sub)
                                 Answer(Of formPostOfficeConfirmation)(Sub(f) f.btnSave.RaiseClick())
                                 m.btnPO_Create.RaiseClick()
+                                boxes = NodeCount(m.TreeView1.Nodes(0).Nodes)
                             End Sub)
         common.globalSettings.PO_Name = "North"
         common.globalSettings.PO_Password = "secret"
         common.globalSettings.Mailbox_Password = "secret"
-    End Sub
+        Return boxes
+    End Function
 
     ''' <summary>Saves a pipeline into a mailbox with File › Save To › Mailbox.</summary>
     Private Shared Sub SaveToMailbox(ByVal box As Integer)

@@ -95,6 +95,11 @@ Friend Module Program
                         End Sub, "MessageBox")
     End Sub
 
+    ''' <summary>Raises a control's event as the mouse does, through Control's protected method (OnClick, OnMouseUp, ...).</summary>
+    Friend Sub Raise(ByVal c As Control, ByVal method As String, ByVal e As EventArgs)
+        GetType(Control).GetMethod(method, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, New Object() {e})
+    End Sub
+
     Private Function MessageText(ByVal c As Control) As String
         Dim text As String = ""
         For Each child As Control In c.Controls
