@@ -63,10 +63,12 @@ Public Class clsJournalizer
             ' The head keeps the CR, and the tail drops both CR and LF. A CR at position 3 removes
             ' the first 4 characters.
             theJournalTail = Microsoft.VisualBasic.Right(theJournalTail, theJournalTail.Length - (theEndPosition + 1))
+            ' A stamp's delimiter is dropped first, so a stamped line's date lies before its first colon.
+            theJournalHead = theJournalHead.Replace(Delimiter, "")
             theStartPosition = InStr(theJournalHead, ":")
             If theStartPosition > 0 Then
                 ' Only text before the line's first colon is tried. A time such as "10:30" is cut
-                ' to "10".
+                ' to "10", which the year trimming below drops.
                 theDate = Microsoft.VisualBasic.Left(theJournalHead, theStartPosition - 1)
                 InPrev = InStr(theDate, PrevYear)
                 InLast = InStr(theDate, LastYear)

@@ -685,6 +685,18 @@ Module common
     End Sub
 
     ''' <summary>
+    ''' Fields can share a caption (Stage is 12 and 51): the group shown is the visible one. 0 when
+    ''' no visible field has the caption.
+    ''' </summary>
+    Friend Function globalNavigationIndex(ByVal theGroupName As String) As Integer
+        Dim theIndex As Integer
+        For theIndex = globalLabels.FieldCount To 1 Step -1
+            If globalSettings.NavigationVisible(theIndex) AndAlso globalLabels.Label(theIndex) = theGroupName Then Exit For
+        Next
+        Return theIndex
+    End Function
+
+    ''' <summary>
     ''' Images 0 and 1 belong to the values 0 and -1. Other indices shift up by one, so 1 uses image
     ''' 2. An index above the image count leaves ImageIndex unchanged.
     ''' </summary>

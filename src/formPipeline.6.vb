@@ -221,10 +221,7 @@ Partial Public Class formPipeline
         ' visibility entry set below.
         If theGroupName = "Dashboard" Then common.globalSettings.NavigationDashboard = False
         If theGroupName = "Pipeline" Then common.globalSettings.NavigationPipeline = False
-        ' Fields can share a caption (Stage is 12 and 51): the group shown is the visible one.
-        For theIndex = common.globalLabels.FieldCount To 1 Step -1
-            If common.globalSettings.NavigationVisible(theIndex) AndAlso common.globalLabels.Label(theIndex) = theGroupName Then Exit For
-        Next
+        theIndex = common.globalNavigationIndex(theGroupName)
         common.globalSettings.NavigationVisible(theIndex) = False
         ' Settings are saved before the navigator is rebuilt, so the hidden group stays hidden on
         ' the next start.

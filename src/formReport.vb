@@ -509,7 +509,7 @@ Public Class formReport
         End If
 
         'Other fields must come from the labels
-        Dim myLabelIndex As Integer = common.globalLabels.Name2Index(mytext)
+        Dim myLabelIndex As Integer = common.globalNavigationIndex(mytext)
         common.globalSettings.NavigationVisible(myLabelIndex) = False
 
         ' The settings are saved first, then the navigator is rebuilt from them. The menu state is

@@ -22,12 +22,6 @@ Public Class ActionTests
         Return String.Join(",", list)
     End Function
 
-    Private Shared Function GroupCount(ByVal w As formPipeline, ByVal text As String) As Integer
-        For i As Integer = 0 To w.Navigator.Groups.Count - 1
-            If w.Navigator.Groups(i).Text = text Then GroupCount += 1
-        Next
-    End Function
-
     Private Shared Sub Done(ByVal w As formPipeline)
         w.Pipeline.Dirty = False
         w.Close()
@@ -115,11 +109,12 @@ Public Class ActionTests
                 Dim day As Func(Of Integer, String) = Function(n) Format(Today.AddDays(-n), "yyyy-MM-dd")
                 CType(w.Pipeline.Opportunities(1), Opportunity).Journal = day(1) & " : Called" & vbCrLf & day(9) & " : Met" & vbCrLf
                 CType(w.Pipeline.Opportunities(2), Opportunity).Journal = day(5) & " : Mailed" & vbCrLf
+                CType(w.Pipeline.Opportunities(2), Opportunity).Journal_Add_Entry("Demo given", True)
                 CType(w.Pipeline.Opportunities(3), Opportunity).Journal = day(3) & " : Called" & vbCrLf
                 SelectInList(w, "One", "Two")
                 AnswerMessage(DialogResult.OK)
                 Main.rbtn_Action_Timeline.RaiseClick()
-                Assert.Contains(day(9) & "  One" & vbNewLine & day(5) & "  Two" & vbNewLine & day(1) & "  One", LastMessage)
+                Assert.Contains(day(9) & "  One" & vbNewLine & day(5) & "  Two" & vbNewLine & day(1) & "  One" & vbNewLine & day(0) & "  Two", LastMessage)
                 Assert.DoesNotContain("Three", LastMessage)
                 Done(w)
             End Sub)
@@ -168,15 +163,11 @@ Public Class ActionTests
     Public Sub Hide_on_the_navigator_menu_removes_the_group_pointed_at_whose_caption_another_field_shares()
         Run(Sub()
                 Dim w As formPipeline = NewPipelineWindow("One")
-                Dim stage As String = common.globalLabels.Label(common.globalLabels.StageIndex)
-                Main.rbtn_Opp_Cat_Stage.RaiseClick()
-                For Each headers As Control In w.Navigator.Controls
-                    For Each header As Control In headers.Controls
-                        If header.Text = stage Then Raise(header, "OnMouseEnter", EventArgs.Empty)
-                    Next
-                Next
+                Dim stage As String = ShowStage(w)
+                Assert.Equal(1, GroupCount(w.Navigator, stage))
+                PointAt(w.Navigator, stage)
                 w.cmnuNavHide.PerformClick()
-                Assert.Equal(0, GroupCount(w, stage))
+                Assert.Equal(0, GroupCount(w.Navigator, stage))
                 Done(w)
             End Sub)
     End Sub
@@ -194,7 +185,7 @@ Public Class ActionTests
                                                  End Sub)
                 Main.OptionsNavigation()
                 Assert.Equal(captions.Distinct.Count, captions.Count)
-                Assert.Equal(1, GroupCount(w, stage))
+                Assert.Equal(1, GroupCount(w.Navigator, stage))
                 Main.rbtn_Opp_Cat_Stage.RaiseClick()
                 Done(w)
             End Sub)

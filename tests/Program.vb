@@ -100,6 +100,33 @@ Friend Module Program
         GetType(Control).GetMethod(method, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, New Object() {e})
     End Sub
 
+    Friend Function GroupCount(ByVal navigator As PureComponents.Navigator.Navigator, ByVal text As String) As Integer
+        For i As Integer = 0 To navigator.Groups.Count - 1
+            If navigator.Groups(i).Text = text Then GroupCount += 1
+        Next
+        Return GroupCount
+    End Function
+
+    ''' <summary>
+    ''' Opportunities > Stage shows the Stage category unless the window shows it; returns its caption.
+    ''' </summary>
+    Friend Function ShowStage(ByVal w As formPipeline) As String
+        Dim stage As String = common.globalLabels.Label(common.globalLabels.StageIndex)
+        If GroupCount(w.Navigator, stage) = 0 Then Main.rbtn_Opp_Cat_Stage.RaiseClick()
+        Return stage
+    End Function
+
+    ''' <summary>
+    ''' The mouse enters the navigator's group header with that text.
+    ''' </summary>
+    Friend Sub PointAt(ByVal navigator As PureComponents.Navigator.Navigator, ByVal text As String)
+        For Each headers As Control In navigator.Controls
+            For Each header As Control In headers.Controls
+                If header.Text = text Then Raise(header, "OnMouseEnter", EventArgs.Empty)
+            Next
+        Next
+    End Sub
+
     Private Function MessageText(ByVal c As Control) As String
         Dim text As String = ""
         For Each child As Control In c.Controls

@@ -24,4 +24,21 @@ Public Class ReportTests
             End Sub)
     End Sub
 
+    <Fact>
+    Public Sub Hide_on_the_report_navigator_menu_removes_the_group_pointed_at_whose_caption_another_field_shares()
+        Run(Sub()
+                Dim w As formPipeline = NewPipelineWindow("One")
+                Dim stage As String = ShowStage(w)
+                Main.rbtn_Reports_Revenue_WinLoss_MTD.RaiseClick()
+                Dim report As formReport = CType(Main.ActiveMdiChild, formReport)
+                Assert.Equal(1, GroupCount(report.Navigator, stage))
+                PointAt(report.Navigator, stage)
+                report.cmnuNavHide.PerformClick()
+                Assert.Equal(0, GroupCount(report.Navigator, stage))
+                report.Close()
+                w.Pipeline.Dirty = False
+                w.Close()
+            End Sub)
+    End Sub
+
 End Class
