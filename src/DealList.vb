@@ -117,9 +117,10 @@ Public Class DealList
 
         Dim totalRevenue As Decimal = 0
         Dim summary1, summary2 As String
+        Dim startCount As Integer = Listview.Items.Count
 
         ' Returns here when the pipeline is empty, which leaves the rows and Summary unchanged.
-        ' Past this point oppCount is at least 1, so the average never divides by zero.
+        ' Past this point the pipeline has at least 1 opportunity, though a filter may show none.
         If globalPipeline.Opportunities.Count = 0 Then
             Exit Sub
         End If
@@ -218,10 +219,10 @@ Public Class DealList
         Next
 
         Dim oppCount As Integer
-        ' Counts every opportunity in the pipeline. For example, a total of 3000 over 2
+        ' Counts the opportunities this call added to the list. For example, a total of 3000 over 2
         ' opportunities gives the formatted 3000, then ", 2 opportunities", then ", average
         ' revenue is" followed by the formatted 1500.
-        oppCount = globalPipeline.Opportunities.Count
+        oppCount = Listview.Items.Count - startCount
         If oppCount = 1 Then
             summary1 = ", 1 opportunity"
         Else
@@ -229,7 +230,7 @@ Public Class DealList
         End If
 
         summary2 = ", average revenue is" & _
-                   FormatCurrency(totalRevenue / oppCount)
+                   FormatCurrency(If(oppCount = 0, 0D, totalRevenue / oppCount))
 
         mySummary = FormatCurrency(totalRevenue) & _
             summary1 & _
