@@ -321,7 +321,7 @@ Partial Public Class formPipeline
             Exit Sub
         End If
 
-        Dim strKey As String = NavCleanKey(Navigator.SelectedNode.Key)
+        Dim strKey As String = NavCleanKey(theNode.Key)
         myLocalOpp = CType(Pipeline.Opportunities.Item(strKey), Opportunity)
         tmpamount = myLocalOpp.Revenue(common.globalLabels.AmountIndex, common.globalLabels.QuantityIndex, common.globalLabels.DiscountIndex)
         ctr = 1
@@ -421,8 +421,8 @@ Partial Public Class formPipeline
         For Each tmpParent In theGroup.Nodes
             For Each tmpNode In tmpParent.Nodes
                 count += 1
-                ' Here the node key is used directly, unlike the trimmed keys in the other panels.
-                myLocalOpp = Pipeline.Opportunities.Item(tmpNode.Key)
+                ' Child keys are trimmed to match the collection keys, as in the other panels.
+                myLocalOpp = Pipeline.Opportunities.Item(NavCleanKey(tmpNode.Key))
                 tmpAmount += myLocalOpp.Revenue(common.globalLabels.AmountIndex, common.globalLabels.QuantityIndex, common.globalLabels.DiscountIndex)
             Next
         Next
@@ -447,12 +447,12 @@ Partial Public Class formPipeline
         CType(theGroup.Panel.Controls.Item(1), Label).Text = displayMessage
 
 
-        ' With no children, count is 0 and the division throws, so label 2 keeps its previous
-        ' text.
+        ' With no children, count is 0 and the division throws, so label 2 is cleared.
         Try
             tmpRevenueAvg = tmpAmount / count
             CType(theGroup.Panel.Controls.Item(2), Label).Text = "Average Revenue: " & CStr(FormatCurrency(tmpRevenueAvg))
         Catch ex As Exception
+            CType(theGroup.Panel.Controls.Item(2), Label).Text = ""
         End Try
 
         Cursor = Cursors.Default
