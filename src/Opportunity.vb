@@ -1581,7 +1581,7 @@ Public Class Opportunity
     ''' </summary>
     Friend Sub Clear()
         Dim i As Integer
-        For i = 0 To globalLabels.FieldCount - 1
+        For i = 0 To globalLabels.FieldCount
             myFields(i) = ""
         Next
         myRecordNumber = System.Guid.NewGuid.ToString
@@ -1660,7 +1660,7 @@ Public Class Opportunity
             myForLoopCounter = theLabels.FieldCount
         End If
         Dim i As Integer
-        For i = 1 To globalLabels.FieldCount
+        For i = 1 To myForLoopCounter
             Me.myKeyWords(i) = theLabels.Label(i)
         Next
     End Sub
