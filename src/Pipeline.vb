@@ -307,6 +307,7 @@ Imports System.Xml
             End Try
         Next
 
+        If myReturn > 0 Then Me.Dirty = True
         myErrorMessage = "Added " + myReturn.ToString + " sales opportunity(s)"
         myError = False
         If myFailures > 0 Then
@@ -351,7 +352,6 @@ Imports System.Xml
                 myLocalOpp = Me.Opportunities(theKeyArray(myIndex))
                 globalClipboard.Opportunities.Add(myLocalOpp, myLocalOpp.Key)
                 myCopied += 1
-                Me.Dirty = True
             Catch tmpException As Exception
             End Try
         Next
@@ -432,7 +432,7 @@ Imports System.Xml
         Next
         ' The return value counts only added opportunities. Replacements are counted separately in
         ' MergeUpdateCount.
-        If myAddCount > 0 Then Me.Dirty = True
+        If myAddCount > 0 Or MergeUpdateCount > 0 Then Me.Dirty = True
         Return myAddCount
     End Function
 
@@ -450,6 +450,7 @@ Imports System.Xml
             ' and False is returned. On success the item moves to the end of the collection order.
             Me.Opportunities.Remove(theOpportunity.Key)
             Me.Opportunities.Add(theOpportunity, theOpportunity.Key)
+            Me.Dirty = True
             Return True
         Catch myException As Exception
             Update = False
@@ -509,7 +510,7 @@ Imports System.Xml
         Select Case lowerExt
             Case ".xml"
                 Load = xmlLoad(fileLocation)
-                Me.Location = fileLocation
+                If Load Then Me.Location = fileLocation
             Case Else
                 myError = True
                 myErrorMessage = "The file " + fileLocation + " could not be loaded."
@@ -604,6 +605,8 @@ Imports System.Xml
             csvSave = True
         Catch myException As Exception
             csvSave = False
+            myError = True
+            myErrorMessage = "The file " + Path.GetFileName(theFileName) + " could not be saved"
         End Try
         FileSystem.FileClose(1)
     End Function
@@ -916,6 +919,9 @@ Imports System.Xml
             XORow = Nothing
         Catch tmpException As Exception
         End Try
+        ' The status is reset once before the rows, so a failed row is still reported after the loop.
+        myError = False
+        myErrorMessage = ""
         For Each myOpportunity In Me.Opportunities
             ' determine if record needs to be filtered out either by overdue, type, or state
             ' if any of these filters are on and the value of the record matches then do not
@@ -1133,10 +1139,6 @@ Imports System.Xml
                 End If
 
                 myDataset.SO.AddSORow(SORow)
-                ' The status is reset after each row that succeeds. After the loop it describes
-                ' only the last visible opportunity.
-                myError = False
-                myErrorMessage = ""
             Catch myException As Exception
                 myError = True
                 myErrorMessage = "Unable to save a sales opportunity, " + myException.Message
@@ -1301,12 +1303,13 @@ nextRecord:
                 Me.User.SalesOwner(userName, userCompany, userId, userEmail, userPhone)
             Next
             myUserRecord = Nothing
-            ' A successful user section resets the status, replacing any message left by a failed
-            ' opportunity row.
-            Me.myError = False
-            Me.myErrorMessage = CStr(Me.Opportunities.Count) + " opportunities were found"
-            If Me.Opportunities.Count = 1 Then
-                Me.myErrorMessage = "1 opportunity was found"
+            ' A successful user section sets the success status only when no opportunity row
+            ' failed.
+            If Me.myError = False Then
+                Me.myErrorMessage = CStr(Me.Opportunities.Count) + " opportunities were found"
+                If Me.Opportunities.Count = 1 Then
+                    Me.myErrorMessage = "1 opportunity was found"
+                End If
             End If
         Catch mySecondException As Exception
             Me.myError = True
