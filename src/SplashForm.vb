@@ -91,7 +91,7 @@ Public Class SplashForm
 
       fadeinvalue += fadestep
 
-      Me.Opacity = CDbl(fadeinvalue)
+      Me.BeginInvoke(New Action(Of Double)(AddressOf SetOpacity), CDbl(fadeinvalue))
   End Sub
 
   Private Sub fadingout(ByVal state As Object)
@@ -109,9 +109,9 @@ Public Class SplashForm
       ' With a step of 0.1 from 1.0 the value hits 0 on tick 10 and stays clamped invisible
       ' until tick 13, when it reaches -0.3 and the form closes.
       If fadeoutvalue < -0.2 Then
-          Kill_splash()
+          Me.BeginInvoke(New System.Windows.Forms.MethodInvoker(AddressOf Kill_Splash))
       Else
-          Me.Opacity = CDbl(fadeoutvalue)
+          Me.BeginInvoke(New Action(Of Double)(AddressOf SetOpacity), CDbl(fadeoutvalue))
       End If
 
 
@@ -122,6 +122,10 @@ Public Class SplashForm
   ''' </summary>
   Public Sub stop_fadingout()
       If Not (fadeouttimer Is Nothing) Then fadeouttimer.Dispose()
+  End Sub
+
+  Private Sub SetOpacity(ByVal value As Double)
+      Me.Opacity = value
   End Sub
 
 #End Region
