@@ -24,11 +24,11 @@ Public Class clsAddress
         Get
             If FullName Is Nothing OrElse FullName.Length = 0 Then Return ("")
             Dim fn As String = SingleSpacesOnly(FullName)
-            Dim wc As Integer = WordCount(FullName)
+            Dim wc As Integer = WordCount(fn)
             ' A single word, or a single word with spaces around it, comes back whole as the first
             ' name.
             If wc > 1 Then
-                fn = GetWord(FullName, 1)
+                fn = GetWord(fn, 1)
             End If
             Return (fn)
         End Get
@@ -46,9 +46,9 @@ Public Class clsAddress
             Dim fn As String = ""
             Dim ln As String = SingleSpacesOnly(FullName)
             fn = Me.FirstName(ln)
-            ' Every occurrence of the first name is removed, not just the leading one. "John Doe"
+            ' Only the first occurrence of the first name, the leading one, is removed. "John Doe"
             ' becomes " Doe" and then "Doe".
-            ln = Replace(ln, fn, "", 1, -1)
+            ln = Replace(ln, fn, "", 1, 1)
             ln = ln.Trim
             Return (ln)
         End Get
@@ -127,17 +127,22 @@ Public Class clsAddress
     Private Sub _Prep_Address_Info(ByVal theAddress As String)
         If IsNothing(theAddress) OrElse theAddress.Length = 0 Then
             ' This leaves seven elements, so the Set routines take their Case Else branch and
-            ' clear every field. myAddressString keeps its earlier value.
+            ' clear every field. myAddressString is cleared as well.
             ReDim mylines(6)
+            myAddressString = ""
             For cnt As Integer = 0 To 5 : mylines(cnt) = "" : Next
         Else
             myAddressString = theAddress
             'Trim all unnecessary and dangling single spaces and lines
             myAddressString = SingleSpacesOnly(myAddressString)
-            myAddressString = Replace(myAddressString, vbCrLf & vbCrLf, vbCrLf)
+            Do While InStr(myAddressString, vbCrLf & vbCrLf) > 0
+                myAddressString = Replace(myAddressString, vbCrLf & vbCrLf, vbCrLf)
+            Loop
             ' After space collapsing, a line holding only a space turns into an empty line, and
             ' this removes it.
-            myAddressString = Replace(myAddressString, vbCrLf & " " & vbCrLf, vbCrLf)
+            Do While InStr(myAddressString, vbCrLf & " " & vbCrLf) > 0
+                myAddressString = Replace(myAddressString, vbCrLf & " " & vbCrLf, vbCrLf)
+            Loop
             ' Lines are split only on CR+LF, so a bare LF stays inside one line.
             mylines = Split(myAddressString, vbCrLf)
             ' Lines past the sixth are folded into the first: the first line is joined to the
@@ -161,6 +166,14 @@ Public Class clsAddress
                     Address(4) = "" 'postal code and city
                     Address(5) = "" 'County and countries
 
+                Case 2 'name plus postal code and city
+                    Address(0) = mylines(0) 'Name
+                    Address(1) = ""
+                    Address(2) = ""
+                    Address(3) = ""
+                    Address(4) = mylines(1) 'Postal Code and City
+                    Address(5) = RegionInfo.CurrentRegion.DisplayName
+
                 Case 3 'zipcode must be line 2
                     Address(0) = mylines(0) 'Name
                     Address(1) = "" 'Street
@@ -172,7 +185,7 @@ Public Class clsAddress
                     Address(5) = RegionInfo.CurrentRegion.DisplayName 'Only a Country was given, so the user's computer's "home" contry was added (assumes the user is in the "home" country
 
                 Case 4 'zipcode at position 4
-                    ' A last line that is not letters only is taken as postal code and city, so
+                    ' A last line that contains a digit is taken as postal code and city, so
                     ' the home country is filled in.
                     If HasNumbers(mylines(3)) Then 'no country was listed
                         Address(0) = mylines(0) 'Name
@@ -215,7 +228,7 @@ Public Class clsAddress
                     Address(4) = mylines(4) 'County and countries
                     Address(5) = mylines(5) 'and the country
 
-                ' Two lines or more than six lines land here and clear every field.
+                ' More than six lines land here and clear every field.
                 Case Else 'error
                     Address(0) = ""
                     Address(1) = ""
@@ -240,9 +253,9 @@ Public Class clsAddress
                     Address(5) = ""
 
                 Case 2 'it should be a city/state/zip line and the home country should be added
-                    ' Address(1) is not assigned here, so it keeps its value from the constructor
-                    ' or a previous load.
+                    ' There is no street line, so Address(1) is cleared.
                     Address(0) = mylines(0)
+                    Address(1) = ""
                     Address(2) = GetUSCity(mylines(1))
                     Address(3) = GetUSState(mylines(1))
                     Address(4) = GetUSPostalCode(mylines(1))
@@ -260,8 +273,9 @@ Public Class clsAddress
                         Address(4) = GetUSPostalCode(mylines(2))
                         Address(5) = RegionInfo.CurrentRegion.DisplayName
                     Else 'both lines were the same so populate line2 with number 1
-                        ' As in Case 2, Address(1) keeps whatever it held before.
+                        ' As in Case 2, Address(1) is cleared.
                         Address(0) = mylines(0)
+                        Address(1) = ""
                         Address(2) = GetUSCity(mylines(1))
                         Address(3) = GetUSState(mylines(1))
                         Address(4) = GetUSPostalCode(mylines(1))
@@ -334,7 +348,7 @@ Public Class clsAddress
         ' Everything after the state, without commas and trimmed, is the postal code ("62704"
         ' above).
         If Address(3).Length > 0 Then
-            Dim j As Integer = InStr(theline, Address(3))
+            Dim j As Integer = InStr(InStr(theline, Address(2)) + Address(2).Length, theline, Address(3))
             Dim temp As String = Mid(theline, j + Address(3).Length)
             temp = NoCommas(temp)
             temp = temp.TrimStart(" ")
@@ -385,9 +399,9 @@ Public Class clsAddress
     End Function
     Private Function HasNumbers(ByVal TheString As String) As Boolean
         Dim hn As Boolean
-        ' This is true for any text that is not letters only, so a space or punctuation also
-        ' counts. "London" gives False, and "SW1A 1AA" gives True.
-        hn = (Not (IsAlpha.IsMatch(TheString)))
+        ' This is true when the text contains a digit. "London" or "United Kingdom" gives
+        ' False, and "SW1A 1AA" gives True.
+        hn = System.Text.RegularExpressions.Regex.IsMatch(TheString, "\d")
         Return (hn)
     End Function
 
