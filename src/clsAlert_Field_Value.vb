@@ -21,9 +21,11 @@ Public Class clsAlert_Field_Value
     ' Purpose: formats a multifeld control for watch
     '*************************************************************
     Friend Sub Set_Watch()
-        ' Only the style, label and values are set here, so Validation, Index and
+        ' The validation and any error icon are cleared here, while Index and
         ' SplitterPosition keep whatever an earlier Set_Field gave them.
         MultiField1.Style = multiField.ControlStyle.FixedComboBox
+        MultiField1.Validation = multiField.ValidationType.TextType
+        Validator.SetError(MultiField1, "")
         MultiField1.mLabel = "Watch"
         ' The choices are passed as one string separated by ^.
         MultiField1.Values = "Watched^Not Watched"
@@ -34,6 +36,8 @@ Public Class clsAlert_Field_Value
     '*************************************************************
     Friend Sub Set_Status()
         MultiField1.Style = multiField.ControlStyle.FixedComboBox
+        MultiField1.Validation = multiField.ValidationType.TextType
+        Validator.SetError(MultiField1, "")
         MultiField1.mLabel = "Status"
         MultiField1.Values = "Unknown^Engaged^Contract^Won^Lost^Postponed"
     End Sub
@@ -46,6 +50,8 @@ Public Class clsAlert_Field_Value
         ' Features use entry 20 of globalLabels, the same entry Set_Field(20) would read.
         MultiField1.mLabel = globalLabels.Label(20)
         MultiField1.Values = globalLabels.Record(20)
+        MultiField1.Validation = globalLabels.Validation(20)
+        Validator.SetError(MultiField1, "")
     End Sub
 
     '*************************************************************
@@ -53,6 +59,8 @@ Public Class clsAlert_Field_Value
     '*************************************************************
     Friend Sub Set_Sales_Owner()
         MultiField1.Style = multiField.ControlStyle.TextControl
+        MultiField1.Validation = multiField.ValidationType.TextType
+        Validator.SetError(MultiField1, "")
         MultiField1.mLabel = "Sales Owner"
         ' TextControl allows any name to be typed, and the current user's name is filled in to
         ' start.
@@ -71,7 +79,7 @@ Public Class clsAlert_Field_Value
 
     Private Sub OK_Hover_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles OK_Normal.MouseEnter
         ' The value is checked on both hover in and hover out so the error icon is current
-        ' before a click. The click itself does no check.
+        ' before a click. The click checks it again before closing.
         CheckFormat(MultiField1, Validator, ToolTip1)
 
         ' Both icons sit at the same spot, and swapping their visibility shows the hover
@@ -88,6 +96,8 @@ Public Class clsAlert_Field_Value
     End Sub
 
     Private Sub OK_Hover_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles OK_Hover.Click, OK_Normal.Click
+        If Not CheckFormat(MultiField1, Validator, ToolTip1) Then Exit Sub
+
         ' Setting DialogResult lets the caller tell an OK from any other close.
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
 
