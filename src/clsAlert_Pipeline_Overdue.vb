@@ -11,13 +11,13 @@ Public Class clsAlert_Pipeline_Overdue
 
         Me.Cursor = Cursors.WaitCursor
 
-        ' Errors are ignored so the cursor still resets and the balloon hides.
+        ' Errors are reported, and the cursor still resets and the balloon hides.
         Try
             ParentForm.Pipeline.Visibility_By_OverDue()
             ParentForm.RefreshWindow()
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
 
         Me.Cursor = Cursors.Default
