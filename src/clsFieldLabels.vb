@@ -634,7 +634,7 @@ Public Class clsfieldLabels
         myLabels(78) = GlobalAddress.Label(4)
         myLabels(79) = GlobalAddress.Label(5)
         myLabels(80) = "Index"
-        AnalysisWeightDefault()
+        If XMLReadWasGood = False Then AnalysisWeightDefault()
         NoDupGroups()
     End Sub
 
@@ -673,7 +673,7 @@ Public Class clsfieldLabels
 
     Public Sub New()
         Call Load()
-        AnalysisWeightDefault()
+        If XMLReadWasGood = False Then AnalysisWeightDefault()
     End Sub
 
 End Class
