@@ -76,10 +76,11 @@ Public Class clsJournalizer
                 ' Trimming applies only when the text holds the previous, current or next year.
                 ' Otherwise the whole prefix is tried as it is.
                 If InPrev > 0 Or InLast > 0 Or InNext > 0 Then
-                    ' A leading "2" is read as year-first, and the text is cut at the first space.
-                    If Microsoft.VisualBasic.Left(theDate, 1) = "2" Then
+                    ' Text that starts with one of these years is read as year-first, and the text
+                    ' is cut at the first space, if any.
+                    If InPrev = 1 Or InLast = 1 Or InNext = 1 Then
                         theStartPosition = InStr(theDate, " ")
-                        theDate = Microsoft.VisualBasic.Left(theDate, theStartPosition).Trim
+                        If theStartPosition > 0 Then theDate = Microsoft.VisualBasic.Left(theDate, theStartPosition).Trim
                     Else
                         ' Later matches override earlier ones, so the next year wins over the
                         ' current year, which wins over the previous year.
