@@ -460,41 +460,45 @@ Friend Class clsMailbox
         Dim SQLStr As String
         Dim MyCmd As SqlCommand
         Dim MyConn As SqlConnection
-        Dim MyReader As SqlDataReader
+        Dim MyReader As SqlDataReader = Nothing
 
         SQLStr = "SELECT * FROM Pipelines " _
                 & "WHERE " & WHEREStr
 
         MyConn = New SqlConnection(MailboxConnectionStr)
-        MyConn.Open()
-        MyCmd = New SqlCommand(SQLStr, MyConn)
+        Try
+            MyConn.Open()
+            MyCmd = New SqlCommand(SQLStr, MyConn)
 
-        MyReader = MyCmd.ExecuteReader(CommandBehavior.CloseConnection)
+            MyReader = MyCmd.ExecuteReader(CommandBehavior.CloseConnection)
 
-        While MyReader.Read()
-            Dim aPipelineSummary As New clsPipelineSummary
-            aPipelineSummary.PostOfficeGUID = Trim(CType(MyReader("PostOfficeGUID"), String))
-            If Not IsDBNull(MyReader("DateTimeUploaded")) Then
-                aPipelineSummary.Timestamp = CType(MyReader("DateTimeUploaded"), Date)
-            End If
+            While MyReader.Read()
+                Dim aPipelineSummary As New clsPipelineSummary
+                aPipelineSummary.PostOfficeGUID = Trim(CType(MyReader("PostOfficeGUID"), String))
+                If Not IsDBNull(MyReader("DateTimeUploaded")) Then
+                    aPipelineSummary.Timestamp = CType(MyReader("DateTimeUploaded"), Date)
+                End If
 
-            aPipelineSummary.MailboxGUID = Trim(CType(MyReader("MailboxGUID"), String))
-            aPipelineSummary.PipelineGUID = Trim(CType(MyReader("PipelineGUID"), String))
-            If Not IsDBNull(MyReader("Name")) Then
-                aPipelineSummary.Name = Trim(CType(MyReader("Name"), String))
-            End If
-            If Not IsDBNull(MyReader("Comment")) Then
-                aPipelineSummary.Comment = Trim(CType(MyReader("Comment"), String))
-            End If
-            If Not IsDBNull(MyReader("OppCount")) Then
-                aPipelineSummary.Count = CType(MyReader("OppCount"), Integer)
-            End If
+                aPipelineSummary.MailboxGUID = Trim(CType(MyReader("MailboxGUID"), String))
+                aPipelineSummary.PipelineGUID = Trim(CType(MyReader("PipelineGUID"), String))
+                If Not IsDBNull(MyReader("Name")) Then
+                    aPipelineSummary.Name = Trim(CType(MyReader("Name"), String))
+                End If
+                If Not IsDBNull(MyReader("Comment")) Then
+                    aPipelineSummary.Comment = Trim(CType(MyReader("Comment"), String))
+                End If
+                If Not IsDBNull(MyReader("OppCount")) Then
+                    aPipelineSummary.Count = CType(MyReader("OppCount"), Integer)
+                End If
 
-            Pipelines.Add(aPipelineSummary, aPipelineSummary.PipelineGUID)
+                Pipelines.Add(aPipelineSummary, aPipelineSummary.PipelineGUID)
 
-        End While
+            End While
 
-        MyConn.Close()
+        Finally
+            If MyReader IsNot Nothing Then MyReader.Close()
+            MyConn.Close()
+        End Try
 
         MyConn = Nothing
         Return Pipelines.Count
@@ -517,29 +521,32 @@ Friend Class clsMailbox
         End If
 
         MyConn = New SqlConnection(ConnectionStr)
-        MyConn.Open()
+        Try
+            MyConn.Open()
 
-        SQLStr = ""
+            SQLStr = ""
 
-        MyCmd = New SqlCommand
-        MyCmd.Connection = MyConn
+            MyCmd = New SqlCommand
+            MyCmd.Connection = MyConn
 
-        For Each Pipe_Summary In Pipelines
-            If Pipe_Summary.DeleteMe = True Then
-                SQLStr = "DELETE FROM Pipelines" _
-                        & " WHERE PipelineGUID=@PipelineGUID"
+            For Each Pipe_Summary In Pipelines
+                If Pipe_Summary.DeleteMe = True Then
+                    SQLStr = "DELETE FROM Pipelines" _
+                            & " WHERE PipelineGUID=@PipelineGUID"
 
-                'delete the selected pipeline
-                MyCmd.CommandText = SQLStr
-                MyCmd.Parameters.Clear()
-                MyCmd.Parameters.AddWithValue("@PipelineGUID", Pipe_Summary.PipelineGUID)
-                If MyCmd.ExecuteNonQuery = 1 Then
-                    TheCount = TheCount + 1
+                    'delete the selected pipeline
+                    MyCmd.CommandText = SQLStr
+                    MyCmd.Parameters.Clear()
+                    MyCmd.Parameters.AddWithValue("@PipelineGUID", Pipe_Summary.PipelineGUID)
+                    If MyCmd.ExecuteNonQuery = 1 Then
+                        TheCount = TheCount + 1
+                    End If
+
                 End If
-
-            End If
-        Next Pipe_Summary
-        MyConn.Close()
+            Next Pipe_Summary
+        Finally
+            MyConn.Close()
+        End Try
 
         MyConn = Nothing
         MyCmd = Nothing
