@@ -39,9 +39,11 @@ Public Class clsMailboxManager
 
     Public Property Mailbox_Number() As Integer
         Get
-            ' CInt throws unless the text converts to a number. The Leave, MouseLeave and KeyPress
-            ' handlers keep the box to digits or "0".
-            Return CInt(txtMail_Number.Text)
+            ' Text that is no Integer, such as too many digits, reads as 0, which callers take as
+            ' "no number entered".
+            Dim Number As Integer
+            If Not Integer.TryParse(txtMail_Number.Text, Number) Then Number = 0
+            Return Number
         End Get
         Set(ByVal value As Integer)
             txtMail_Number.Text = value.ToString
@@ -67,6 +69,9 @@ Public Class clsMailboxManager
         Dim Title As String = "List Pipelines..."
         Dim Number As Integer
 
+        ' Start from an empty collection so that an early exit leaves no earlier summaries behind.
+        Pipelines = New Collection
+
         ' Check if the post office name is empty.
         If txtPO_Name.Text.Length = 0 Then
             MessageBox.Show("You must enter the name of the post office to which this mailbox belongs", Title, MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -74,7 +79,7 @@ Public Class clsMailboxManager
         End If
 
         ' Check if the mailbox number and password are non zero
-        Number = CInt(txtMail_Number.Text)
+        If Not Integer.TryParse(txtMail_Number.Text, Number) Then Number = 0
         ' Zero is what the Leave and MouseLeave handlers put into an empty box, so it stands for
         ' "no number entered".
         If Number = 0 Or txtMail_Password.Text.Length = 0 Then
