@@ -10,6 +10,7 @@ Public Class clsMeter
     ''' </summary>
     Private myAnalysisItem(0 To 16 - 1) As Integer
     Private myMeterType As Meter_Type
+    Private myDescriptionColor As Color
     Public Property MeterType() As Meter_Type
         Get
             Return myMeterType
@@ -115,8 +116,12 @@ Public Class clsMeter
         End Select
     End Sub
     Friend Sub IsCompetitive(ByVal flipMe As Boolean)
-        lblJudgementDescription.ForeColor = Color.Red
-        lblCompetitive.Visible = True
+        If flipMe Then
+            lblJudgementDescription.ForeColor = Color.Red
+        Else
+            lblJudgementDescription.ForeColor = myDescriptionColor
+        End If
+        lblCompetitive.Visible = flipMe
     End Sub
     ''' <summary>
     ''' The designer hides all seven pictures, so pic3 is shown until the first RefreshGauge.
@@ -127,6 +132,7 @@ Public Class clsMeter
         InitializeComponent()
 
         ' Add any initialization after the InitializeComponent() call.
+        myDescriptionColor = lblJudgementDescription.ForeColor
         pic3.Visible = True
     End Sub
 
@@ -148,6 +154,7 @@ Public Class clsMeter
         If mJudgementPopUp.ShowDialog() = DialogResult.OK Then
             RefreshGauge()
         End If
+        mJudgementPopUp.Dispose()
     End Sub
 
 
