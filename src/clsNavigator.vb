@@ -353,7 +353,7 @@ Public Class clsNavigator
         ' The count covers every opportunity in the pipeline, while the lists above include only
         ' those visible in the list.
         theGroup.Panel.Controls(1).Text = FormatCurrency(Pipeline.Revenue(Desktop_Sales_Manager.common.globalLabels.AmountIndex, Desktop_Sales_Manager.common.globalLabels.QuantityIndex, Desktop_Sales_Manager.common.globalLabels.DiscountIndex), , , , ) & " (" & Pipeline.Opportunities.Count.ToString & " items, 100%)"
-        theGroup.Panel.Controls(2).Text = "Total Average Revenue" & FormatCurrency(Pipeline.RevenueAverage(Desktop_Sales_Manager.common.globalLabels.AmountIndex, Desktop_Sales_Manager.common.globalLabels.QuantityIndex, Desktop_Sales_Manager.common.globalLabels.DiscountIndex), , , , )
+        theGroup.Panel.Controls(2).Text = "Total Average Revenue: " & FormatCurrency(Pipeline.RevenueAverage(Desktop_Sales_Manager.common.globalLabels.AmountIndex, Desktop_Sales_Manager.common.globalLabels.QuantityIndex, Desktop_Sales_Manager.common.globalLabels.DiscountIndex), , , , )
         theGroup.ExpandAll()
         Me.Cursor = Cursors.Default
 
@@ -595,7 +595,7 @@ Public Class clsNavigator
         DashShowOpportunities(theGroup, "All", myOpps, True)
         theGroup.Panel.Controls(0).Text = Pipeline.WindowName
         theGroup.Panel.Controls(1).Text = FormatCurrency(Pipeline.Revenue(Desktop_Sales_Manager.common.globalLabels.AmountIndex, Desktop_Sales_Manager.common.globalLabels.QuantityIndex, Desktop_Sales_Manager.common.globalLabels.DiscountIndex), , , , ) & " (" & Pipeline.Opportunities.Count.ToString & " items, 100%)"
-        theGroup.Panel.Controls(2).Text = "Total Average Revenue" & FormatCurrency(Pipeline.RevenueAverage(Desktop_Sales_Manager.common.globalLabels.AmountIndex, Desktop_Sales_Manager.common.globalLabels.QuantityIndex, Desktop_Sales_Manager.common.globalLabels.DiscountIndex), , , , )
+        theGroup.Panel.Controls(2).Text = "Total Average Revenue: " & FormatCurrency(Pipeline.RevenueAverage(Desktop_Sales_Manager.common.globalLabels.AmountIndex, Desktop_Sales_Manager.common.globalLabels.QuantityIndex, Desktop_Sales_Manager.common.globalLabels.DiscountIndex), , , , )
         theGroup.ExpandAll()
         Me.Cursor = Cursors.Default
     End Sub
