@@ -207,7 +207,7 @@ Public Class clsOutlook
         Try
             ' The Redemption wrapper sends through the Outlook item so the send does not trigger
             ' the Outlook security prompt.
-            oMsg = CreateObject("SafeMailItem")
+            oMsg = CreateObject("Redemption.SafeMailItem")
             ' 0 is olMailItem.
             oMail = oApp.CreateItem(0)
             oMsg.Item = oMail
@@ -218,13 +218,15 @@ Public Class clsOutlook
             oMsg.Subject = theSubject
             oMsg.Body = theBody
             oMsg.Send()
+            myReturn = True
 
         Catch exc As Exception
+            ErrorMessage = exc.Message
+            myReturn = False
         End Try
 
         oMsg = Nothing
         oMail = Nothing
-        myReturn = True
         Cursor.Current = Cursors.Default
         Return myReturn
 
@@ -346,6 +348,7 @@ Public Class clsOutlook
                 oApp = Nothing
             Catch
             End Try
+            Connected = False
         End If
     End Sub
 #End Region
