@@ -363,7 +363,7 @@ Partial Public Class clsOutlookSelector
                 x = myContacts.GetNext
             Loop
 
-            If myContacts.Count = 1 Then
+            If listContacts.Items.Count = 1 Then
                 listContacts.Columns(0).Text = "Contact [1 item]"
             Else
                 listContacts.Columns(0).Text = "Contact [" & _
