@@ -141,6 +141,9 @@ Partial Public Class clsOutlookSelector
         Dim NewFolder As Object
         If TreeView1.SelectedNode Is Nothing Then
             NewFolder = globalOutlook.oNS.PickFolder
+            If NewFolder Is Nothing Then
+                Exit Sub
+            End If
         Else
             NewFolder = globalOutlook.GetFolder(TreeView1.SelectedNode.Tag)
         End If
@@ -156,8 +159,8 @@ Partial Public Class clsOutlookSelector
         Dim myNewContactID As String
         Try
             CurrentContact.Save()
+            CurrentContact = CurrentContact.Move(NewFolder)
             myNewContactID = CurrentContact.EntryID
-            CurrentContact.Move(NewFolder)
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Save Contact...", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
@@ -181,7 +184,7 @@ Partial Public Class clsOutlookSelector
             MessageBox.Show("There is not an Outlook Contact currently selected", "Delete Outlook Contact...", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Exit Sub
         End If
-        If CurrentContact.EntryID Is Nothing Then
+        If String.IsNullOrEmpty(CurrentContact.EntryID) Then
             MessageBox.Show("There is not an Outlook Contact currently selected", "Delete Outlook Contact...", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Exit Sub
         End If
