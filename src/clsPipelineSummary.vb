@@ -35,6 +35,14 @@ Friend Class clsPipelineSummary
     Friend Function FromString(ByVal TheProfileString As String) As Boolean
         Try
             Dim myArray() As String = Split(TheProfileString, delim)
+            If myArray.Length > 11 Then
+                ' the comment may itself contain the delimiter; rejoin its parts
+                Dim fixedArray(10) As String
+                Array.Copy(myArray, fixedArray, 3)
+                fixedArray(3) = String.Join(delim, myArray, 3, myArray.Length - 10)
+                Array.Copy(myArray, myArray.Length - 7, fixedArray, 4, 7)
+                myArray = fixedArray
+            End If
             Name = myArray(0)
             PostOfficeGUID = myArray(1)
             MailboxGUID = myArray(2)
