@@ -8,7 +8,7 @@ Public Class clsSalesPeople
     Function GetHasMemberIndex(ByVal TheIDString As String) As Integer
         Dim Index As Integer
         Dim TheArray As String()
-        TheArray = TheIDString.Split(vbCrLf)
+        TheArray = TheIDString.Split(New String() {vbCrLf}, System.StringSplitOptions.None)
         For Index = 0 To Me.Count - 1
             If Me.Item(Index).HasMemberGotPhoneNumber(TheArray(0), TheArray(1)) Then
                 Return Index
