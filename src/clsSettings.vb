@@ -130,7 +130,7 @@ Public Class CSettings
             ErrorMessage = "There is a problem writing the options file to your system. The file is located at \Documents and Settings\userid\Local Settings\Application Data\IsolatedStorage where userid is your Windows user name." & vbNewLine & "Error: " & ex.Message
             success = False
         Finally
-            sw.Close()
+            If Not IsNothing(sw) Then sw.Close()
         End Try
 
         Return success
