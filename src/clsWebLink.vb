@@ -122,6 +122,7 @@ Public Class clsWebLink
 
             f.Title = "O p e n  F i l e..."
             If f.ShowDialog = Windows.Forms.DialogResult.Cancel Then
+                f.Dispose()
                 Exit Sub
             End If
 
