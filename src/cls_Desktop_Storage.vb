@@ -94,7 +94,8 @@ Public Class cls_Desktop_Storage
     '******************************************************************************************************************************************************************************
     Public Function Appointments_Save(ByVal Appointments As Microsoft.VisualBasic.Collection, Optional ByVal FileName_or_FolderID As String = "") As Boolean Implements Calendar_Storage.Appointments_Save
         ' FileName_or_FolderID is not read; the data always goes to FileName.
-        Dim Outstream As System.IO.StreamWriter
+        Dim Outstream As System.IO.StreamWriter = Nothing
+        Dim Saved As Boolean = False
         Dim dsAppointments As New dataset_Appointments
         Dim myAppointment As cls_Appointment
 
@@ -114,6 +115,9 @@ Public Class cls_Desktop_Storage
                 drAppointments.ID = myAppointment.ID
                 drAppointments.ID_Storage = myAppointment.ID_Storage
                 drAppointments.ID_Parent_Appointment = myAppointment.ID_Parent_Appointment
+                drAppointments.IsChild = myAppointment.IsChild
+                drAppointments.IsRecurring = myAppointment.IsRecurring
+                drAppointments.LastModificationTime = myAppointment.LastModificationTime
                 ' Importance is stored as text, and Appointments_Load reads it back through
                 ' Importance_String.
                 drAppointments.Importance = myAppointment.Importance_String
@@ -157,12 +161,14 @@ Public Class cls_Desktop_Storage
             ' Writes plain dataset XML, which Appointments_Load reads back with ReadXml into the
             ' same typed dataset.
             dsAppointments.WriteXml(Outstream)
+            Saved = True
         Catch ex As Exception
         Finally
             ' Closing the writer flushes it and closes oStream_ as well, releasing the file for
             ' the next load.
-            Outstream.Close()
+            If Outstream IsNot Nothing Then Outstream.Close()
         End Try
+        Return Saved
 
     End Function
 
@@ -181,7 +187,7 @@ Public Class cls_Desktop_Storage
             ' then returns "" before Save runs, leaving the file as it was.
             Appointments.Add(theAppt, theAppt.ID)
             ret = theAppt.ID
-            Me.Appointments_Save(Appointments)
+            If Not Me.Appointments_Save(Appointments) Then Throw New System.IO.IOException("Unable to write the calendar file")
             ErrorMessage = ""
             ErrorStatus = False
         Catch ex As Exception
@@ -218,7 +224,7 @@ Public Class cls_Desktop_Storage
         Try
             common.global_Appointments.Remove(EntryID)
             ' Afterwards the file holds exactly what common.global_Appointments holds.
-            Me.Appointments_Save(common.global_Appointments)
+            If Not Me.Appointments_Save(common.global_Appointments) Then Throw New System.IO.IOException("Unable to write the calendar file")
             ErrorStatus = False
             ErrorMessage = ""
         Catch ex As Exception
