@@ -20,9 +20,9 @@ Public Class cls_Link
     ''' not included.
     ''' </summary>
     Public Overrides Function ToString() As String
-        Replace(Description, Delimiter, "")
-        Replace(Location, Delimiter, "")
-        Return Description & Delimiter & Location & Delimiter & Is_URL.ToString & Delimiter & Created.ToString
+        Dim CleanDescription As String = Replace(Description, Delimiter, "")
+        Dim CleanLocation As String = Replace(Location, Delimiter, "")
+        Return CleanDescription & Delimiter & CleanLocation & Delimiter & Is_URL.ToString & Delimiter & Created.ToString
     End Function
 
     ''' <summary>
