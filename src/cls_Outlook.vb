@@ -139,7 +139,7 @@ Public Class cls_Outlook
         Cursor.Current = Cursors.Default
 
         Try
-            TheItem = CreateObject("SafeMailItem")
+            TheItem = CreateObject("Redemption.SafeMailItem")
 
             DefFolder = oApp.CreateItem(olMailItem)
 
@@ -153,7 +153,9 @@ Public Class cls_Outlook
             TheItem.Send()
 
         Catch ex As Exception
-
+            ErrorMessage = CStr(ex.Message)
+            Cursor.Current = Cursors.Default
+            Return False
         End Try
 
         TheItem = Nothing
@@ -494,7 +496,7 @@ Public Class cls_Outlook
 
             ' A failed move is ignored, and the item stays in the default calendar.
             Try
-                myitem.move(myFolder)
+                myitem = myitem.move(myFolder)
             Catch
             End Try
 
@@ -795,6 +797,7 @@ Public Class cls_Outlook
             Catch ex As Exception
 
             End Try
+            Connected = False
         End If
 
     End Sub
