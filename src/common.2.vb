@@ -333,11 +333,12 @@ Module common
                 Case Else
             End Select
         End If
-        ' RemoveAll clears every tip on this ToolTip component, not only the tips set for this
-        ' field.
+        ' Only the tips set for this field are cleared; other fields on this ToolTip component keep
+        ' theirs.
         If CheckFormat Then
             Validator.SetError(myField, "")
-            Tooltip.RemoveAll()
+            Tooltip.SetToolTip(myField.myTextbox, "")
+            Tooltip.SetToolTip(myField.myComboBox, "")
         Else
             Validator.SetError(myField, ErrMsg)
 
@@ -504,8 +505,8 @@ Module common
         '
         global_IsPocketPCSafe = False
         ' Only the existence of the key decides the result; none of its values are read. The key
-        ' is opened for writing.
-        Dim theKey As RegistryKey = Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows CE Services", True)
+        ' is opened read-only.
+        Dim theKey As RegistryKey = Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows CE Services", False)
         If Not theKey Is Nothing Then
             global_IsPocketPCSafe = True
         End If
@@ -776,7 +777,7 @@ Module common
         Dim TheRecord As String = theStringToAdd
         ' Only comma-delimited output quotes a field, and only when the field contains a comma.
         If theDelimiter = "," And InStr(TheRecord, ",", CompareMethod.Text) > 0 Then
-            TheRecord = """" & TheRecord & """"
+            TheRecord = """" & TheRecord.Replace("""", """""") & """"
         End If
         ' CRLF is replaced first, so a Windows line break becomes one space, not two.
         TheRecord = TheRecord.Replace(vbCrLf, " ")
@@ -796,7 +797,7 @@ Module common
         '
         Dim TheRecord As String = theStringToAdd
         If theDelimiter = "," And InStr(TheRecord, ",", CompareMethod.Text) > 0 Then
-            TheRecord = """" & TheRecord & """"
+            TheRecord = """" & TheRecord.Replace("""", """""") & """"
         End If
         If Not AllowCRLF Then
             TheRecord = TheRecord.Replace(vbCrLf, " ")
@@ -1178,7 +1179,9 @@ Module common
             SAFEMailItem.Body = TextBody
             ' HTMLBody is assigned after Body. In Outlook, setting it switches the item to HTML
             ' format.
-            SAFEMailItem.HTMLBody = HTMLBody
+            If Not String.IsNullOrEmpty(HTMLBody) Then
+                SAFEMailItem.HTMLBody = HTMLBody
+            End If
             If Send Then
                 SAFEMailItem.send()
             Else
