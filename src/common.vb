@@ -112,6 +112,7 @@ Public Class cls_Appointment
       'The linked item will be added to the Item_Key collection, and a placeholder will be added
       'to the descriptions collection. When an Items collection is support, the descriptions will be populated
       Me.ID_Item_Keys = New StringCollection
+      Me.ID_Item_Descriptions = New StringCollection
       Try
          ' Empty segments are skipped, so an empty string or doubled separators add no links. A
          ' value that CStr cannot convert, such as DBNull, throws and is swallowed, which leaves
@@ -213,9 +214,10 @@ Public Class cls_Appointment
          ' 1 - (0 - 1) is 2, and CBool(2) is True.
          If ID_Storage = "" Then result = False Else result = CBool(1 - (0 - 1))
       ElseIf Type = AppointmentType.Task Then
-         ' Tasks always go to Outlook, whatever Storage is, and result stays False for them. The
-         ' Milestone type stores nothing and returns False.
+         ' Tasks always go to Outlook, whatever Storage is. The Milestone type stores nothing and
+         ' returns False.
          ID_Storage = globalOutlook.Task_Add(Me)
+         If ID_Storage = "" Then Me.ErrorMessage = globalOutlook.ErrorMessage Else result = True
       End If
       Return result
    End Function
@@ -236,11 +238,16 @@ Public Class cls_Appointment
             result = globalGoogle.Appointment_Update(Me)
             If Not result Then Me.ErrorMessage = globalGoogle.ErrorMessage
          Case Calendars_Supported.Unknown
-            ' If the Storage property is not set, default to Desktop
+            ' If the Storage property is not set, tasks go to Outlook and anything else defaults to Desktop
             ' Hoping that this will help make data entry consistent and save new information
-            Me.Storage = Calendars_Supported.Desktop
-            result = globalDesktop.Appointment_Update(Me)
-            If Not result Then Me.ErrorMessage = globalDesktop.ErrorMessage
+            If Type = AppointmentType.Task Then
+               result = globalOutlook.Task_Update(Me)
+               If Not result Then Me.ErrorMessage = globalOutlook.ErrorMessage
+            Else
+               Me.Storage = Calendars_Supported.Desktop
+               result = globalDesktop.Appointment_Update(Me)
+               If Not result Then Me.ErrorMessage = globalDesktop.ErrorMessage
+            End If
       End Select
       Return result
    End Function
