@@ -150,7 +150,7 @@ Public Class formImport
 
     Dim strXmlFilename As String
     strXmlFilename = theFilename
-    strXmlFilename = Replace(strXmlFilename, Path.GetExtension(theFilename), ".xml")
+    If Path.GetExtension(theFilename) <> "" Then strXmlFilename = Path.ChangeExtension(theFilename, ".xml")
     Me.Pipeline.Location = strXmlFilename
 
     myFileName = theFilename

@@ -45,7 +45,7 @@ Public Class formMessage_Save
             Else
                 ' Strips the existing extension and any spaces before it, so "report .htm" becomes
                 ' "report.html".
-                Me.txtFile_Name.Text = Me.txtFile_Name.Text.Replace(strExtension, "").Trim
+                Me.txtFile_Name.Text = Me.txtFile_Name.Text.Substring(0, Me.txtFile_Name.Text.Length - strExtension.Length).Trim
                 Me.txtFile_Name.Text += ".html"
             End If
         End If
