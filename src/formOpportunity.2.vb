@@ -98,6 +98,7 @@ Partial Public Class formOpportunity
                     myOppStatus = MyOriginalState
                     SetStatusListFromStatus(MyOriginalState)
                     Me.SetProperties()
+                    frmOpportunityClose.Dispose()
                     Return
 
                 Case Else
@@ -282,6 +283,8 @@ Partial Public Class formOpportunity
                 theMultiField = MultiField6
             Case 7
                 theMultiField = MultiField7
+            Case 8
+                theMultiField = MultiField8
             Case 9
                 theMultiField = MultiField9
             Case 10
