@@ -665,6 +665,7 @@ Partial Public Class formOpportunity
 		
 		
 		If myDialog.ShowDialog = System.Windows.Forms.DialogResult.Cancel Then
+			myDialog.Dispose()
 			SetProperties()
 			Exit Sub
 		End If
