@@ -96,8 +96,8 @@ Partial Public Class formOpportunity
 
         ' The journal entry is written only if the e-mail was created and the user prefers
         ' journaling.
-        If Not bEmailCreated Then Exit Sub
-        If Not globalSettings.Prefers_Journal Then Exit Sub
+        If Not bEmailCreated Then formMessage.Dispose() : Exit Sub
+        If Not globalSettings.Prefers_Journal Then formMessage.Dispose() : Exit Sub
 
         sJournal = myJournalizer.DateTimeStamp(True, globalSettings.DateStampFormat, globalSettings.TimeStampFormat) & " Email sent with the subject " & formMessage.Subject.Text & vbNewLine
 
@@ -157,7 +157,7 @@ Partial Public Class formOpportunity
 
         bTaskCreated = CreateOutLookTask(formTask.Appointment_Start, formTask.Appointment_End, iReminderPeriod, formTask.Subject.Text, formTask.Details.Text, formTask.Include_In_Journal.Checked, H)
 
-        If Not bTaskCreated Then Exit Sub
+        If Not bTaskCreated Then formTask.Dispose() : Exit Sub
 
 
         sJournal = Me.myJournalizer.DateTimeStamp(True, globalSettings.DateStampFormat, globalSettings.TimeStampFormat) & " Task regarding " & formTask.Subject.Text & vbNewLine
@@ -201,7 +201,7 @@ Partial Public Class formOpportunity
 
         bAppointmentCreated = CreateOutlookAppointment(formAppointment.Appointment_Start, formAppointment.Appointment_End, iReminderPeriod, formAppointment.Subject.Text, formAppointment.Place.Text, formAppointment.Details.Text, formAppointment.Include_In_Journal.Checked, H)
 
-        If Not bAppointmentCreated Then Exit Sub
+        If Not bAppointmentCreated Then formAppointment.Dispose() : Exit Sub
 
 
         sJournal = Me.myJournalizer.DateTimeStamp(True, globalSettings.DateStampFormat, globalSettings.TimeStampFormat) & " Appointment regarding " & formAppointment.Subject.Text & vbNewLine
