@@ -26,6 +26,7 @@ Public Class formOptions
     Private Function VerifyArchivePath(ByVal thePath As String) As Boolean
         ' The folder is checked first, so the create step below never runs against a missing
         ' directory.
+        If String.IsNullOrEmpty(thePath) Then Return False
         If IO.Directory.Exists(Path.GetDirectoryName(thePath)) = False Then
             MessageBox.Show( _
                 "The directory " + IO.Path.GetDirectoryName(thePath) + " does not exist. Please check the information, or you can use " & _
@@ -55,7 +56,7 @@ Public Class formOptions
                     End If
                     ' Close releases the stream File.Create opens, leaving an empty file that is
                     ' not held locked.
-                    IO.File.Create(thePath).Close()
+                    If IO.File.Exists(thePath) = False Then IO.File.Create(thePath).Close()
                 Catch ex As Exception
                     MessageBox.Show("Unable to create the file " + thePath, _
                                 "Archive Sales Pipeline...", _
@@ -93,9 +94,9 @@ Public Class formOptions
         ' Called directly because setting the same text again may not raise SelectedIndexChanged.
         ResetDateTimeStamp()
 
-        ' This throws if the stored day does not exist this year. A 29 February start fails in a
-        ' non-leap year.
-        Dim FY_Date As New Date(Today.Year, common.globalSettings.FY_Start_Month, common.globalSettings.FY_Start_Day)
+        ' A stored day past the end of its month this year, such as 29 February in a non-leap
+        ' year, is moved to the last day of that month.
+        Dim FY_Date As New Date(Today.Year, common.globalSettings.FY_Start_Month, Math.Min(common.globalSettings.FY_Start_Day, Date.DaysInMonth(Today.Year, common.globalSettings.FY_Start_Month)))
         ' When the value differs, this raises ValueChanged, which fills FY_Month and
         ' FY_DayOfMonth.
         Me.date_FY_Year.Value = FY_Date
