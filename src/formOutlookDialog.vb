@@ -99,8 +99,11 @@ Public Class formOutlookDialog
         treeOtherFolders.Nodes.Clear()
 
         For theFolder = 1 To globalOutlook.oNS.Folders.Count
-            objSubFolder = globalOutlook.oNS.Folders.Item(theFolder)
-            AddNode(treeOtherFolders, theNode, objSubFolder, False)
+            Try
+                objSubFolder = globalOutlook.oNS.Folders.Item(theFolder)
+                AddNode(treeOtherFolders, theNode, objSubFolder, False)
+            Catch
+            End Try
         Next
 
         Me.Cursor = Cursors.Default
@@ -189,10 +192,15 @@ Public Class formOutlookDialog
             olFolder = globalOutlook.GetFolder(theFolderProfile.EntryID)
             olItems = olFolder.Items
         Catch
+            listOutlookItems.Items.Clear()
+            ShowSelectedItemsCount()
+            ProgressBar1.Visible = False
+            System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Default
             Exit Sub
         End Try
 
         listOutlookItems.Items.Clear()
+        ShowSelectedItemsCount()
         ' Maximum is set one above the item count, and the guard below stops Value from passing
         ' Maximum, because a larger value throws.
         ProgressBar1.Maximum = olItems.Count + 1
@@ -297,6 +305,7 @@ Public Class formOutlookDialog
         Dim theEntryID As String
         Dim newindex As Integer
         Dim theTempFilename As String
+        Dim theTempFiles As New Collection
         ' Temp files written by an earlier confirm are deleted before the arrays are rebuilt, so
         ' they are not left behind once their names are dropped.
         If Not mySavedAsNames Is Nothing Then
@@ -325,11 +334,15 @@ Public Class formOutlookDialog
                     ' GetTempFileName returns a unique name ending in .tmp. Swapping the extension
                     ' gives the saved copy an .xml name.
                     theTempFilename = IO.Path.GetTempFileName
+                    theTempFiles.Add(theTempFilename)
                     theTempFilename = theTempFilename.Replace(".tmp", ".xml")
                     Try
                         olAttach.SaveAsFile(theTempFilename)
                     Catch ex As Exception
-
+                        If File.Exists(theTempFilename) Then
+                            globalSafeDelete(theTempFilename)
+                        End If
+                        Continue For
                     End Try
 
                     ' ReDim Preserve to the current Length grows each array by one slot. Starting
@@ -349,6 +362,11 @@ Public Class formOutlookDialog
 
                 End If
             Next
+        Next
+        For Each theTempFile As String In theTempFiles
+            If File.Exists(theTempFile) Then
+                globalSafeDelete(theTempFile)
+            End If
         Next
         olMail = Nothing
         olAttach = Nothing
@@ -422,7 +440,7 @@ Public Class formOutlookDialog
         newFolder = Nothing
     End Sub
 
-    Private Sub listOutlookItems_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles listOutlookItems.MouseUp
+    Private Sub listOutlookItems_MouseUp(ByVal sender As Object, ByVal e As System.EventArgs) Handles listOutlookItems.MouseUp, listOutlookItems.ItemChecked
         ShowSelectedItemsCount()
     End Sub
 
