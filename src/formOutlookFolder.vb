@@ -9,12 +9,15 @@ Public Class formOutlookFolder
         Dim intFolder As Integer
         Dim rootnode As TreeNode
         Try
-            ' Outlook collections are 1-based. One Try wraps the whole loop, so an error reading a
-            ' store ends it and later stores are not listed.
+            ' Outlook collections are 1-based. Each store is read in its own Try, so an error
+            ' reading one store does not stop later stores from being listed.
             For intFolder = 1 To globalOutlook.oNS.Folders.Count()
-                objSubFolder = globalOutlook.oNS.Folders.Item(intFolder)
-                ' rootnode is never assigned, so each store becomes a top-level node.
-                AddNode(TreeView1, rootnode, objSubFolder)
+                Try
+                    objSubFolder = globalOutlook.oNS.Folders.Item(intFolder)
+                    ' rootnode is never assigned, so each store becomes a top-level node.
+                    AddNode(TreeView1, rootnode, objSubFolder)
+                Catch
+                End Try
             Next intFolder
         Catch
         End Try
