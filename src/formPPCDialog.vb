@@ -201,20 +201,37 @@ Public Class formPPCDialog
         'We will store this information into our myFileNames array
         Dim x As Integer
         Dim strFileName As String
-        For x = 0 To listPPCItems.CheckedItems.Count - 1
-            'Use the directory path as file as a tag
-            myFileNames(x) = listPPCItems.CheckedItems.Item(x).Tag
-            strFileName = Path.GetTempFileName
-            ' Example: a temp path ending in "tmp3F.tmp" becomes "tmp3F.xml", and the device file
-            ' is copied to that .xml path.
-            mySavedAsNames(x) = strFileName.Replace(".tmp", ".xml")
-            'Create a file on the PC
-            myRAPI.CopyFileFromDevice(mySavedAsNames(x), listPPCItems.CheckedItems.Item(x).Tag)
-            ' FileNames ends up holding the name shown in the list. The device path stays in the
-            ' item's Tag, which is the copy source.
-            myFileNames(x) = listPPCItems.CheckedItems.Item(x).Text
-            mySource(x) = "Pocket PC: " & listPPCItems.CheckedItems.Item(x).Text
-        Next
+        Dim myTempNames As New Collection
+        Try
+            For x = 0 To listPPCItems.CheckedItems.Count - 1
+                'Use the directory path as file as a tag
+                myFileNames(x) = listPPCItems.CheckedItems.Item(x).Tag
+                strFileName = Path.GetTempFileName
+                myTempNames.Add(strFileName)
+                ' Example: a temp path ending in "tmp3F.tmp" becomes "tmp3F.xml", and the device file
+                ' is copied to that .xml path.
+                mySavedAsNames(x) = strFileName.Replace(".tmp", ".xml")
+                'Create a file on the PC
+                myRAPI.CopyFileFromDevice(mySavedAsNames(x), listPPCItems.CheckedItems.Item(x).Tag)
+                ' FileNames ends up holding the name shown in the list. The device path stays in the
+                ' item's Tag, which is the copy source.
+                myFileNames(x) = listPPCItems.CheckedItems.Item(x).Text
+                mySource(x) = "Pocket PC: " & listPPCItems.CheckedItems.Item(x).Text
+            Next
+        Catch ex As Exception
+            For Each strSaved As String In mySavedAsNames
+                If Not (strSaved Is Nothing) AndAlso IO.File.Exists(strSaved) Then common.globalSafeDelete(strSaved)
+            Next
+            myFileNames = Nothing
+            mySavedAsNames = Nothing
+            mySource = Nothing
+            MessageBox.Show(ex.Message, Me.Text)
+            Exit Sub
+        Finally
+            For Each strTemp As String In myTempNames
+                common.globalSafeDelete(strTemp)
+            Next
+        End Try
         Me.DialogResult = DialogResult.OK
         Me.Close()
     End Sub
@@ -250,7 +267,7 @@ Public Class formPPCDialog
         ' the device is back.
         AddHandler myRAPI.RAPIDisconnected, New RAPIConnectedHandler(AddressOf DeviceDisconnected)
         Connect()
-        Timer1.Enabled = True
+        Timer1.Enabled = (myRAPI.Connected = False)
         If myRAPI.Connected = False Then Timer1.Start()
     End Sub
 
@@ -274,7 +291,13 @@ Public Class formPPCDialog
                     ListFolders(ppcFolders.Templates)
             End Select
         Catch ex As Exception
-
+            If TypeOf sender Is DevComponents.DotNetBar.ButtonItem Then
+                listPPCItems.Items.Clear()
+                lblDirectory.Text = "No Directory Selected"
+                TXTFileNameBox.Text = ""
+                TXTFileNameBox.Enabled = True
+                btnOpen.Enabled = False
+            End If
         End Try
     End Sub
 
