@@ -30,9 +30,9 @@ Partial Public Class formPipeline
                 ' Each row's Tag is the key into Pipeline.Opportunities.
                 myLocalOpp = CType(Pipeline.Opportunities.Item(myImportingItem.Tag), Opportunity)
                 TheCurrentValue = myLocalOpp.Data(20)
-                ' The same substring test decides whether the value is already present. Items that
-                ' already contain it are counted as ignored rather than updated.
-                If InStr(TheCurrentValue, TheValue) = 0 Then
+                ' A match against the whole "^"-separated entries decides whether the value is
+                ' already present. Items that already contain it are counted as ignored rather than updated.
+                If Array.IndexOf(Split(TheCurrentValue, "^"), TheValue) < 0 Then
                     ' Data(20) holds several values joined by "^". The separator is added only
                     ' when the field is non-empty, so "A" plus "B" gives "A^B" and an empty field
                     ' gives just "B", with no leading caret.
@@ -53,6 +53,7 @@ Partial Public Class formPipeline
         ' The pipeline is marked dirty only when at least one item actually changed.
         If UpdatedItems > 0 Then
             Pipeline.Dirty = True
+            Display()
         End If
         Dim theMessageTop As String = ""
         Select Case UpdatedItems
@@ -277,12 +278,16 @@ Partial Public Class formPipeline
         Else
             myDialog.Text = "Update " & myCount.ToString & " items with a new entry in " & myJournalName
         End If
-        If myDialog.ShowDialog = DialogResult.Cancel Then Exit Sub
+        If myDialog.ShowDialog = DialogResult.Cancel Then
+            myDialog.Dispose()
+            Exit Sub
+        End If
         Dim TheText As String
         TheText = myDialog.html.DocumentText
         ' An empty DocumentText aborts the whole update before any item is touched.
         If TheText.Length = 0 Then
             MessageBox.Show("There is no message to add to " & myJournalName & " in the selected items. Nothing has been updated.", TheTitle, MessageBoxButtons.OK, MessageBoxIcon.Information)
+            myDialog.Dispose()
             Exit Sub
         End If
         ' The date/time stamp is prefixed only when the dialog's checkbox was ticked, using the
