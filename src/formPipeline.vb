@@ -240,6 +240,7 @@ Partial Public Class formPipeline
         Dim myNewMail As formJournalEntry = New formJournalEntry
 
         If myNewMail.ShowDialog = DialogResult.Cancel Then
+            myNewMail.Dispose()
             Exit Sub
         End If
 
@@ -468,78 +469,79 @@ Partial Public Class formPipeline
         Dim foo As Integer
 
         ' Send the message
-        Dim myNewMail As New form_JournalMessage
+        Using myNewMail As New form_JournalMessage
 
-        myNewMail.Is_GroupEmail(UseBcc, UserEMail)
-        ' Cancel aborts with nothing sent or logged. No sends in the foreground, and any other
-        ' result sends in the background.
-        myResponse = myNewMail.ShowDialog(Me)
+            myNewMail.Is_GroupEmail(UseBcc, UserEMail)
+            ' Cancel aborts with nothing sent or logged. No sends in the foreground, and any other
+            ' result sends in the background.
+            myResponse = myNewMail.ShowDialog(Me)
 
-        If myResponse = DialogResult.Cancel Then
-            Exit Sub
-        End If
+            If myResponse = DialogResult.Cancel Then
+                Exit Sub
+            End If
 
-        Dim SendInBackground As Boolean = True
+            Dim SendInBackground As Boolean = True
 
-        If myResponse = DialogResult.No Then
-            SendInBackground = False
-        End If
+            If myResponse = DialogResult.No Then
+                SendInBackground = False
+            End If
 
-        Dim myEmailCreate As Boolean
+            Dim myEmailCreate As Boolean
 
-        ' Delivery
-        If UseBcc Then
-            ' With Bcc the user's own address is the To line and the contacts go in Bcc, so
-            ' recipients do not see each other's addresses.
-            myEmailCreate = common.CreateEmail(globalSettings.UserInfo.Email, "", UserEMail, myNewMail.Subject.Text, myNewMail.Message.Text, myNewMail.html.DocumentHTML, SendInBackground)
-        Else
-            myEmailCreate = common.CreateEmail(UserEMail, "", "", myNewMail.Subject.Text, myNewMail.Message.Text, myNewMail.html.DocumentHTML, SendInBackground)
-        End If
-
-
-        ' Journals are written only when creating the e-mail reports success.
-        If Not myEmailCreate Then
-            Exit Sub
-        End If
-
-        Dim myResponseText As String
-        Dim myContactKey As String
-        Dim myJournalAddress As String
-
-
-        foo = 0
-
-        For Each ListItem In ListView1.SelectedItems
-            myContactKey = CType(ListItem.Tag, String)
-            myLocalOpp = CType(Pipeline.Opportunities(myContactKey), Opportunity)
-            myJournalAddress = myLocalOpp.Data(EmailIndex)
-
-            ' Only opportunities with an address get the journal entry, which matches the rule
-            ' used to build the recipient list.
-            If myJournalAddress.Length > 0 Then
-
-                ' The new entry is put in front of the existing journal text, so the newest entry
-                ' reads first.
-                myLocalOpp.Journal = myNewMail.Journal.Text & vbCrLf & myLocalOpp.Journal
-                myLocalOpp.TimeStamp()
-
-                foo = foo + 1
+            ' Delivery
+            If UseBcc Then
+                ' With Bcc the user's own address is the To line and the contacts go in Bcc, so
+                ' recipients do not see each other's addresses.
+                myEmailCreate = common.CreateEmail(globalSettings.UserInfo.Email, "", UserEMail, myNewMail.Subject.Text, myNewMail.Message.Text, myNewMail.html.DocumentHTML, SendInBackground)
+            Else
+                myEmailCreate = common.CreateEmail(UserEMail, "", "", myNewMail.Subject.Text, myNewMail.Message.Text, myNewMail.html.DocumentHTML, SendInBackground)
             End If
 
 
-        Next
+            ' Journals are written only when creating the e-mail reports success.
+            If Not myEmailCreate Then
+                Exit Sub
+            End If
 
-        If foo > 0 Then
-            Pipeline.Dirty = True
-        End If
+            Dim myResponseText As String
+            Dim myContactKey As String
+            Dim myJournalAddress As String
 
-        If foo = 1 Then
-            myResponseText = "The message was sent to one contact and the journal was updated"
-        Else
-            myResponseText = "The message was sent to " & foo.ToString & " contacts and each journal was updated"
-        End If
 
-        MessageBox.Show(myResponseText, "Send Email With Journal Entry...", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            foo = 0
+
+            For Each ListItem In ListView1.SelectedItems
+                myContactKey = CType(ListItem.Tag, String)
+                myLocalOpp = CType(Pipeline.Opportunities(myContactKey), Opportunity)
+                myJournalAddress = myLocalOpp.Data(EmailIndex)
+
+                ' Only opportunities with an address get the journal entry, which matches the rule
+                ' used to build the recipient list.
+                If myJournalAddress.Length > 0 Then
+
+                    ' The new entry is put in front of the existing journal text, so the newest entry
+                    ' reads first.
+                    myLocalOpp.Journal = myNewMail.Journal.Text & vbCrLf & myLocalOpp.Journal
+                    myLocalOpp.TimeStamp()
+
+                    foo = foo + 1
+                End If
+
+
+            Next
+
+            If foo > 0 Then
+                Pipeline.Dirty = True
+            End If
+
+            If foo = 1 Then
+                myResponseText = "The message was sent to one contact and the journal was updated"
+            Else
+                myResponseText = "The message was sent to " & foo.ToString & " contacts and each journal was updated"
+            End If
+
+            MessageBox.Show(myResponseText, "Send Email With Journal Entry...", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End Using
 
     End Sub
 
