@@ -67,23 +67,34 @@ Public Class form_Appointment
             Dim text As String = cboReminder.Text
             Dim newphrase As String
             Dim phrase As String
+            Dim total As TimeSpan
             Try
-                ' Only digits, comma and period are kept, so "0.5 days" gives 0.5 and then
-                ' FromDays(0.5), which is 12 hours.
-                For index As Integer = 1 To Len(text)
-                    phrase = Mid(text, index, 1)
-                    If InStr("0123456789,.", phrase, CompareMethod.Text) > 0 Then
-                        newphrase = newphrase & phrase
+                ' Each part between ", " separators is read on its own and the parts are added.
+                For Each part As String In text.Split(New String() {", "}, StringSplitOptions.None)
+                    newphrase = ""
+                    ' Only digits, comma and period are kept, so "0.5 days" gives 0.5 and then
+                    ' FromDays(0.5), which is 12 hours.
+                    For index As Integer = 1 To Len(part)
+                        phrase = Mid(part, index, 1)
+                        If InStr("0123456789,.", phrase, CompareMethod.Text) > 0 Then
+                            newphrase = newphrase & phrase
+                        End If
+                    Next
+                    If Not IsNumeric(newphrase) Then Exit Property
+                    Dim value As Double = newphrase
+                    ' Unit words are matched case-sensitively, in the order minute, hour, day, week.
+                    ' "2 weeks" gives 14 days.
+                    If InStr(part, "minute", CompareMethod.Binary) > 0 Then
+                        total = total.Add(TimeSpan.FromMinutes(value))
+                    ElseIf InStr(part, "hour", CompareMethod.Binary) > 0 Then
+                        total = total.Add(TimeSpan.FromHours(value))
+                    ElseIf InStr(part, "day", CompareMethod.Binary) > 0 Then
+                        total = total.Add(TimeSpan.FromDays(value))
+                    ElseIf InStr(part, "week", CompareMethod.Binary) > 0 Then
+                        total = total.Add(TimeSpan.FromDays(value * 7))
                     End If
                 Next
-                If Not IsNumeric(newphrase) Then Exit Property
-                Dim value As Double = newphrase
-                ' Unit words are matched case-sensitively, in the order minute, hour, day, week.
-                ' "2 weeks" gives 14 days.
-                If InStr(text, "minute", CompareMethod.Binary) > 0 Then Return TimeSpan.FromMinutes(value)
-                If InStr(text, "hour", CompareMethod.Binary) > 0 Then Return TimeSpan.FromHours(value)
-                If InStr(text, "day", CompareMethod.Binary) > 0 Then Return TimeSpan.FromDays(value)
-                If InStr(text, "week", CompareMethod.Binary) > 0 Then Return TimeSpan.FromDays(value * 7)
+                Return total
             Catch
             End Try
         End Get
@@ -494,8 +505,8 @@ Public Class form_Appointment
         ''If a whole number of seconds
         If whole_seconds Then
             If time_span.Seconds > 0 Then
-                If time_span.Seconds = 1 Then result = result.Replace("seconds", "second")
                 result = result & ", " & time_span.Seconds.ToString & " seconds"
+                If time_span.Seconds = 1 Then result = result.Replace("seconds", "second")
             End If
         Else
             'Include partial seconds
@@ -576,6 +587,7 @@ Public Class form_Appointment
             End If
 
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
         End Try
         myOpportunity = Nothing
     End Sub
@@ -607,9 +619,9 @@ Public Class form_Appointment
 
     Private Sub end_Date_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles end_Date.ValueChanged
         Dim days As TimeSpan = end_Date.Value.Date.Subtract(start_Date.Value.Date)
-        ' Only a later end date updates the gap. Setting the end to the same day leaves the
-        ' previous gap in place.
-        If days.TotalMinutes > 0 Then myGap = end_Date.Value.Date.Subtract(start_Date.Value.Date)
+        ' A same or later end date updates the gap. Setting the end to the same day sets the
+        ' gap to zero.
+        If days.TotalMinutes >= 0 Then myGap = end_Date.Value.Date.Subtract(start_Date.Value.Date)
     End Sub
 
     Private Sub Mileage_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Mileage.KeyPress
