@@ -27,7 +27,7 @@ Partial Public Class form_Content_Manager
         ' filled.
         Try
             ' The store is per user and per domain, so other users see their own snippet list.
-            Dim MyIsoStore As IsolatedStorageFile = _
+            Using MyIsoStore As IsolatedStorageFile = _
                 IsolatedStorageFile.GetUserStoreForDomain()
             ' Files are listed without their ".content" extension, so "Welcome.content" shows as
             ' "Welcome". The other routines append the extension again, so a listed name
@@ -39,6 +39,7 @@ Partial Public Class form_Content_Manager
                 list_Content.Items.Add( _
                 System.IO.Path.GetFileNameWithoutExtension(item))
             Next
+            End Using
         Catch ex As Exception
             'Catching any exception
         End Try
@@ -50,10 +51,10 @@ Partial Public Class form_Content_Manager
         Dim rc As Boolean = True
         Dim filename = Filename_No_Extension & ".content"
         Try
-            Dim MyIsoStore As IsolatedStorageFile = _
+            Using MyIsoStore As IsolatedStorageFile = _
                 IsolatedStorageFile.GetUserStoreForDomain()
             MyIsoStore.DeleteFile(filename)
-            MyIsoStore = Nothing
+            End Using
         Catch ex As Exception
             rc = False
         End Try
@@ -74,6 +75,7 @@ Partial Public Class form_Content_Manager
                 MyIsoStore.DeleteFile(filename)
             End If
         Catch ex As Exception
+            MyIsoStore.Close()
             Return False
         End Try
         ' SAVE TO FILE
@@ -89,7 +91,8 @@ Partial Public Class form_Content_Manager
         Finally
             ' Close flushes the written HTML and closes the isolated storage stream. Without it
             ' the file can be left empty or locked.
-            sw.Close()
+            If sw IsNot Nothing Then sw.Close()
+            MyIsoStore.Close()
         End Try
         Return rc
     End Function
@@ -120,6 +123,7 @@ Partial Public Class form_Content_Manager
         Catch ex As Exception
             retval = ""
         End Try
+        MyIsoStore.Close()
         Return retval
     End Function
 #End Region
