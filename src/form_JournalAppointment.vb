@@ -125,8 +125,12 @@ Public Class form_JournalAppointment
         ' The start list must be filled before its text is set. Set_Possible_End_Times then
         ' refills cboEnd and copies the start time into it.
         Fill_Time_List(cboStart, 0)
+        Dim load_time As Date = Now
+        If load_time.Hour = 23 AndAlso load_time.Minute > 30 AndAlso start_Date.Value.Date = load_time.Date Then
+            start_Date.Value = start_Date.Value.AddDays(1)
+        End If
         end_Date.MinDate = start_Date.Value.Date
-        cboStart.Text = TimeString_Rounded(Now)
+        cboStart.Text = TimeString_Rounded(load_time)
         cboEnd.Text = cboStart.Text
         Set_Possible_End_Times()
     End Sub
@@ -187,15 +191,18 @@ Public Class form_JournalAppointment
         Dim timediff As TimeSpan, tod As String, start_tod As String
 
         lblDuration.Text = ""
-        start_tod = start_Date.Value.ToShortDateString + " " + cboStart.Text
-        Dim start_date_time As Date = CDate(start_tod)
-        tod = end_Date.Value.ToShortDateString + " " + cboEnd.Text
-        Dim end_date_time As Date = CDate(tod)
-        timediff = end_date_time.Subtract(start_date_time)
-        lblDuration.Text = FormatTimeSpan(timediff).Trim
-        ' An end before the start makes every part negative, so nothing is appended and the label
-        ' shows "0 minutes".
-        If lblDuration.Text.Length = 0 Then lblDuration.Text = "0 minutes"
+        Try
+            start_tod = start_Date.Value.ToShortDateString + " " + cboStart.Text
+            Dim start_date_time As Date = CDate(start_tod)
+            tod = end_Date.Value.ToShortDateString + " " + cboEnd.Text
+            Dim end_date_time As Date = CDate(tod)
+            timediff = end_date_time.Subtract(start_date_time)
+            lblDuration.Text = FormatTimeSpan(timediff).Trim
+            ' An end before the start makes every part negative, so nothing is appended and the label
+            ' shows "0 minutes".
+            If lblDuration.Text.Length = 0 Then lblDuration.Text = "0 minutes"
+        Catch ex As Exception
+        End Try
 
     End Sub
 
