@@ -94,7 +94,7 @@ Public Class form_JournalMessage
         If (iData.GetDataPresent(DataFormats.Html)) Then
 
             ' Paste the data
-            html.DocumentHTML = iData.GetData(DataFormats.Text)
+            html.DocumentHTML = iData.GetData(DataFormats.Html)
 
         ElseIf (iData.GetDataPresent(DataFormats.Text)) Then
 
@@ -219,7 +219,10 @@ Public Class form_JournalMessage
         Addr_List.txt_Email.Text = common.globalSettings.UserInfo.Email
 
         ' Show the form...
-        If Addr_List.ShowDialog() <> DialogResult.OK Then Exit Sub
+        If Addr_List.ShowDialog() <> DialogResult.OK Then
+            Addr_List.Dispose()
+            Exit Sub
+        End If
 
         ' Pull out the address...
         Dim address As String
