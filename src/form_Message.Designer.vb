@@ -87,7 +87,7 @@ Partial Class form_Message
         '
         Me.Bar1.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.Bar1.Images = Me.ImageList1
-        Me.Bar1.Items.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.btn_Preview, Me.rbtn_Send_Via_Outlook, Me.btn_Signature, Me.btn_Create_Send, Me.btnCancel, Me.rbtn_Send_Via_Outlook})
+        Me.Bar1.Items.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.btn_Preview, Me.rbtn_Send_Via_Outlook, Me.btn_Signature, Me.btn_Create_Send, Me.btnCancel})
         Me.Bar1.Location = New System.Drawing.Point(0, 448)
         Me.Bar1.Name = "Bar1"
         Me.Bar1.Size = New System.Drawing.Size(666, 32)
