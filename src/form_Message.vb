@@ -112,6 +112,7 @@ Public Class form_Message
             myContent = ""
 
         End Try
+        myMessages.Close()
 
         Return myContent
 
@@ -126,6 +127,7 @@ Public Class form_Message
             Dim Contents As System.IO.IsolatedStorage.IsolatedStorageFile
             Contents = System.IO.IsolatedStorage.IsolatedStorageFile.GetUserStoreForDomain
             ContentFiles = Contents.GetFileNames("*.content")
+            Contents.Close()
 
         Catch ex As Exception
         End Try
@@ -244,7 +246,10 @@ Public Class form_Message
 
         result = alerts.ShowDialog()
 
-        If Not result = Windows.Forms.DialogResult.OK Then Exit Sub
+        If Not result = Windows.Forms.DialogResult.OK Then
+            alerts.Dispose()
+            Exit Sub
+        End If
 
         Email_Addr_Value = alerts.txt_Email.Text
         alerts.Dispose()
