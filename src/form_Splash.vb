@@ -66,6 +66,10 @@ Public Class form_Splash
     End Sub
 
     Private Sub fadingin(ByVal state As Object)
+        If Me.InvokeRequired Then
+            Me.BeginInvoke(New Threading.TimerCallback(AddressOf fadingin), New Object() {state})
+            Exit Sub
+        End If
         'does all the fadein biz, could be more optimized
         If fadeinvalue > 1 Then
             If Not fadeintimer Is Nothing Then fadeintimer.Dispose()
@@ -75,6 +79,10 @@ Public Class form_Splash
     End Sub
 
     Private Sub fadingout(ByVal state As Object)
+        If Me.InvokeRequired Then
+            Me.BeginInvoke(New Threading.TimerCallback(AddressOf fadingout), New Object() {state})
+            Exit Sub
+        End If
         'does all the fadeout biz, could be more optimized
         fadeoutvalue = fadeoutvalue - fadestep
         ' Starting at 1 with a step of 0.05, this is reached on the 25th tick.
