@@ -88,9 +88,11 @@ Public Class form_Task
             dateReminder.Value = Task.ReminderDate.Date
             cboReminder.Text = TimeString_Rounded(Task.ReminderDate)
         Else
-            dateReminder.Value = Today()
+            dateReminder.Value = If(Date.Now.Hour = 23 AndAlso Date.Now.Minute > 30, Today.AddDays(1), Today())
             cboReminder.Text = TimeString_Rounded(Date.Now)
         End If
+        start_Date.Value = Task.Start
+        end_Date.Value = Task.EndTime
 
         myID_Descriptions = Task.ID_Item_Descriptions
         myID_Items = Task.ID_Item_Keys
@@ -114,9 +116,9 @@ Public Class form_Task
             If IsDate(thisdatetime) Then Return CDate(thisdatetime) Else Return start_Date.Value
         End Get
         Set(newTime As Date)
-            ' newTime.Date has a time of 00:00, so the combo always gets the 00:30 slot.
+            ' The combo gets newTime's time rounded to a half-hour slot.
             dateReminder.Value = newTime.Date
-            cboReminder.Text = TimeString_Rounded(newTime.Date)
+            cboReminder.Text = TimeString_Rounded(newTime)
         End Set
     End Property
 
@@ -256,8 +258,8 @@ Public Class form_Task
 
         If whole_seconds Then
             If time_span.Seconds > 0 Then
-                If time_span.Seconds = 1 Then output = output.Replace("seconds", "second")
                 output &= ", " & time_span.Seconds.ToString & " seconds"
+                If time_span.Seconds = 1 Then output = output.Replace("seconds", "second")
             End If
         Else
             ' With whole_seconds False the seconds part is always appended, even when it is 0.
@@ -321,6 +323,7 @@ Public Class form_Task
                 linkedItem = globalOpportunity.Opportunity
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
         End Try
         linkedItem = Nothing
     End Sub
@@ -332,6 +335,8 @@ Public Class form_Task
     Private Sub start_Date_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles start_Date.ValueChanged
         ' Moves the due date and reminder forward when the new start passes them. MinDate is set
         ' to the start's day so neither picker can be moved back before it.
+        If end_Date.MinDate > start_Date.Value.Date Then end_Date.MinDate = start_Date.Value.Date
+        If dateReminder.MinDate > start_Date.Value.Date Then dateReminder.MinDate = start_Date.Value.Date
         If end_Date.Value < start_Date.Value Then
             end_Date.MinDate = start_Date.Value.Date
             end_Date.Value = start_Date.Value
