@@ -108,13 +108,13 @@ Public Class ActionTests
                 Dim w As formPipeline = NewPipelineWindow("One", "Two", "Three")
                 Dim day As Func(Of Integer, String) = Function(n) Format(Today.AddDays(-n), "yyyy-MM-dd")
                 CType(w.Pipeline.Opportunities(1), Opportunity).Journal = day(1) & " : Called" & vbCrLf & day(9) & " : Met" & vbCrLf
-                CType(w.Pipeline.Opportunities(2), Opportunity).Journal = day(5) & " : Mailed" & vbCrLf
+                CType(w.Pipeline.Opportunities(2), Opportunity).Journal = day(5) & " : Mailed" & vbCrLf & day(7) & ": Sent" & vbCrLf
                 CType(w.Pipeline.Opportunities(2), Opportunity).Journal_Add_Entry("Demo given", True)
                 CType(w.Pipeline.Opportunities(3), Opportunity).Journal = day(3) & " : Called" & vbCrLf
                 SelectInList(w, "One", "Two")
                 AnswerMessage(DialogResult.OK)
                 Main.rbtn_Action_Timeline.RaiseClick()
-                Assert.Contains(day(9) & "  One" & vbNewLine & day(5) & "  Two" & vbNewLine & day(1) & "  One" & vbNewLine & day(0) & "  Two", LastMessage)
+                Assert.Contains(day(9) & "  One" & vbNewLine & day(7) & "  Two" & vbNewLine & day(5) & "  Two" & vbNewLine & day(1) & "  One" & vbNewLine & day(0) & "  Two", LastMessage)
                 Assert.DoesNotContain("Three", LastMessage)
                 Done(w)
             End Sub)
@@ -232,13 +232,24 @@ Public Class ActionTests
     <Fact>
     Public Sub The_options_keep_the_user_and_the_summary_shows_the_dashboard()
         Run(Sub()
-                Dim w As formPipeline = NewPipelineWindow("One")
+                Dim w As formPipeline = NewPipelineWindow("One", "Two")
+                CType(w.Pipeline.Opportunities(1), Opportunity).State = Opportunity.OpportunityState.Won
+                Dim archive As String = TempFile("")
+                IO.File.WriteAllText(archive & ".xml", "<keep/>")
+                ' A fiscal year stored as starting 29 February opens in any year.
+                common.globalSettings.FY_Start_Month = 2
+                common.globalSettings.FY_Start_Day = 29
                 Answer(Of formOptions)(Sub(f)
+                                           ' An archive named .txt becomes the .xml beside it, which is kept as it is.
+                                           AnswerMessage(DialogResult.Yes)
+                                           f.txtHistoryFileName.Text = archive & ".txt"
+                                           Raise(f.txtHistoryFileName, "OnLeave", EventArgs.Empty)
                                            f.MultiField1.Text = "Pat"
                                            f.btnSave.RaiseClick()
                                        End Sub)
                 Main.rbtn_Tools_Config_Options.RaiseClick()
                 Assert.Equal("Pat", common.globalSettings.UserInfo(1))
+                Assert.Equal("<keep/>", IO.File.ReadAllText(archive & ".xml"))
                 Dim shown As Boolean = Main.barMgr.Bars("dockDashboard").Visible
                 Main.rbtn_Tools_Config_ShowDashboard.RaiseClick()
                 Assert.NotEqual(shown, Main.barMgr.Bars("dockDashboard").Visible)
@@ -246,6 +257,10 @@ Public Class ActionTests
                     Assert.True(list.Width > 0 AndAlso list.Bottom <= list.Parent.Height)
                 Next
                 Main.rbtn_Tools_Config_ShowDashboard.RaiseClick()
+                ' The Won list's summary counts the won deal only.
+                AnswerMessage(DialogResult.OK)
+                Main.barMgr.Bars("dockDashboard").Items("cmnuWon").RaiseClick()
+                Assert.Contains(", 1 opportunity,", LastMessage)
                 Done(w)
             End Sub)
     End Sub

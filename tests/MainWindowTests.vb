@@ -73,17 +73,18 @@ Public Class MainWindowTests
     Public Sub Export_writes_a_csv_line_for_each_opportunity_with_the_columns_of_the_header()
         Dim file As String = TempFile(".csv")
         Run(Sub()
-                Dim w As formPipeline = NewPipelineWindow("One", "Acme, phase 2")
+                Dim w As formPipeline = NewPipelineWindow("One", "Acme, phase 2", "Acme ""big"", phase 3")
                 AnswerMessage(DialogResult.OK)
                 Assert.True(Main.PipelineSave(True, file, False), LastMessage)
                 w.Pipeline.Dirty = False
                 w.Close()
             End Sub)
         Dim lines() As String = IO.File.ReadAllLines(file)
-        Assert.Equal(3, lines.Length)
+        Assert.Equal(4, lines.Length)
         ' A quoted field counts as one column, whatever commas it holds.
         Dim columns As Func(Of String, Integer) = Function(line) Text.RegularExpressions.Regex.Replace(line, """[^""]*""", "").Split(","c).Length
         Assert.Contains("""Acme, phase 2""", lines(2))
+        Assert.Contains("""Acme """"big"""", phase 3""", lines(3))
         Assert.Equal(columns(lines(0)), columns(lines(2)))
     End Sub
 

@@ -29,6 +29,11 @@ Public Class SettingsAndMendsTests
     Public Sub Mail_merge_puts_the_labels_and_one_line_per_selected_opportunity_on_the_clipboard()
         Run(Sub()
                 Dim w As formPipeline = NewPipelineWindow("Acme deal", "Globex deal", "Initech deal")
+                ' Each line has its own contact's names and its own address, street 2 included.
+                Dim acme As Opportunity = CType(w.Pipeline.Opportunities(1), Opportunity)
+                acme.Data(common.globalLabels.ContactIndex) = "Jo Jones"
+                acme.Data(common.globalLabels.AddressIndex) = "1 Main St" & vbCrLf & "Suite 5" & vbCrLf & "Springfield, IL 62704"
+                CType(w.Pipeline.Opportunities(3), Opportunity).Data(common.globalLabels.AddressIndex) = "2 Elm St" & vbCrLf & "Dover, DE 19901"
                 w.ListView1.Items(0).Selected = True
                 w.ListView1.Items(2).Selected = True
                 Answer(Of formJournalEntry)(Sub(f) f.DialogResult = DialogResult.OK)
@@ -36,6 +41,8 @@ Public Class SettingsAndMendsTests
                 Dim lines() As String = Split(Clipboard.GetText, vbCrLf)
                 Assert.Equal(3, lines.Length)
                 Assert.Equal(New Opportunity().Mailmerge_Contact_Labels(","), lines(0))
+                Assert.StartsWith("Jo,Jones,1 Main St,Suite 5,", lines(1))
+                Assert.StartsWith(",,2 Elm St,,", lines(2))
                 w.Pipeline.Dirty = False
                 w.Close()
             End Sub)
