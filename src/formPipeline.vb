@@ -466,7 +466,7 @@ Partial Public Class formPipeline
 
         Dim myResponse As DialogResult
         ' Counts the journals updated, and drives both Dirty and the wording of the final message.
-        Dim foo As Integer
+        Dim myJournalCount As Integer
 
         ' Send the message
         Using myNewMail As New form_JournalMessage
@@ -508,7 +508,7 @@ Partial Public Class formPipeline
             Dim myJournalAddress As String
 
 
-            foo = 0
+            myJournalCount = 0
 
             For Each ListItem In ListView1.SelectedItems
                 myContactKey = CType(ListItem.Tag, String)
@@ -524,20 +524,20 @@ Partial Public Class formPipeline
                     myLocalOpp.Journal = myNewMail.Journal.Text & vbCrLf & myLocalOpp.Journal
                     myLocalOpp.TimeStamp()
 
-                    foo = foo + 1
+                    myJournalCount = myJournalCount + 1
                 End If
 
 
             Next
 
-            If foo > 0 Then
+            If myJournalCount > 0 Then
                 Pipeline.Dirty = True
             End If
 
-            If foo = 1 Then
+            If myJournalCount = 1 Then
                 myResponseText = "The message was sent to one contact and the journal was updated"
             Else
-                myResponseText = "The message was sent to " & foo.ToString & " contacts and each journal was updated"
+                myResponseText = "The message was sent to " & myJournalCount.ToString & " contacts and each journal was updated"
             End If
 
             MessageBox.Show(myResponseText, "Send Email With Journal Entry...", MessageBoxButtons.OK, MessageBoxIcon.Information)
