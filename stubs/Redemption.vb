@@ -182,8 +182,6 @@ Namespace Redemption
         End Property
     End Class
 
-    ''' <summary>The SafeMailItem that CreateObject makes under the ProgId "SafeMailItem" as well.</summary>
-    <Runtime.InteropServices.ProgId("SafeMailItem")> Public Class SafeMailItemProgId : Inherits SafeMailItem : End Class
 
     Public Class SafeAppointmentItem
         Inherits SafeItem
