@@ -208,8 +208,7 @@ Public Class clsOutlook
             ' The Redemption wrapper sends through the Outlook item so the send does not trigger
             ' the Outlook security prompt.
             oMsg = CreateObject("Redemption.SafeMailItem")
-            ' 0 is olMailItem.
-            oMail = oApp.CreateItem(0)
+            oMail = oApp.CreateItem(olMailItem)
             oMsg.Item = oMail
             oMsg.Recipients.Add(theAddress)
             ' Recipients are resolved before Send so the address is checked against the address

@@ -87,7 +87,7 @@ Public Class formOutlookDialog
 
         treeInbox.Nodes.Clear()
 
-        objSubFolder = globalOutlook.oNS.GetDefaultFolder(6)
+        objSubFolder = globalOutlook.oNS.GetDefaultFolder(OlDefaultFolders.olFolderInbox)
 
         AddNode(treeInbox, Nothing, objSubFolder, True)
     End Sub
