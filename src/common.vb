@@ -1,602 +1,1210 @@
-Option Strict On
-Option Explicit On 
+Imports System.IO
+Imports Redemption
+Imports Microsoft.Win32
 
-Imports System.Web
-Imports System.Security.Cryptography
-Imports System.Threading.Timer
+#Region " Module common "
+Module common
+    Friend globalPipeline As New Pipeline
+    Friend globalClipboard As New Pipeline
+    ''' <summary>
+    ''' The path is fixed when the module is first used and points to the folder of the executable.
+    ''' </summary>
+    Friend globalHelpFile As String = Application.StartupPath() & "\DesktopSalesManager.chm"
+    ''' <summary>
+    ''' Personal is the user's Documents folder.
+    ''' </summary>
+    Friend globalPipelinePath As String = Environment.GetFolderPath(Environment.SpecialFolder.Personal)
+    Friend globalTemplatePath As String = Application.StartupPath
 
-Imports System.Collections.Specialized
+#Region " Constants "
 
-Public Class cls_Appointment
-   Friend Type As AppointmentType
-   Friend AllDayEvent As Boolean = False 'True if the current event is an all-day event. Read/write. 
-   ''' <summary>
-   ''' Add treats an empty ID_Storage as a failed save.
-   ''' </summary>
-   Friend ID_Storage As String = "" 'Desktop " DB ID, Google ID or Outlook ID" or the MOST recent
-   Friend ID_Parent_Appointment As String 'If this is a recurring appintment, this field holds the "Master" Appt's ID
-   Friend ID_Item_Keys As StringCollection = New StringCollection
-   Friend ID_Item_Descriptions As StringCollection = New StringCollection
-   Friend ID As String 'Desktop Sales manager ID
-   Friend Body As String = "" ' The main body of text associated with the item.
-   Friend CreationTime As Date 'Date and time the item was created.
-   Friend Duration As Long 'Duration (in minutes) of the appointment. Read/write. 
-   Friend DueBy As Date 'Tasks only - specifies the date by which this task must be completed. Read/write
-   Friend EndTime As Date 'Date and time that the appointment ends. 
-   Friend ReminderDate As Date
-   Friend Importance As olImportance 'Enumeration | 0 = Low importance RW 
-   Friend LastModificationTime As Date 'Date and time that the item was last modified in the store.
-   Friend Location As String ' The location of the appointment or meeting. Read/write.
-   Friend Mileage As Double ' Mileage for this appointment
-   Friend Progress As Double = 0 'Tasks only - a value between 0 and 1, in increments of 0.25, which indicates the task progress made to date. Read/write.
-   Friend ReminderMinutesBeforeStart As Long 'The number of minutes before the start of the appointment or task that the reminder is to be triggered. 
-   Friend ReminderSet As Boolean 'True if a reminder is to be sent to the user. Read/write. 
-   Friend Start As Date 'Date and time the appointment or task begins. Read/write. 
-   Friend Subject As String 'The subject of the associated AppointmentItem. Subject property is also used as the display name for the item in the Microsoft Outlook UI. Read/write. 
-   Friend Storage As Calendars_Supported  'Where it was most recently stored - Google, Outlook, SQL_Compact
-   Friend ID_Timeline As Integer
-   Friend ErrorMessage As String = ""
-   Friend Milestone As AppointmentMilestone = AppointmentMilestone.None
-   ' Recurrence
-   Friend IsRecurring As Boolean
-   Friend IsNewRecurrence As Boolean
-   Friend IsChild As Boolean
-   Friend Recurrence As cls_Recurrence = New cls_Recurrence
-   'Outlook Categories & User Defined Properties
-   Private Structure UserProperty
-      Friend Name As String
-      Friend Value As String
-      Friend Index As Long 'Collection index
-   End Structure
-   Friend Const UserProperty_Name As String = "Desktop Sales Manager Items"
-   Public Enum AppointmentType
-      Task
-      Appointment
-      Milestone
-   End Enum
-   Public ReadOnly Property Has_Links As Boolean
-      Get
-         Dim result As Boolean = False
-         If Me.ID_Item_Keys.Count > 0 Then result = True
-         Return result
-      End Get
-   End Property
-   Public Property Is_Task() As Boolean
-      Get
-         Dim result As Boolean = False
-         If Me.Type = AppointmentType.Task Then result = True
-         Return result
-      End Get
-      Set(ByVal value As Boolean)
-         If value Then
-            Me.Type = AppointmentType.Task
-            Me.AllDayEvent = False
-         End If
-      End Set
-   End Property
-   Public Property Importance_String() As String
-      Get
-         ' Any other value falls through and returns Nothing.
-         Select Case Me.Importance
-            Case olImportance.olImportanceHigh
-               Return "High"
-            Case olImportance.olImportanceLow
-               Return "Low"
-            Case olImportance.olImportanceNormal
-               Return "Normal"
-         End Select
-      End Get
-      Set(ByVal Value As String)
-         ' Matching ignores case. An unrecognised string leaves Importance unchanged, and Nothing
-         ' throws.
-         Dim temp As String = Value.ToLower
-         If temp = "olimportancehigh" OrElse temp = "high" Then
-            Me.Importance = olImportance.olImportanceHigh
-         ElseIf temp = "olimportancenormal" OrElse temp = "normal" Then
-            Me.Importance = olImportance.olImportanceNormal
-         ElseIf temp = "olimportancelow" OrElse temp = "low" Then
-            Me.Importance = olImportance.olImportanceLow
-         End If
-      End Set
-   End Property
-   Friend Function Is_Linked_To(ByVal Item_Key As String) As Boolean
-      Dim result As Boolean = False
-      Dim temp As String
-      For Each temp In Me.ID_Item_Keys
-         ' Keys are matched exactly and are case-sensitive.
-         If Item_Key = temp Then result = True
-      Next
-      Return result
-   End Function
-   Friend Sub ID_Item_Keys_FromString(ByVal theString As Object)
-      'The linked item will be added to the Item_Key collection, and a placeholder will be added
-      'to the descriptions collection. When an Items collection is support, the descriptions will be populated
-      Me.ID_Item_Keys = New StringCollection
-      Me.ID_Item_Descriptions = New StringCollection
-      Try
-         ' Empty segments are skipped, so an empty string or doubled separators add no links. A
-         ' value that CStr cannot convert, such as DBNull, throws and is swallowed, which leaves
-         ' no links.
-         Dim segments() As String = Split(CStr(theString), delim)
-         Dim index As Integer
-         For index = 0 To segments.Length - 1
-            If segments(index).Length > 0 Then
-               Me.ID_Item_Keys.Add(segments(index))
-               ' One placeholder description is added for each key kept.
-               Me.ID_Item_Descriptions.Add("Linked item is not available")
-            End If
-         Next
-      Catch
-      End Try
-   End Sub
+#Region " Commbox "
+    Friend Const globalDatafields As Integer = 20
+    Friend Const globalSpecialFields As Integer = 60
+    ''' <summary>
+    ''' The field that names an opportunity in lists and navigator nodes.
+    ''' </summary>
+    Friend Const NameField As Integer = 1
 
-   Friend Function Description() As String
-      '"Description" is built from the :Subject, Linked records and any (Event)Body text
-      Dim result As String = Subject
-      Dim singleLink As String
-      Dim temp As String = ""
-      For Each singleLink In Me.ID_Item_Descriptions
-         If singleLink.Length > 0 Then
-            temp &= singleLink & ", "
-         End If
-      Next
-      ' This drops the final ", ". Descriptions A and B give "Subject (A, B)".
-      If temp.Length > 2 Then temp = Left(temp, (temp.Length - 2))
-      If temp.Length > 0 Then result &= " (" & temp & ")"
-      result = result
-      ' An empty Body that is not Nothing still adds two line breaks.
-      If Not IsNothing(Body) Then result &= vbNewLine & Body & vbNewLine
-      Return result
-   End Function
-   ''' <summary>
-   ''' Build a single string to be stored in the database...
-   ''' </summary>
-   Friend Function ID_Item_Keys_ToString() As String
-      Dim result As String = ""
-      Dim singleLink As String
-      For Each singleLink In Me.ID_Item_Keys
-         result &= singleLink & delim
-      Next
-      ' This trims one character, so it removes the trailing separator only while delim is a
-      ' single character.
-      If result.Length > 0 Then result = Left(result, (result.Length - 1))
-      Return result
-   End Function
-   ''' <summary>
-   ''' Only the Desktop branch copies an error message back.
-   ''' </summary>
-   Public Function Delete() As Boolean
-      Dim result As Boolean = False
-      Me.ErrorMessage = ""
-      Select Case Me.Storage
-         Case Calendars_Supported.Desktop
-            result = globalDesktop.Appointment_Delete(Me.ID_Storage)
-            Me.ErrorMessage = globalDesktop.ErrorMessage
-         Case Calendars_Supported.Google
-            result = globalGoogle.Appointment_Delete(Me.ID_Storage)
-         Case Calendars_Supported.Outlook
-            result = globalOutlook.Appointment_Delete(Me.ID_Storage)
-         Case Calendars_Supported.Unknown
-            result = False
-            Me.ErrorMessage = "Internal error - this item does not have a storage location like Google, Outlook or Desktop Sales Manager..."
-      End Select
-      Return result
-   End Function
-   Public Sub Display()
+#End Region
 
-   End Sub
-   Public Sub Move()
+#Region " Watched value True/False strings "
+    Friend Const globalWatchedTrueString As String = "Watched"
+    Friend Const globalWatchedFalseString As String = "Not Watched"
+#End Region
 
-   End Sub
-   Public Sub Print()
+#Region " Warning for no internet "
+    Friend Const InternetWarning As String = "Unable to connect to through the Internet. A security program - like a personal or corporate firewall - may be preventing access."
+#End Region
 
-   End Sub
-   Public Function Add() As Boolean
-      Dim result As Boolean
-      ErrorMessage = ""
-      If Type = AppointmentType.Appointment Then
-         Select Case Me.Storage
-            Case Calendars_Supported.Outlook
-               ID_Storage = globalOutlook.Appointment_Add(Me)
-               If ID_Storage = "" Then Me.ErrorMessage = globalOutlook.ErrorMessage
-            Case Calendars_Supported.Google
-               ID_Storage = globalGoogle.Appointment_Add(Me)
-               If ID_Storage = "" Then Me.ErrorMessage = globalGoogle.ErrorMessage
-            Case Calendars_Supported.Desktop
-               ID_Storage = globalDesktop.Appointment_Add(Me)
-               If ID_Storage = "" Then Me.ErrorMessage = globalDesktop.ErrorMessage
-            Case Calendars_Supported.Unknown
-               ' Storage is changed to Desktop as a side effect, before saving.
-               Me.Storage = Calendars_Supported.Desktop
-               ID_Storage = globalDesktop.Appointment_Add(Me)
-               If ID_Storage = "" Then Me.ErrorMessage = globalDesktop.ErrorMessage
-         End Select
-         ' 1 - (0 - 1) is 2, and CBool(2) is True.
-         If ID_Storage = "" Then result = False Else result = CBool(1 - (0 - 1))
-      ElseIf Type = AppointmentType.Task Then
-         ' Tasks always go to Outlook, whatever Storage is. The Milestone type stores nothing and
-         ' returns False.
-         ID_Storage = globalOutlook.Task_Add(Me)
-         If ID_Storage = "" Then Me.ErrorMessage = globalOutlook.ErrorMessage Else result = True
-      End If
-      Return result
-   End Function
-   ''' <summary>
-   ''' ErrorMessage is not cleared first, so a successful update leaves any earlier message in
-   ''' place.
-   ''' </summary>
-   Public Function Update() As Boolean
-      Dim result As Boolean = True
-      Select Case Storage
-         Case Calendars_Supported.Outlook
-            result = globalOutlook.Appointment_Update(Me)
-            If Not result Then Me.ErrorMessage = globalOutlook.ErrorMessage
-         Case Calendars_Supported.Desktop
-            result = globalDesktop.Appointment_Update(Me)
-            If Not result Then Me.ErrorMessage = globalDesktop.ErrorMessage
-         Case Calendars_Supported.Google
-            result = globalGoogle.Appointment_Update(Me)
-            If Not result Then Me.ErrorMessage = globalGoogle.ErrorMessage
-         Case Calendars_Supported.Unknown
-            ' If the Storage property is not set, tasks go to Outlook and anything else defaults to Desktop
-            ' Hoping that this will help make data entry consistent and save new information
-            If Type = AppointmentType.Task Then
-               result = globalOutlook.Task_Update(Me)
-               If Not result Then Me.ErrorMessage = globalOutlook.ErrorMessage
+#End Region
+
+#Region " Globals "
+
+#Region " Global class instances "
+    Friend JudgementComparer As IComparer
+    Friend globalSettings As New RegistrySettings
+    Friend GlobalAddress As New clsAddress
+    Friend globalLabels As New clsfieldLabels
+    Friend globalStatus As New Status
+    Friend globalOpportunity As New formOpportunity
+    Friend globalEntertainment As New clsAlert_ReportProgress
+#End Region
+
+#Region " Global strings "
+
+    ''' <summary>
+    ''' The year-first format keeps dates in order when they are compared as text.
+    ''' </summary>
+    Friend globalDateFormat As String = "yyyy/MM/dd"
+    Friend delim As String = "^"
+    Friend recorddelim As String = "|"
+
+#End Region
+
+#Region " globalOutlook "
+    Friend globalOutlook As New cls_Outlook
+#End Region
+
+#Region " Calendars "
+    Friend globalDesktop As New cls_Desktop_Storage
+    Friend globalGoogle As New cls_Google
+    Friend global_Appointments As New Collection
+    Friend global_Appointments_Load_Was_Attempted As Boolean
+#End Region
+
+#Region " Colors "
+
+    Friend globalListForeColor As System.Drawing.Color = Color.FromArgb(RGB(255, 255, 255))
+    Friend globalListBackColor As System.Drawing.Color = Color.FromArgb(RGB(220, 220, 220))
+
+#End Region
+
+#Region "Fonts"
+
+    Friend globalFontBold As New System.Drawing.Font("Verdana", 9, FontStyle.Regular)
+    Friend globalFontNormal As New System.Drawing.Font("Verdana", 8, FontStyle.Regular)
+
+    Friend globalFontBoldColor As Color = Color.Navy
+    Friend globalFontNormalColor As Color = Color.DarkSlateGray
+
+#End Region
+
+#Region "Fonts"
+    Friend globalCanUsePocketPC As Boolean = False
+#End Region
+
+#End Region
+
+#Region " Enumerations "
+
+    ''' <summary>
+    ''' The values 0 to 6 match what globalJudgementIndex returns for each band.
+    ''' </summary>
+    Enum JudgementDescription
+        WorstPossible = 0
+        VeryNegative = 1
+        Negative = 2
+        Neutral = 3
+        Positive = 4
+        VeryPositive = 5
+        BestPossible = 6
+
+    End Enum
+
+    ''' <summary>
+    ''' Where an appointment is kept.
+    ''' </summary>
+    Enum Calendars_Supported
+        Unknown
+        Desktop
+        Google
+        Outlook
+    End Enum
+
+#End Region
+
+#Region " Function CheckFormat "
+
+    ''' <summary>
+    ''' Checks myField's text against its Validation type and shows the result through Validator and
+    ''' Tooltip. Disabled, hidden or empty fields always pass. Returns True when the text is
+    ''' acceptable.
+    ''' </summary>
+    Friend Function CheckFormat(ByVal myField As multiField, ByVal Validator As ErrorProvider, ByVal Tooltip As ToolTip) As Boolean
+        Dim i As Integer
+        Dim TempString As String
+
+        Dim ErrMsg As String = ""
+        Dim StringUnderTest As String = myField.Text
+        Dim MyType As multiField.ValidationType = myField.Validation
+        Dim Length As Integer
+        Dim ATpos As Integer
+        Dim ErrDesc As String
+        Dim DotPos As Integer
+        Dim At As Integer
+        Dim Dot As Integer
+        Dim NoOfPercentageCharacters As Integer
+        Dim NoOfPercentageDecimalPoints As Integer
+        Dim PercentageValue As Double
+        Dim TestString As String
+
+        CheckFormat = True
+
+        If Not myField.Enabled Or Not myField.Visible Then
+            Return True
+        End If
+
+        ErrMsg = ""
+        CheckFormat = True
+        If StringUnderTest = "" Then
+            CheckFormat = True
+        Else
+            Length = Len(StringUnderTest)
+            Select Case MyType
+                ' Text and date fields accept any text here.
+                Case multiField.ValidationType.TextType, multiField.ValidationType.DateType
+
+                Case multiField.ValidationType.EMailType
+
+                    '
+                    ' Now we need to check the format for an email address string:
+                    ' Rule 1: Must contain one '@' symbol
+                    ' Rule 2: Must contain at least one '.' symbol
+                    '
+                    ATpos = 0
+                    DotPos = 0
+
+                    AT = 0
+                    Dot = 0
+
+                    For i = 1 To Length
+                        TestString = Mid(StringUnderTest, i, 1)
+                        If TestString = "@" Then
+                            ATpos = i
+                            AT = AT + 1
+                        End If
+                        If TestString = "." Then
+                            DotPos = i
+                            Dot = Dot + 1
+                        End If
+                    Next i
+
+                    If AT = 0 Then
+                        CheckFormat = False
+                        ErrMsg = "Email Type string does not contain a '@' symbol"
+                    Else
+                        If AT > 1 Then
+                            CheckFormat = False
+                            ErrMsg = "Email Type string contains too many '@' symbols"
+                        Else
+                            If Dot = 0 Then
+                                CheckFormat = False
+                                ErrMsg = "Email Type string must contain at least one period (.) symbol"
+                            End If
+                        End If
+                    End If
+
+                    If CheckFormat Then
+                        If DotPos <= (ATpos + 1) Then
+                            CheckFormat = False
+                            ErrMsg = "Email Type string - invalid format"
+                        Else
+                            ' A trailing period fails even when the earlier checks pass.
+                            If Microsoft.VisualBasic.Right(StringUnderTest, 1) = "." Then
+                                CheckFormat = False
+                                ErrMsg = "Email Type string - invalid format"
+                            End If
+                        End If
+                    End If
+
+                ' Only the characters are checked, not their order or count. E, X and T in either
+                ' case let an extension such as "ext 12" through.
+                Case multiField.ValidationType.PhoneNumberType, multiField.ValidationType.IntlPhoneNumberType
+
+                    For i = 1 To Length
+                        TestString = Mid(StringUnderTest, i, 1)
+                        If TestString <> " " And TestString <> "-" And TestString <> "(" And TestString <> ")" And TestString <> "E" And TestString <> "X" And TestString <> "T" And TestString <> "e" And TestString <> "x" And TestString <> "t" And TestString <> "," And TestString <> "." And (TestString < "0" Or TestString > "9") Then
+                            ' Once False, later valid characters do not reset the result. Every
+                            ' bad character gives the same message.
+                            CheckFormat = False
+                            ErrMsg = "Phone Number Type string contains invalid character - only 0 through 9, space, comma, period, ( or ) allowed or EXT (for Extension)"
+                        End If
+                    Next i
+
+                Case multiField.ValidationType.LogicalType
+
+                Case multiField.ValidationType.LogicalYesNoType
+
+                Case multiField.ValidationType.CurrencyType
+
+                    Dim TestCurrency As Decimal
+                    Try
+                        ' CDec reads separators by the current culture. Text it cannot convert
+                        ' throws and is reported as invalid.
+                        TestCurrency = CDec(myField.Text)
+                    Catch ex As Exception
+                        CheckFormat = False
+                        ErrMsg = "Not a valid currency amount"
+                    End Try
+
+                Case multiField.ValidationType.NumericType, multiField.ValidationType.CurrencyType
+
+                    ' Only the characters are checked: a minus sign or comma may appear anywhere,
+                    ' but more than one period fails.
+                    DotPos = 0
+                    If MyType = multiField.ValidationType.NumericType Then
+                        ErrDesc = "Numeric Type "
+                    Else
+                        ErrDesc = "Currency Type "
+                    End If
+                    For i = 1 To Length
+                        TestString = Mid(StringUnderTest, i, 1)
+                        If TestString <> "-" And TestString <> "." And TestString <> "," And (TestString < "0" Or TestString > "9") Then
+                            CheckFormat = False
+                            ErrMsg = ErrDesc & "string contains invalid character - only 0 through 9, -, comma or period allowed"
+                        Else
+                            If TestString = "." Then
+                                DotPos = DotPos + 1
+                            End If
+                        End If
+                    Next i
+
+                    If CheckFormat Then
+                        If DotPos > 1 Then
+                            CheckFormat = False
+                            ErrMsg = ErrDesc & "string contains more than one period"
+                        End If
+                    End If
+
+                Case multiField.ValidationType.PercentageType
+
+                    NoOfPercentageCharacters = 0
+                    NoOfPercentageDecimalPoints = 0
+                    TempString = ""
+                    Dim PercentagePosition As Integer = 0
+                    For i = 1 To Length
+                        TestString = Mid(StringUnderTest, i, 1)
+                        ' No minus sign is accepted, so a percentage can never be negative.
+                        If TestString <> "%" And TestString <> "." And (TestString < "0" Or TestString > "9") Then
+                            CheckFormat = False
+                            ErrMsg = "Percentage Type string contains invalid character - only 0 through 9, period or % allowed"
+                        Else
+                            If TestString = "%" Then
+                                NoOfPercentageCharacters = NoOfPercentageCharacters + 1
+                            End If
+                            If TestString = "." Then
+                                NoOfPercentageDecimalPoints = NoOfPercentageDecimalPoints + 1
+                                PercentagePosition = i
+                            End If
+                        End If
+                    Next i
+                    If CheckFormat Then
+                        If NoOfPercentageCharacters > 1 Then
+                            CheckFormat = False
+                            ErrMsg = "Percentage Type string contains more than one % character"
+                        ElseIf NoOfPercentageDecimalPoints > 1 Then
+                            CheckFormat = False
+                            ErrMsg = "Percanteg Type string contains more than one period"
+                        End If
+                    End If
+                    If CheckFormat Then
+                        ' A single % must be the last character and is dropped before the number
+                        ' is read. "12.5%" reads as 12.5.
+                        If NoOfPercentageCharacters = 1 Then
+                            If (Microsoft.VisualBasic.Right(StringUnderTest, 1)) <> "%" Then
+                                CheckFormat = False
+                                ErrMsg = "Percentage Type string must have the % character at the end of the string"
+                            Else
+                                PercentageValue = Val(Microsoft.VisualBasic.Left(StringUnderTest, Length - 1))
+                            End If
+                        Else
+                            PercentageValue = Val(StringUnderTest)
+                        End If
+                        If CheckFormat Then
+                            ' Only the upper bound needs a check here. "100.5" fails and "100%"
+                            ' passes.
+                            If PercentageValue > 100 Then
+                                CheckFormat = False
+                                ErrMsg = "Percentage Type string must be >= 0% and <= 100%"
+                            End If
+                        End If
+                    End If
+                Case Else
+            End Select
+        End If
+        ' Only the tips set for this field are cleared; other fields on this ToolTip component keep
+        ' theirs.
+        If CheckFormat Then
+            Validator.SetError(myField, "")
+            Tooltip.SetToolTip(myField.myTextbox, "")
+            Tooltip.SetToolTip(myField.myComboBox, "")
+        Else
+            Validator.SetError(myField, ErrMsg)
+
+            ' The message goes on both the text box and the combo box of the field.
+            Tooltip.SetToolTip(myField.myTextbox, ErrMsg)
+            Tooltip.SetToolTip(myField.myComboBox, ErrMsg)
+        End If
+
+    End Function
+
+#End Region
+
+#Region " globalDate_StartOfPeriod() and globalDate_EndOfPeriod() "
+
+    ''' <summary>
+    ''' Returns midnight at the start of the period that contains OriginalDate. Weeks start on
+    ''' Sunday, and quarters start in January, April, July or October. A period outside the five
+    ''' listed gives the default DateTime.
+    ''' </summary>
+    Friend Function globalDate_StartOfPeriod(ByVal OriginalDate As DateTime, ByVal period As Opportunity.BookingDateType) As DateTime
+        Dim WeekDelta As Integer
+        Select Case period
+            Case Opportunity.BookingDateType.Day
+                globalDate_StartOfPeriod = OriginalDate
+            Case Opportunity.BookingDateType.Month
+                globalDate_StartOfPeriod = DateAdd(DateInterval.Day, -OriginalDate.Day + 1, OriginalDate)
+            Case Opportunity.BookingDateType.Quarter
+                WeekDelta = 0
+                ' WeekDelta counts whole quarters after the start of the year. August gives 2, so
+                ' the result is the start of July.
+                Select Case OriginalDate.Month
+                    Case 1, 2, 3
+                        WeekDelta = 0
+                    Case 4, 5, 6
+                        WeekDelta = 1
+                    Case 7, 8, 9
+                        WeekDelta = 2
+                    Case 10, 11, 12
+                        WeekDelta = 3
+                End Select
+                Dim d1 As Date = DateAdd(DateInterval.Day, -OriginalDate.DayOfYear + 1, OriginalDate)
+                globalDate_StartOfPeriod = DateAdd(DateInterval.Quarter, WeekDelta, d1)
+            Case Opportunity.BookingDateType.Week
+                ' DayOfWeek is 0 for Sunday, so a Wednesday (3) steps back three days.
+                globalDate_StartOfPeriod = DateAdd(DateInterval.Day, -OriginalDate.DayOfWeek, OriginalDate)
+            Case Opportunity.BookingDateType.Year
+                globalDate_StartOfPeriod = DateAdd(DateInterval.Day, -OriginalDate.DayOfYear + 1, OriginalDate)
+        End Select
+        ' Removing TimeOfDay makes every period start at 00:00, whatever time the input carried.
+        globalDate_StartOfPeriod = globalDate_StartOfPeriod.Subtract(globalDate_StartOfPeriod.TimeOfDay)
+    End Function
+
+    ''' <summary>
+    ''' Returns the last minute of the period: the start of the next period less one minute. For a
+    ''' month that is 23:59 on its last day.
+    ''' </summary>
+    Public Function globalDate_EndOfPeriod(ByVal startDate As DateTime, ByVal Period As Opportunity.BookingDateType) As DateTime
+        Dim SooDate As DateTime = globalDate_StartOfPeriod(startDate, Period)
+        Select Case Period
+            Case Opportunity.BookingDateType.Day : globalDate_EndOfPeriod = DateAdd(DateInterval.Day, 1, SooDate)
+            Case Opportunity.BookingDateType.Week : globalDate_EndOfPeriod = DateAdd(DateInterval.Day, 7, SooDate)
+            Case Opportunity.BookingDateType.Month : globalDate_EndOfPeriod = DateAdd(DateInterval.Month, 1, SooDate)
+            Case Opportunity.BookingDateType.Quarter : globalDate_EndOfPeriod = DateAdd(DateInterval.Quarter, 1, SooDate)
+            Case Opportunity.BookingDateType.Year : globalDate_EndOfPeriod = DateAdd(DateInterval.Year, 1, SooDate)
+        End Select
+        globalDate_EndOfPeriod = DateAdd(DateInterval.Minute, -1, globalDate_EndOfPeriod)
+    End Function
+
+#End Region
+
+#Region " ListColorize() "
+    ''' <summary>
+    ''' Rows alternate colours. The first row and every second row after it get the list back
+    ''' colour, or Cornsilk for archive lists. The others are white.
+    ''' </summary>
+    Friend Sub ListColorize(ByVal ListControl As System.Windows.Forms.ListView, ByVal IsArchive As Boolean)
+        Dim isC1 As Boolean = True
+        Dim thisColor As Color = globalListBackColor
+        Dim SI As System.Windows.Forms.ListViewItem
+
+        If IsArchive Then thisColor = Color.Cornsilk
+
+        For Each SI In ListControl.Items
+            If isC1 Then
+                SI.BackColor = thisColor
             Else
-               Me.Storage = Calendars_Supported.Desktop
-               result = globalDesktop.Appointment_Update(Me)
-               If Not result Then Me.ErrorMessage = globalDesktop.ErrorMessage
+                SI.BackColor = Color.White
             End If
-      End Select
-      Return result
-   End Function
-   ''' <summary>
-   ''' ID_Item_Keys and ID_Item_Descriptions are shared rather than copied, so a link added to one
-   ''' appointment shows in both. ID, Duration, ReminderDate, ID_Timeline and Recurrence StartTime
-   ''' and EndTime are not copied. The clone keeps its own new GUID.
-   ''' </summary>
-   Friend Function Clone(ByVal theAppointment As cls_Appointment) As cls_Appointment
-      Dim result As cls_Appointment = New cls_Appointment
-      With theAppointment
-         result.ID_Storage = .ID_Storage
-         result.ID_Item_Keys = .ID_Item_Keys
-         result.ID_Item_Descriptions = .ID_Item_Descriptions
-         result.ID_Parent_Appointment = .ID_Parent_Appointment
-         result.IsChild = .IsChild
-         result.AllDayEvent = .AllDayEvent
-         result.Body = .Body
-         result.CreationTime = .CreationTime
-         result.DueBy = .DueBy
-         result.EndTime = .EndTime
-         result.Importance = .Importance
-         result.LastModificationTime = .LastModificationTime
-         result.IsRecurring = .IsRecurring
-         result.IsNewRecurrence = .IsNewRecurrence
-         result.Location = .Location
-         result.Mileage = .Mileage
-         result.Milestone = .Milestone
-         result.Progress = .Progress
-         result.ReminderMinutesBeforeStart = .ReminderMinutesBeforeStart
-         result.ReminderSet = .ReminderSet
-         result.Start = .Start
-         result.Subject = .Subject
-         result.Storage = .Storage
-         result.Type = .Type
-         result.ErrorMessage = .ErrorMessage
+            isC1 = Not isC1
+        Next
+        SI = Nothing
 
-         result.Recurrence.RecurrenceType = .Recurrence.RecurrenceType
-         result.Recurrence.DayOfMonth = .Recurrence.DayOfMonth
-         result.Recurrence.DayOfWeekMask = .Recurrence.DayOfWeekMask
-         result.Recurrence.Duration = .Recurrence.Duration
-         result.Recurrence.Instance = .Recurrence.Instance
-         result.Recurrence.Interval = .Recurrence.Interval
-         result.Recurrence.MonthOfYear = .Recurrence.MonthOfYear
-         result.Recurrence.NoEndDate = .Recurrence.NoEndDate
-         result.Recurrence.Occurences = .Recurrence.Occurences
-         result.Recurrence.PatternEndDate = .Recurrence.PatternEndDate
-         result.Recurrence.PatternStartDate = .Recurrence.PatternStartDate
-         result.Recurrence.RecurrenceType = .Recurrence.RecurrenceType
-      End With
-
-      Return result
-   End Function
-
-   Public Enum olImportance
-      olImportanceLow = 0
-      olImportanceNormal = 1
-      olImportanceHigh = 2
-   End Enum
-   Public Enum AppointmentMilestone
-      None
-      Date_Created
-      Date_Last_Modified
-      Date_Closed
-      Date_Expected
-   End Enum
-#Region "Constructor"
-   Public Sub New()
-      MyBase.New()
-      ' Every new instance gets a fresh GUID.
-      ID = System.Guid.NewGuid.ToString
-      ID_Storage = ""
-      ID_Parent_Appointment = ""
-      AllDayEvent = False
-      ID_Item_Keys = New StringCollection
-      Body = ""
-      ' Start, EndTime and DueBy all equal the creation time, so a new item has zero length until
-      ' they are set.
-      CreationTime = System.DateTime.Now
-      Duration = 0
-      DueBy = CreationTime
-      EndTime = CreationTime
-      Importance = cls_Appointment.olImportance.olImportanceNormal
-      LastModificationTime = CreationTime
-      Location = ""
-      Mileage = 0
-      Progress = 0
-      ReminderMinutesBeforeStart = 0
-      ReminderSet = False
-      Start = CreationTime
-      ReminderDate = Date.Now
-      Subject = ""
-      Storage = Calendars_Supported.Unknown
-      Milestone = AppointmentMilestone.None
-      IsRecurring = False
-      IsChild = False
-      IsNewRecurrence = False
-   End Sub
+    End Sub
 #End Region
-End Class
-Public Class cls_Recurrence
 
-   Public Enum Appointment_RecurrenceType
-      RecursDaily = 0
-      RecursWeekly = 1
-      RecursMonthly = 2
-      RecursMonthlyNth = 3
-      RecursYearly = 5
-      RecursYearlyNth = 6
-   End Enum
-   Public Enum DaysOfWeek
-      Sunday = 0
-      Monday = 1
-      Tuesday = 2
-      Wednesday = 3
-      Thursday = 4
-      Friday = 5
-      Saturday = 6
-   End Enum
-   Friend DayOfMonth As Long
-   Friend DayOfWeekMask As Long
-   Friend Duration As Long
-   Friend Instance As Long
-   Friend Interval As Long
-   Friend MonthOfYear As Long
-   Friend NoEndDate As Boolean
-   Friend Occurences As Long
-   Friend PatternEndDate As Date
-   Friend PatternStartDate As Date
-   Friend RecurrenceType As Appointment_RecurrenceType
-   Friend StartTime As Date
-   Friend EndTime As Date
-   ''' <summary>
-   ''' This is evaluated when each instance is created, so the horizon is two years after that
-   ''' moment.
-   ''' </summary>
-   Friend NoEnd_Horizon As Date = DateAdd(DateInterval.Year, 2, System.DateTime.Now)
+#Region " globalShowHelp() "
 
-   Friend Function Next_Appointment(ByVal masterAppointment As cls_Appointment, ByVal lastStart As Date, ByVal UseInitialdate As Boolean) As cls_Appointment
-      Dim result As New cls_Appointment
-      Select Case RecurrenceType
-         Case Appointment_RecurrenceType.RecursDaily
+    ''' <summary>
+    ''' theKeyword is used only for KeywordIndex and Topic. Other navigator values do nothing. A
+    ''' missing help file gives a message instead of an exception.
+    ''' </summary>
+    Friend Sub globalShowHelp(ByVal Parent As Control, ByVal openAs As HelpNavigator, ByVal theKeyword As String)
 
-         Case Appointment_RecurrenceType.RecursWeekly
+        Dim theHelpFile As String = globalHelpFile
 
-         Case Appointment_RecurrenceType.RecursMonthly
+        If Not File.Exists(theHelpFile) Then
+            MessageBox.Show("Could not find the help file " & theHelpFile, "Help...", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Exit Sub
+        End If
 
-         Case Appointment_RecurrenceType.RecursMonthlyNth
+        Select Case openAs
+            Case HelpNavigator.Index
+                Help.ShowHelp(Parent, theHelpFile, HelpNavigator.Index)
+            Case HelpNavigator.TableOfContents
+                Help.ShowHelp(Parent, theHelpFile, HelpNavigator.TableOfContents)
+            Case HelpNavigator.KeywordIndex
+                Help.ShowHelp(Parent, theHelpFile, HelpNavigator.KeywordIndex, theKeyword)
+            Case HelpNavigator.Find
+                Help.ShowHelp(Parent, theHelpFile, HelpNavigator.Find, "")
+            Case HelpNavigator.Topic
+                Help.ShowHelp(Parent, theHelpFile, HelpNavigator.Topic, theKeyword)
+        End Select
 
-         Case Appointment_RecurrenceType.RecursYearly
-            ' The call runs on the new appointment's own cls_Recurrence, while every pattern value
-            ' is read from masterAppointment.
-            result = result.Recurrence._Next_Annual_Appointment(masterAppointment, lastStart, UseInitialdate)
-         Case Appointment_RecurrenceType.RecursYearlyNth
-            result = result.Recurrence._Next_Annual_Nth_Appointment(masterAppointment, lastStart, UseInitialdate)
-      End Select
-      Return result
-   End Function
-   Private Function _Next_Annual_Appointment(ByRef master_Appointment As cls_Appointment, ByVal previous_Date As Date, Optional ByVal UseInitialDate As Boolean = False) As cls_Appointment
-      Dim result As New cls_Appointment
-      result = result.Clone(master_Appointment)
-      result.IsNewRecurrence = False
-      result.ID_Parent_Appointment = master_Appointment.ID
-      result.IsChild = True
-      Try
-         Dim startTime As Date
-         Dim endTime As Date
-         Dim minutes As Integer
-         ' Interval is divided by 12 as a Double, and CInt rounds halves to even. Interval 12 adds
-         ' one year to the previous start's year.
-         Dim seedDate As Integer = CInt(previous_Date.Year + (master_Appointment.Recurrence.Interval / 12))
-         ' With UseInitialDate, the first occurrence is built from the pattern's start year
-         ' instead of the previous start.
-         If UseInitialDate Then seedDate = master_Appointment.Recurrence.PatternStartDate.Year
-         ' DateSerial rolls a day or month that is out of range into the next period. Any
-         ' exception in this block is swallowed, which leaves IsNewRecurrence False and Start as
-         ' copied from the master.
-         startTime = (DateSerial(seedDate, _
-                                 CInt(master_Appointment.Recurrence.MonthOfYear),
-                                 CInt(master_Appointment.Recurrence.DayOfMonth)))
-         minutes = 0
-         ' An all-day event starts at midnight. Otherwise the time of day comes from the master's
-         ' Recurrence.StartTime.
-         If Not master_Appointment.AllDayEvent Then minutes = CInt(master_Appointment.Recurrence.StartTime.TimeOfDay.TotalMinutes)
-         startTime = startTime.AddMinutes(minutes)
-         ' Every occurrence is at least 15 minutes long. A longer Duration ends one minute early,
-         ' so Duration 60 gives an end 59 minutes after the start.
-         minutes = 15
-         If master_Appointment.Duration > 15 Then minutes = CInt(master_Appointment.Duration - 1)
-         endTime = DateAdd(DateInterval.Minute, minutes, startTime)
-         result.Start = startTime
-         result.EndTime = endTime
-         ' This is set only when the start and end were worked out without an exception. The
-         ' checks below can still clear it.
-         result.IsNewRecurrence = True
-      Catch
-      End Try
+    End Sub
 
-      ' NoEnd_Horizon belongs to the object this runs on, not to the clone's recurrence.
-      If result.Recurrence.NoEndDate Then
-         If result.Start > NoEnd_Horizon Then result.IsNewRecurrence = False
-      Else
-         If result.Start > result.Recurrence.PatternEndDate Then
-            result.IsNewRecurrence = False
-         End If
-      End If
-      Return result
-   End Function
-   Private Function _Next_Annual_Nth_Appointment(ByVal Master_Appointment As cls_Appointment,
-                                                 ByVal previous_Date As Date,
-                                                 Optional ByVal UseInitialDate As Boolean = False) As cls_Appointment
-      Dim result As New cls_Appointment
-      result = result.Clone(Master_Appointment)
-      result.IsNewRecurrence = False
-      result.ID_Parent_Appointment = Master_Appointment.ID
-      result.IsChild = True
-
-      'Need to determine what Year/Month we are establishing an appointment
-      Dim startTime As Date
-      Dim seedDate As Integer = CInt(previous_Date.Year + Master_Appointment.Recurrence.Interval / 12)
-      If UseInitialDate Then seedDate = Master_Appointment.Recurrence.PatternStartDate.Year
-      ' The date starts on the first of the month so that _Instance_2_Date can count weekdays
-      ' forward from it.
-      startTime = DateSerial(seedDate,
-                              CInt(Master_Appointment.Recurrence.MonthOfYear),
-                              1)
-      startTime = _Instance_2_Date(startTime,
-                                   Master_Appointment.Recurrence.Instance,
-                                   Master_Appointment.Recurrence.DayOfWeekMask)
-      If result.Recurrence.NoEndDate Then
-         If result.Start > NoEnd_Horizon Then result.IsNewRecurrence = False
-      Else
-         If result.Start > result.Recurrence.PatternEndDate Then
-            result.IsNewRecurrence = False
-         End If
-      End If
-      result.IsNewRecurrence = False
-      Return result
-   End Function
-   ''' <summary>
-   ''' This counts matching weekdays forward from the first of the month. result keeps the last
-   ''' match, so an Instance larger than the number of matches returns the last one in the month. A
-   ''' mask with no days set returns the default Date. For example, in a month that begins on a
-   ''' Wednesday, mask 2 (Monday) with Instance 2 gives the 13th.
-   ''' </summary>
-   Private Function _Instance_2_Date(ByVal FirstOfMonth As Date,
-                                     ByVal Instance As Long,
-                                     ByVal DayOfWeekMask As Long) As Date
-      ' Given (1). The First day of a month, (2). A specific instance of a day of the week (1, 2 , 3, or Last)
-      '    Return the actual date.
-      Dim firstDay_of_week As Integer
-      Dim validDay() As Boolean
-      Dim Sequence As Integer
-      Dim theDate As Date
-      Dim result As Date
-      validDay = CType(_DaysOfWeek(DayOfWeekMask), Boolean())
-      theDate = FirstOfMonth
-      ' Not applies to the whole comparison, so the loop runs until Instance matching days are
-      ' counted or the month ends. Instance 0 never enters the loop and returns the default Date.
-      Do While Not Sequence = Instance And theDate.Month = FirstOfMonth.Month
-         firstDay_of_week = CInt(theDate.DayOfWeek)
-         If validDay(firstDay_of_week) Then
-            result = theDate
-            Sequence = Sequence + 1
-         End If
-         theDate = DateAdd(DateInterval.Day, 1, theDate)
-      Loop
-
-      Return result
-   End Function
-   ''' <summary>
-   ''' Bits run Sunday = 1 up to Saturday = 64, and array indexes follow DayOfWeek, with Sunday = 0.
-   ''' For example, mask 42 = 32 + 8 + 2 gives Friday, Wednesday and Monday. Only masks from 0 to
-   ''' 127 map bit for bit.
-   ''' </summary>
-   Private Function _DaysOfWeek(ByVal DaysOfWeekMask As Long) As Array
-      ' converts the binary mask for days of the week into an array...
-      Dim result(6) As Boolean
-      Dim temp As Long = DaysOfWeekMask
-      result(0) = False
-      result(1) = False
-      result(2) = False
-      result(3) = False
-      result(4) = False
-      result(5) = False
-      result(6) = False
-
-      If temp >= 64 Then ' Saturday
-         result(6) = True
-         temp -= 64
-      End If
-      If temp >= 32 Then ' Friday
-         result(5) = True
-         temp -= 32
-      End If
-      If temp >= 16 Then ' Thursday
-         result(4) = True
-         temp -= 16
-      End If
-      If temp >= 8 Then  ' Wednesday
-         result(3) = True
-         temp -= 8
-      End If
-      If temp >= 4 Then  ' Tuesday
-         result(2) = True
-         temp -= 4
-      End If
-      If temp >= 2 Then ' Monday
-         result(1) = True
-         temp -= 2
-      End If
-      If temp = 1 Then ' Sunday
-         result(0) = True
-      End If
-      Return result
-   End Function
-End Class
-Friend Interface Calendar_Storage
-#Region "Properties"
-   ReadOnly Property Mileage_Enabled() As Boolean
-   ReadOnly Property Appointment_Color() As System.Drawing.Color
-   ReadOnly Property Appointment_Color_Busy() As System.Drawing.Color
 #End Region
-#Region "Appointment Methods"
-   Function Appointment_Delete(ByVal EntryID As String) As Boolean
-   Function Appointment_Create(ByVal StartTime As Date,
-                               ByVal EndTime As Date,
-                               ByVal ReminderMinutes As Integer,
-                               ByVal Subject As String,
-                               ByVal Location As String,
-                               ByVal Message As String,
-                               ByVal Save As Boolean,
-                               ByVal RecordID As String) As Boolean
-   Function Appointment_Update(ByVal theAppt As cls_Appointment) As Boolean
-   ''' <summary>
-   ''' The cls_Appointment code treats an empty returned ID as failure and then reads ErrorMessage.
-   ''' </summary>
-   Function Appointment_Add(ByVal theAppt As cls_Appointment) As String
-   Function Appointments_Load(ByVal Appointments As Collection, Optional ByVal FileName_or_FolderID As String = "") As Integer
-   Function Appointments_Save(ByVal Appointments As Collection, Optional ByVal FileName_or_FolderID As String = "") As Boolean
+
+#Region "globalSafeDelete() "
+    ''' <summary>
+    ''' Any failure, such as a missing or locked file, is ignored, so callers can delete without
+    ''' checking first.
+    ''' </summary>
+    Friend Sub globalSafeDelete(ByVal FileName As String)
+        Try
+            File.Delete(FileName)
+        Catch ex As Exception
+
+        End Try
+
+    End Sub
 #End Region
-#Region "Task Methods"
-   Function Task_Add(ByVal theTask As cls_Appointment) As String
-   Function Task_Delete(ByVal Task As cls_Appointment) As Boolean
-   Function Task_Update(ByVal Task As cls_Appointment) As Boolean
+
+#Region "globalWebsite() "
+
+    Friend Sub globalWebsite(ByVal theFullURL As String)
+        Try
+            ' A URL opens in its default handler. A failure is shown together with the URL rather
+            ' than thrown.
+            System.Diagnostics.Process.Start(theFullURL)
+
+        Catch ex As Exception
+            MessageBox.Show(ex.Message & ". URL: " & theFullURL, "Open URL....", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+
+        End Try
+
+    End Sub
+
 #End Region
-#Region "Base Methods"
-   'methods
-   Function Calendar_Logon() As Boolean
-   Sub Calendar_Logoff()
+
+#Region " global_IsPocketPCSafe() "
+    Friend Function global_IsPocketPCSafe() As Boolean
+        '
+        ' look if Microsoft ActiveSync or Windows Mobile Device Center has been installed. 
+        '
+        global_IsPocketPCSafe = False
+        ' Only the existence of the key decides the result; none of its values are read. The key
+        ' is opened read-only.
+        Dim theKey As RegistryKey = Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows CE Services", False)
+        If Not theKey Is Nothing Then
+            global_IsPocketPCSafe = True
+        End If
+
+    End Function
+
 #End Region
-End Interface
+
+#Region " globalWatchedString2Boolean() "
+    Friend Function globalWatchedString2Boolean(ByVal theWatchStriing As String) As Boolean
+        '
+        ' Takes a WatchedString and converts it into it's boolean version
+        '
+        globalWatchedString2Boolean = False
+        ' The check ignores case. Any other text, including "Not Watched", gives False.
+        If theWatchStriing.ToLower = "watched" Then
+            globalWatchedString2Boolean = True
+        End If
+
+    End Function
+
+#End Region
+
+#Region " global_Is_Watched_String_Valid() "
+    Friend Function global_Is_Watched_String_Valid(ByVal TheValue As String) As Boolean
+        '
+        ' Returns true if the TheValue string conforms to one of either "watched" or "Not watched"
+        '
+        Dim tString As String = TheValue.ToLower
+        global_Is_Watched_String_Valid = False
+        ' Compares against the two constants above in any letter case.
+        If tString = globalWatchedTrueString.ToLower Or tString = globalWatchedFalseString.ToLower Then
+            global_Is_Watched_String_Valid = True
+        End If
+
+    End Function
+
+#End Region
+
+#Region " global_Is_Status_String_Valid() "
+    Friend Function global_Is_Status_String_Valid(ByVal TheString As String) As Boolean
+        '
+        ' Returns true if the Value string conforms to one of either "unknown", "Engaged", "contract", "won", "lost" or "postponed"
+        '
+        global_Is_Status_String_Valid = False
+        ' This list must stay in step with globalStateFromString, which maps any other text to
+        ' Unknown.
+        Select Case TheString.ToLower
+            Case "unknown", "engaged", "contract", "won", "lost", "postponed"
+                global_Is_Status_String_Valid = True
+        End Select
+
+    End Function
+#End Region
+
+#Region " globalReportName2Question() "
+    ''' <summary>
+    ''' Turns a report file path into a display title: the file name without its extension. A "?" is
+    ''' added when the name contains a question word. The match is on substrings, so "Showcase" also
+    ''' gets one.
+    ''' </summary>
+    Function globalReportName2Question(ByVal theReportFileNameAndPath As String, ByVal AddGroup As Boolean) As String
+        Dim theString As String
+        theString = System.IO.Path.GetFileNameWithoutExtension(theReportFileNameAndPath)
+        If HasGot(theString, "who") Or HasGot(theString, "what") Or HasGot(theString, "why") Or HasGot(theString, "how") Or HasGot(theString, "when") Or HasGot(theString, "where") Or HasGot(theString, "which") Then
+            theString = theString & "?"
+        End If
+        ' A file named "Who won" in the folder "Reports\Sales" under the application folder gives
+        ' "Who won? (Reports Sales)".
+        If AddGroup Then
+            theString = theString & " (" & globalReportName2Group(theReportFileNameAndPath) & ")"
+        End If
+        Return theString
+
+    End Function
+    Private Function HasGot(ByVal theSourceStr As String, ByVal theFindStr As String) As Boolean
+        HasGot = False
+        If InStr(theSourceStr.ToLower, theFindStr.ToLower) > 0 Then
+            HasGot = True
+        End If
+    End Function
+    ''' <summary>
+    ''' The group is the folder path with the application folder removed and separators turned into
+    ''' spaces. Nothing or an empty name gives "". Replace is case-sensitive and removes the
+    ''' application path wherever it occurs.
+    ''' </summary>
+    Private Function globalReportName2Group(ByVal theName As String) As String
+        Dim theString As String = ""
+
+        If Not theName Is Nothing AndAlso theName.Length > 0 Then
+            theString = System.IO.Path.GetDirectoryName(theName)
+            Dim theAppPath As String = Application.ExecutablePath
+            theAppPath = System.IO.Path.GetDirectoryName(theAppPath)
+            theString = theString.Replace(theAppPath, "")
+            Dim theSeparator As String = System.IO.Path.DirectorySeparatorChar
+            theString = theString.Replace(theSeparator, " ")
+            theString = theString.TrimStart(" "c)
+            theString.TrimEnd(" "c)
+        End If
+
+        Return theString
+    End Function
+
+#End Region
+
+#Region " globalStateFromString() "
+    ''' <summary>
+    ''' Converts a string represenatiotion of an opportunity 
+    ''' state into an <em>Opportunity.OpportunityState</em>; e.g.
+    ''' "won" becomes <em>Opportunity.OpportunityState.Won</em>, etc
+    ''' </summary>
+    ''' <param name="theString">State as a string</param>
+    ''' <returns>State as an <em>Opportunity.OpportunityState</em></returns>
+    ''' <remarks></remarks>
+    Friend Function globalStateFromString(ByVal theString As String) As Opportunity.OpportunityState
+
+        globalStateFromString = Opportunity.OpportunityState.Unknown
+        Select Case theString.ToLower
+            Case "won"
+                globalStateFromString = Opportunity.OpportunityState.Won
+            Case "lost"
+                globalStateFromString = Opportunity.OpportunityState.Lost
+            Case "engaged"
+                globalStateFromString = Opportunity.OpportunityState.Engaged
+            Case "postponed"
+                globalStateFromString = Opportunity.OpportunityState.Postponed
+            Case "contract"
+                globalStateFromString = Opportunity.OpportunityState.Contract
+            Case Else
+                globalStateFromString = Opportunity.OpportunityState.Unknown
+        End Select
+
+    End Function
+#End Region
+
+#Region " globalSetup_Navigator() "
+
+    ''' <summary>
+    ''' Rebuilds the navigator groups from settings. Panels are removed before the groups are
+    ''' cleared. Dashboard and Pipeline come first when enabled and are never marked selected here.
+    ''' </summary>
+    Friend Sub globalSetUpNavigation(ByVal theNavigator As PureComponents.Navigator.Navigator)
+        '
+        ' Set up the explorer bar
+        '
+        Dim NavGroup As PureComponents.Navigator.Group
+        For Each NavGroup In theNavigator.Groups
+            NavGroup.RemovePanel()
+        Next
+        theNavigator.Groups.Clear()
+        Dim Index As Integer
+        Dim GroupName As String
+        Dim GroupVisible As Boolean
+        Dim GroupLabelIndex As Integer
+
+        If globalSettings.NavigationDashboard Then
+            NavGroup = theNavigator.Groups.Add("Dashboard")
+        End If
+        If globalSettings.NavigationPipeline Then
+            NavGroup = theNavigator.Groups.Add("Pipeline")
+        End If
+
+        ' NavigationOrder lists label indices for positions 1 to 80 in display order. Hidden
+        ' labels are skipped. A group whose name equals the saved selection is selected.
+        For Index = 1 To 80
+            GroupLabelIndex = globalSettings.NavigationOrder(Index)
+            GroupName = globalLabels.Label(GroupLabelIndex)
+            GroupVisible = globalSettings.NavigationVisible(GroupLabelIndex)
+            If GroupVisible Then
+                NavGroup = theNavigator.Groups.Add(GroupName)
+                If GroupName = globalSettings.NavigationSelectedGroup Then
+                    NavGroup.IsSelected = True
+                End If
+            End If
+        Next Index
+
+    End Sub
+
+    ''' <summary>
+    ''' Fields can share a caption (Stage is 12 and 51): the group shown is the visible one. 0 when
+    ''' no visible field has the caption.
+    ''' </summary>
+    Friend Function globalNavigationIndex(ByVal theGroupName As String) As Integer
+        Dim theIndex As Integer
+        For theIndex = globalLabels.FieldCount To 1 Step -1
+            If globalSettings.NavigationVisible(theIndex) AndAlso globalLabels.Label(theIndex) = theGroupName Then Exit For
+        Next
+        Return theIndex
+    End Function
+
+    ''' <summary>
+    ''' Images 0 and 1 belong to the values 0 and -1. Other indices shift up by one, so 1 uses image
+    ''' 2. An index above the image count leaves ImageIndex unchanged.
+    ''' </summary>
+    Private Sub NavGroupIcon(ByVal theIndex As Integer, ByRef theGroup As PureComponents.Navigator.Group, ByVal theImgList As System.Windows.Forms.ImageList)
+        If theIndex = 0 Then
+            theGroup.ImageIndex = 0
+        ElseIf theIndex = -1 Then
+            theGroup.ImageIndex = 1
+        Else
+            If theIndex <= theImgList.Images.Count Then
+                theGroup.ImageIndex = theIndex + 1
+            End If
+        End If
+    End Sub
+
+#End Region
+
+#Region " global_JudgementDescription() "
+    ''' <summary>
+    ''' Returns a description based on a judgement value from 0 (Worst Possible) to 100 (Best Possible).
+    ''' </summary>
+    ''' <param name="theJudgementValue">Judgemenet value from 0 to 100</param>
+    ''' <returns>Judgement description as a string</returns>
+    ''' <remarks></remarks>
+    Friend Function globalJudgementDescription(ByVal theJudgementValue As Integer) As String
+        '
+        ' Returns a description based on a judgement value from 0 (Worst Possible) to 100 (Best Possible).
+        '
+        Dim myJudgementDescription As String = ""
+        ' Bands are inclusive, so 60 is Neutral and 61 is Positive. Values below 0 or above 100
+        ' return "".
+        Select Case theJudgementValue
+            Case 0 To 10 : Return "Worst Possible"
+            Case 11 To 25 : Return "Very Negative"
+            Case 26 To 40 : Return "Negative"
+            Case 41 To 60 : Return "Neutral"
+            Case 61 To 75 : Return "Positive"
+            Case 76 To 90 : Return "Very Positive"
+            Case 91 To 100 : Return "Best Possible"
+            Case Else
+        End Select
+        Return myJudgementDescription
+
+    End Function
+    ''' <summary>
+    ''' Returns the index for the richjudgment XML Judgment values based on a judgement value from 0 (Worst Possible) to 100 (Best Possible).
+    ''' </summary>
+    ''' <param name="theJudgementValue">Judgemenet value from 0 to 100</param>
+    ''' <returns>Judgement index as an integer (0-6)</returns>
+    ''' <remarks></remarks>
+    Friend Function globalJudgementIndex(ByVal theJudgementValue As Integer) As Integer
+        globalJudgementIndex = 0
+        ' Select Case takes the first matching band, so 75 gives 4. Values outside 0 to 100 return
+        ' 0.
+        Select Case theJudgementValue
+            Case 0 To 10 : Return 0 '"Worst Possible"
+            Case 11 To 25 : Return 1 '"Very Negative"
+            Case 26 To 40 : Return 2 '"Negative"
+            Case 41 To 60 : Return 3 '"Neutral"
+            Case 61 To 75 : Return 4 '"Positive"
+            Case 75 To 90 : Return 5 '"Very Positive"
+            Case 91 To 100 : Return 6 '"Best Possible"
+            Case Else
+        End Select
+    End Function
+#End Region
+
+#Region " BuildCSVString() "
+    ''' <summary>
+    ''' Appends theStringToAdd with theDelimiter in front, so a line started from "" begins with the
+    ''' delimiter. ("a", ",", "x, y") gives a,"x, y".
+    ''' </summary>
+    Public Function BuildDelimitedString(ByVal theSourceString As String, ByVal theDelimiter As String, ByVal theStringToAdd As String) As String
+        '
+        ' Add a csv right field to a csv string
+        '
+        Dim TheRecord As String = theStringToAdd
+        ' Only comma-delimited output quotes a field, and only when the field contains a comma.
+        If theDelimiter = "," And InStr(TheRecord, ",", CompareMethod.Text) > 0 Then
+            TheRecord = """" & TheRecord.Replace("""", """""") & """"
+        End If
+        ' CRLF is replaced first, so a Windows line break becomes one space, not two.
+        TheRecord = TheRecord.Replace(vbCrLf, " ")
+        TheRecord = TheRecord.Replace(vbCr, " ")
+        TheRecord = TheRecord.Replace(vbLf, " ")
+        ' Trim runs after quoting, so spaces inside the quotes are kept.
+        TheRecord = TheRecord.Trim
+        BuildDelimitedString = theSourceString & theDelimiter & TheRecord
+
+    End Function
+    ''' <summary>
+    ''' Works as the overload above, but AllowCRLF True keeps line breaks in the field.
+    ''' </summary>
+    Public Function BuildDelimitedString(ByVal theSourceString As String, ByVal theDelimiter As String, ByVal theStringToAdd As String, ByVal AllowCRLF As Boolean) As String
+        '
+        ' Add a csv right field to a csv string
+        '
+        Dim TheRecord As String = theStringToAdd
+        If theDelimiter = "," And InStr(TheRecord, ",", CompareMethod.Text) > 0 Then
+            TheRecord = """" & TheRecord.Replace("""", """""") & """"
+        End If
+        If Not AllowCRLF Then
+            TheRecord = TheRecord.Replace(vbCrLf, " ")
+            TheRecord = TheRecord.Replace(vbCr, " ")
+            TheRecord = TheRecord.Replace(vbLf, " ")
+        End If
+        TheRecord = TheRecord.Trim
+        BuildDelimitedString = theSourceString & theDelimiter & TheRecord
+
+
+    End Function
+
+#End Region
+
+#Region " Outlook "
+
+#Region " CreateOutLookTask() "
+    ''' <summary>
+    ''' Opens a new Outlook task filled from the current opportunity, with its text as the body and
+    ''' Data(1) as the subject. Logs on first when needed. Shows a message and returns False when
+    ''' logon or creation fails.
+    ''' </summary>
+    Friend Function CreateOutLookTask() As Boolean
+
+        Dim isValid As Boolean
+        Dim FullNotes As String
+        Cursor.Current = Cursors.WaitCursor
+        Dim mySafeTaskItem As Redemption.SafeTaskItem
+        Dim myTaskItem As Object
+        CreateOutLookTask = False
+
+        If Not globalOutlook.Connected Then
+            isValid = globalOutlook.Logon()
+            If Not isValid Then
+                MessageBox.Show(globalOutlook.ErrorMessage, "Outlook Logon...Task", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                Exit Function
+            End If
+        End If
+
+        Try
+            myTaskItem = globalOutlook.oApp.CreateItem(OlItemType.olTaskItem)
+            mySafeTaskItem = New Redemption.SafeTaskItem
+            ' The Outlook item is wrapped in a Redemption SafeTaskItem, and its fields are set
+            ' through that wrapper.
+            mySafeTaskItem.Item = myTaskItem
+            FullNotes = globalOpportunity.Opportunity.ToString & vbCrLf & vbCrLf
+
+            mySafeTaskItem.body = FullNotes
+            mySafeTaskItem.Subject = globalOpportunity.Opportunity.Data(1)
+            mySafeTaskItem.Display()
+            myTaskItem = Nothing
+            CreateOutLookTask = True
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Create Outlook Task...", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            CreateOutLookTask = False
+        End Try
+
+        Cursor.Current = Cursors.Default
+
+    End Function
+#End Region
+
+#Region " CreateOutlookTask(....) "
+    ''' <summary>
+    ''' With Save True the task is stored without being shown; otherwise it is opened for editing.
+    ''' </summary>
+    Friend Function CreateOutLookTask(ByVal StartTime As Date, _
+        ByVal EndTime As Date, _
+            ByVal ReminderMinutes As Integer, ByVal Subject As String, _
+            ByVal Message As String, _
+            ByVal Include_Sales_Details As Boolean, ByVal Save As Boolean) As Boolean
+
+        Dim isValid As Boolean
+        Dim FullNotes As String
+        Cursor.Current = Cursors.WaitCursor
+        Dim mySafeTaskItem As Redemption.SafeTaskItem
+        Dim myTaskItem As Object
+        CreateOutLookTask = False
+
+        If Not globalOutlook.Connected Then
+            isValid = globalOutlook.Logon()
+            If Not isValid Then
+                MessageBox.Show(globalOutlook.ErrorMessage, "Outlook Logon...Task", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                Exit Function
+            End If
+        End If
+
+        Try
+            myTaskItem = globalOutlook.oApp.CreateItem(OlItemType.olTaskItem)
+            mySafeTaskItem = New Redemption.SafeTaskItem
+            mySafeTaskItem.Item = myTaskItem
+            FullNotes = Message & vbCrLf
+            If Include_Sales_Details Then
+                FullNotes = FullNotes & globalOpportunity.Opportunity.ToString & vbCrLf
+            End If
+            mySafeTaskItem.body = FullNotes
+            mySafeTaskItem.Subject = Subject
+
+            mySafeTaskItem.startdate = StartTime
+            mySafeTaskItem.duedate = EndTime
+
+            If ReminderMinutes > 0 Then
+                mySafeTaskItem.ReminderSet = True
+                ' ReminderTime is an absolute time: 15 minutes before a 09:00 start gives 08:45.
+                ' Zero or negative minutes set no reminder.
+                mySafeTaskItem.ReminderTime = DateAdd(DateInterval.Minute, -ReminderMinutes, StartTime)
+
+            End If
+
+            If Save Then
+                mySafeTaskItem.save()
+            Else
+                mySafeTaskItem.Display()
+            End If
+            mySafeTaskItem = Nothing
+            CreateOutLookTask = True
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Create Outlook Task...", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            CreateOutLookTask = False
+        End Try
+
+        Cursor.Current = Cursors.Default
+
+    End Function
+#End Region
+
+#Region " CreateOutlookAppointment() "
+    ''' <summary>
+    ''' Opens a new appointment filled from the current opportunity. Returns False when logon or
+    ''' creation fails.
+    ''' </summary>
+    Friend Function CreateOutlookAppointment() As Boolean
+        Dim isValid As Boolean
+
+        If Not globalOutlook.Connected Then
+            isValid = globalOutlook.Logon()
+            If Not isValid Then
+                MessageBox.Show(globalOutlook.ErrorMessage, "Outlook Logon...Appointment", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                Exit Function
+            End If
+        End If
+
+        Cursor.Current = Cursors.Default
+
+        Dim MySappt As Object, Sappt As Object, str As String
+
+        CreateOutlookAppointment = False
+        Try
+            MySappt = globalOutlook.oNS.GetDefaultFolder(OlDefaultFolders.olFolderCalendar)
+            Sappt = globalOutlook.oApp.CreateItem(OlItemType.olAppointmentItem)
+            str = ""
+            str = globalOpportunity.Opportunity.ToString & vbCrLf & vbCrLf
+            Sappt.Body = str
+            Sappt.subject = globalOpportunity.Opportunity.Data(1)
+            Sappt.Display()
+            MySappt = Nothing
+            Sappt = Nothing
+            CreateOutlookAppointment = True
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Create Outlook Appointment...", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            CreateOutlookAppointment = False
+        End Try
+
+        Cursor.Current = Cursors.Default
+    End Function
+#End Region
+
+#Region "CreateOutlookAppointment(ByVal theStartTime As Date) "
+    ''' <summary>
+    ''' ReminderMinutesBeforeStart is relative to Start, so unlike the task overload no reminder
+    ''' time is computed here.
+    ''' </summary>
+    Friend Function CreateOutlookAppointment(ByVal StartTime As Date, ByVal EndTime As Date, ByVal ReminderMinutes As Integer, ByVal Subject As String, ByVal Location As String, ByVal Message As String, ByVal Include_Sales_Details As Boolean, ByVal Save As Boolean) As Boolean
+        Dim isValid As Boolean
+        '
+        ' Create an Outlook appointment
+        '
+        If Not globalOutlook.Connected Then
+            isValid = globalOutlook.Logon()
+            If Not isValid Then
+                MessageBox.Show(globalOutlook.ErrorMessage, "Outlook Logon...Appointment", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                Exit Function
+            End If
+        End If
+
+        Cursor.Current = Cursors.Default
+
+        Dim MySappt As Object, Sappt As Object, str As String
+
+        CreateOutlookAppointment = False
+        Try
+            MySappt = globalOutlook.oNS.GetDefaultFolder(OlDefaultFolders.olFolderCalendar)
+            Sappt = globalOutlook.oApp.CreateItem(OlItemType.olAppointmentItem)
+            Dim SafeAppointment As New Redemption.SafeAppointmentItem
+            SafeAppointment.Item = Sappt
+            str = Message & vbCrLf
+            If Include_Sales_Details Then
+                str = str & globalOpportunity.Opportunity.ToString & vbCrLf & vbCrLf
+            End If
+            SafeAppointment.body = str
+            SafeAppointment.Subject = Subject
+            SafeAppointment.location = Location
+            SafeAppointment.Start = StartTime
+            SafeAppointment.End = EndTime
+            If ReminderMinutes > 0 Then
+                SafeAppointment.ReminderSet = True
+                SafeAppointment.ReminderMinutesBeforeStart = ReminderMinutes
+            End If
+            If Save Then
+                SafeAppointment.Save()
+            Else
+                SafeAppointment.Display()
+            End If
+
+            MySappt = Nothing
+            Sappt = Nothing
+            CreateOutlookAppointment = True
+
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Create Outlook Appointment...", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            CreateOutlookAppointment = False
+
+        End Try
+
+        Cursor.Current = Cursors.Default
+
+
+    End Function
+#End Region
+
+#Region " CreateEmail() "
+    ''' <summary>
+    ''' With useBccAddress, the user's own address goes in To and theAddress in Bcc, so the
+    ''' recipients do not see one another. An empty address leaves all recipients blank.
+    ''' </summary>
+    Friend Function CreateEmail(ByVal theAddress As String, ByVal useBccAddress As Boolean) As Boolean
+
+        Dim isValid As Boolean
+        If Not globalOutlook.Connected Then
+            isValid = globalOutlook.Logon()
+            If Not isValid Then
+                MessageBox.Show(globalOutlook.ErrorMessage, "Outlook Logon...Email", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                Exit Function
+            End If
+        End If
+
+        Cursor.Current = Cursors.Default
+
+        Dim myOLFolder As Object, myOLItem As Object
+        CreateEmail = False
+        Try
+            myOLFolder = globalOutlook.oNS.GetDefaultFolder(OlDefaultFolders.olFolderOutbox)
+            myOLItem = globalOutlook.oApp.CreateItem(OlItemType.olMailItem)
+            If theAddress.Length > 0 Then
+                If useBccAddress Then
+                    myOLItem.to = globalSettings.UserInfo.Email
+                    myOLItem.bcc = theAddress
+                Else
+                    myOLItem.To = theAddress
+                End If
+
+            End If
+            myOLItem.Display()
+
+            myOLFolder = Nothing
+            myOLItem = Nothing
+            CreateEmail = True
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Create Outlook Email...", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            CreateEmail = False
+        End Try
+
+        Cursor.Current = Cursors.Default
+
+    End Function
+#End Region
+
+#Region " CreateEmail(...) it has a text body  "
+    ''' <summary>
+    ''' Follows the recipient rules of the overload above and adds a subject and a plain-text body.
+    ''' With Send True the mail is sent without being shown.
+    ''' </summary>
+    Friend Function CreateEmail(ByVal theAddress As String, ByVal Subject As String, ByVal Body As String, ByVal useBccAddress As Boolean, ByVal Send As Boolean) As Boolean
+
+        Dim isValid As Boolean
+        If Not globalOutlook.Connected Then
+            isValid = globalOutlook.Logon()
+            If Not isValid Then
+                MessageBox.Show(globalOutlook.ErrorMessage, "Outlook Logon...Email", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                Exit Function
+            End If
+        End If
+
+        Cursor.Current = Cursors.Default
+
+        Dim myOLFolder As Object, myOLItem As Object
+        CreateEmail = False
+
+        Try
+            myOLFolder = globalOutlook.oNS.GetDefaultFolder(OlDefaultFolders.olFolderOutbox)
+            myOLItem = globalOutlook.oApp.CreateItem(OlItemType.olMailItem)
+
+            Dim SAFEMailItem As Object = CreateObject("Redemption.SafeMailItem")
+            SAFEMailItem.Item = myOLItem
+
+            If theAddress.Length > 0 Then
+                If useBccAddress Then
+                    SAFEMailItem.to = globalSettings.UserInfo.Email
+                    SAFEMailItem.bcc = theAddress
+                Else
+                    SAFEMailItem.To = theAddress
+                End If
+            End If
+
+            ' Resolving turns the entered names into address entries before the message is sent or
+            ' shown.
+            SAFEMailItem.Recipients.ResolveAll()
+
+            SAFEMailItem.Subject = Subject
+            SAFEMailItem.Body = Body
+
+            ' body not formatted
+            If Send Then
+                SAFEMailItem.send()
+            Else
+                SAFEMailItem.Display()
+            End If
+
+            myOLFolder = Nothing
+            myOLItem = Nothing
+            CreateEmail = True
+
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Create Email...", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            CreateEmail = False
+
+        End Try
+
+        Cursor.Current = Cursors.Default
+
+    End Function
+#End Region
+
+#Region " Create(Email(string, CC, Bcc, Subject, TextBody, HTMLBody "
+    ''' <summary>
+    ''' All three recipient fields are set as given, including empty ones.
+    ''' </summary>
+    Friend Function CreateEmail(ByVal theAddress As String, ByVal CC As String, ByVal Bcc As String, ByVal Subject As String, ByVal TextBody As String, ByVal HTMLBody As String, ByVal Send As Boolean) As Boolean
+
+        Dim isValid As Boolean
+        If Not globalOutlook.Connected Then
+            isValid = globalOutlook.Logon()
+            If Not isValid Then
+                MessageBox.Show(globalOutlook.ErrorMessage, "Outlook Logon...Email", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                Exit Function
+            End If
+        End If
+
+        Cursor.Current = Cursors.Default
+
+        Dim myOLFolder As Object, myOLItem As Object
+        CreateEmail = False
+
+        Try
+            myOLFolder = globalOutlook.oNS.GetDefaultFolder(OlDefaultFolders.olFolderOutbox)
+            myOLItem = globalOutlook.oApp.CreateItem(OlItemType.olMailItem)
+
+            Dim SAFEMailItem As Object = CreateObject("Redemption.SafeMailItem")
+            SAFEMailItem.Item = myOLItem
+
+            SAFEMailItem.to = theAddress
+            SAFEMailItem.cc = CC
+            SAFEMailItem.bcc = Bcc
+
+
+            SAFEMailItem.Recipients.ResolveAll()
+
+            SAFEMailItem.Subject = Subject
+            SAFEMailItem.Body = TextBody
+            ' HTMLBody is assigned after Body. In Outlook, setting it switches the item to HTML
+            ' format.
+            If Not String.IsNullOrEmpty(HTMLBody) Then
+                SAFEMailItem.HTMLBody = HTMLBody
+            End If
+            If Send Then
+                SAFEMailItem.send()
+            Else
+                SAFEMailItem.Display()
+            End If
+
+            myOLFolder = Nothing
+            myOLItem = Nothing
+            CreateEmail = True
+
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Create Email...", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            CreateEmail = False
+
+        End Try
+
+        Cursor.Current = Cursors.Default
+
+    End Function
+#End Region
+
+#End Region
+
+End Module
+
+#End Region
