@@ -48,10 +48,7 @@ Partial Public Class formOpportunity
 
     End Sub
 
-    ''' <summary>
-    ''' Despite the name, this handles cboStatus.Click, not a text change.
-    ''' </summary>
-    Private Sub cboStatus_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboStatus.Click
+    Private Sub cboStatus_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboStatus.Click
         If IgnoreClick Then Exit Sub
         StateChanged()
 
