@@ -569,7 +569,7 @@ Public Class clsMailboxManager
     ''' Handles MouseLeave of the number box, not the delete button, and applies the same
     ''' empty-to-"0" rule as Leave.
     ''' </summary>
-    Private Sub btnPipeline_Delete_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtMail_Number.MouseLeave
+    Private Sub txtMail_Number_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtMail_Number.MouseLeave
         If txtMail_Number.TextLength = 0 Then
             txtMail_Number.Text = "0"
         End If

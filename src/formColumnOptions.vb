@@ -234,7 +234,7 @@ Public Class formColumnOptions
     ''' <summary>
     ''' Every slot up to FieldCount is reset to visible, with ColumnOrder(i) = i.
     ''' </summary>
-    Private Sub btnResatAlle_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReset.Click
+    Private Sub btnReset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReset.Click
         ' reset the key fields to be visible in the correct order
 
         ' reset the arrays 

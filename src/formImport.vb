@@ -612,7 +612,7 @@ Public Class formImport
   End Sub
 #End Region
 
-  Private Sub ListView2_ItemDrag(ByVal sender As Object, ByVal e As System.Windows.Forms.ItemDragEventArgs) Handles listColumns.ItemDrag
+  Private Sub listColumns_ItemDrag(ByVal sender As Object, ByVal e As System.Windows.Forms.ItemDragEventArgs) Handles listColumns.ItemDrag
     'On Drag: We're getting the Item we are dragign which is represented by e.Item 
     'NOTE:  This can be any type of object listview, a listbox, a treeview..
     If IsNothing(e) Then Exit Sub

@@ -65,7 +65,7 @@ Public Class formMessage_Save
     ''' <summary>
     ''' SelectedIndexChanged also fires when the selection is cleared, leaving no index to read.
     ''' </summary>
-    Private Sub ListView1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListView1.SelectedIndexChanged
+    Private Sub ListView1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListView1.SelectedIndexChanged
         If Me.ListView1.SelectedIndices Is Nothing Then Exit Sub
         If Me.ListView1.SelectedIndices.Count = 0 Then Exit Sub
 

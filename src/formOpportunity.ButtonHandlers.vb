@@ -62,7 +62,7 @@ Partial Public Class formOpportunity
 
     End Sub
 
-    Private Sub rib_Outlook_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rib_Contacts.Click
+    Private Sub rib_Contacts_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rib_Contacts.Click
         Me.Cursor = Cursors.WaitCursor
         Me.ClsOutlookSelector1.TabSentMe = True
         Me.ClsOutlookSelector1.Prepare()

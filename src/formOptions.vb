@@ -163,7 +163,7 @@ Public Class formOptions
         ResetDateTimeStamp()
     End Sub
 
-    Private Sub cboTimeStampFormat_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboDateStampFormat.SelectedIndexChanged
+    Private Sub cboDateStampFormat_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboDateStampFormat.SelectedIndexChanged
         ResetDateTimeStamp()
     End Sub
 
