@@ -34,6 +34,17 @@ Public Class PocketPCTests
                 Assert.Equal(2, opened.Pipeline.Opportunities.Count)
                 opened.Pipeline.Dirty = False
                 opened.Close()
+
+                ' A checked file that has left the device before Open is pressed gets a message.
+                Answer(Of formPPCDialog)(Sub(f)
+                                             f.listPPCItems.FindItemWithText(name).Checked = True
+                                             IO.File.Delete(Path.Combine(Path.Combine(device, "My Documents"), name))
+                                             AnswerMessage(DialogResult.OK)
+                                             f.btnOpen.RaiseClick()
+                                             f.btnCancel.RaiseClick()
+                                         End Sub)
+                Main.rbtn_Pipeline_Pocket_Open.RaiseClick()
+                Assert.Contains(name, LastMessage)
             End Sub)
     End Sub
 

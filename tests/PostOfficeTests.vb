@@ -21,8 +21,19 @@ Public Class PostOfficeTests
                 ' Save a pipeline into mailbox 1, list it and open it again.
                 common.globalSettings.Mailbox_Number = 1
                 Dim w As formPipeline = NewPipelineWindow("Acme deal", "Globex deal")
+                ' A mailbox number too big for an Integer gets the program's messages, not an exception.
+                Answer(Of formMailboxSave)(Sub(f)
+                                               f.ClsMailboxManager1.panPO.Controls("txtMail_Number").Text = "99999999999"
+                                               f.ClsMailboxManager1.btnPipeline_Display.RaiseClick()
+                                               f.btnSave.RaiseClick()
+                                           End Sub)
+                AnswerMessage(DialogResult.OK)
+                AnswerMessage(DialogResult.OK)
+                Main.rbtn_Pipeline_Mailbox_Save.RaiseClick()
+                Assert.Contains("not successful", LastMessage)
                 Answer(Of formMailboxSave)(Sub(f)
                                                f.txtPipelineName.TextBox.Text = "Team pipeline"
+                                               f.txtComments.TextBox.Text = "Q3 ^ forecast"
                                                f.btnSave.RaiseClick()
                                            End Sub)
                 AnswerMessage(DialogResult.OK)
@@ -34,6 +45,7 @@ Public Class PostOfficeTests
                 Answer(Of formMailboxOpen)(Sub(f)
                                                f.ClsMailboxManager1.btnPipeline_Display.RaiseClick()
                                                listed = f.ClsMailboxManager1.ListView1.Items.Count
+                                               Assert.Equal("Q3 ^ forecast", f.ClsMailboxManager1.ListView1.Items(0).SubItems(6).Text)
                                                f.ClsMailboxManager1.ListView1.Items(0).Checked = True
                                                f.btnContinue.RaiseClick()
                                            End Sub)
@@ -51,9 +63,11 @@ Public Class PostOfficeTests
                                                AnswerMessage(DialogResult.OK)
                                                AnswerMessage(DialogResult.OK)
                                                f.ClsMailboxManager1.btnPipeline_Delete.RaiseClick()
+                                               listed = f.ClsMailboxManager1.ListView1.Items.Count
                                                f.btnCancel.RaiseClick()
                                            End Sub)
                 Main.rbtn_Pipeline_Mailbox_Open.RaiseClick()
+                Assert.Equal(0, listed)
                 Answer(Of formMailboxOpen)(Sub(f)
                                                AnswerMessage(DialogResult.OK)
                                                f.ClsMailboxManager1.btnPipeline_Display.RaiseClick()
