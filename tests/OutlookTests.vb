@@ -78,6 +78,11 @@ Public Class OutlookTests
                                                    Dim subject As String = kind
                                                    Answer(Of form_JournalAppointment)(Sub(t)
                                                                                           t.Subject.Text = subject
+                                                                                          ' A start that is no time leaves the duration empty rather than throw.
+                                                                                          Dim start As String = t.cboStart.Text
+                                                                                          t.cboStart.Text = "abc"
+                                                                                          Raise(t.cboStart, "OnLeave", EventArgs.Empty)
+                                                                                          t.cboStart.Text = start
                                                                                           AnswerMessage(DialogResult.OK)
                                                                                           t.DialogResult = DialogResult.OK
                                                                                       End Sub)
@@ -109,6 +114,7 @@ Public Class OutlookTests
         Directory.CreateDirectory(inbox)
         IO.File.WriteAllText(Path.Combine(inbox, "mail.xml"), "<item><Subject>Team pipeline</Subject><SenderName>Sam</SenderName>" & _
             "<Attachment name=""Team.xml"">" & Convert.ToBase64String(Text.Encoding.UTF8.GetBytes(p.xmlString())) & "</Attachment></item>")
+        Dim temps() As String = Directory.GetFiles(Path.GetTempPath, "tmp*.tmp")
         Run(Sub()
                 Answer(Of formOutlookDialog)(Sub(f)
                                                  Dim tree As TreeView = CType(f.Controls.Find("treeInBox", True)(0), TreeView)
@@ -124,6 +130,8 @@ Public Class OutlookTests
                 Assert.Equal(2, w.Pipeline.Opportunities.Count)
                 w.Close()
             End Sub)
+        ' The empty temp file behind the saved attachment's name is gone.
+        Assert.Empty(Directory.GetFiles(Path.GetTempPath, "tmp*.tmp").Except(temps))
     End Sub
 
     <Fact>
@@ -149,6 +157,10 @@ Public Class OutlookTests
                                                Assert.Equal(1, list.Items.Count)
                                                list.Items(0).Selected = True
                                                Raise(list, "OnClick", EventArgs.Empty)
+                                               ' The contact added to Outlook is selected again by its ID after the move.
+                                               AnswerMessage(DialogResult.OK)
+                                               Raise(f.ClsOutlookSelector1.Controls.Find("btnOutlookAdd", True)(0), "OnClick", EventArgs.Empty)
+                                               Assert.Equal(1, list.SelectedItems.Count)
                                                f.dnbManager.Bars("barStatus").Items("btnSave").RaiseClick()
                                            End Sub)
                 Main.rbtn_Opp_Edit.RaiseClick()
