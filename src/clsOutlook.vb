@@ -207,9 +207,8 @@ Public Class clsOutlook
         Try
             ' The Redemption wrapper sends through the Outlook item so the send does not trigger
             ' the Outlook security prompt.
-            oMsg = CreateObject("SafeMailItem")
-            ' 0 is olMailItem.
-            oMail = oApp.CreateItem(0)
+            oMsg = CreateObject("Redemption.SafeMailItem")
+            oMail = oApp.CreateItem(olMailItem)
             oMsg.Item = oMail
             oMsg.Recipients.Add(theAddress)
             ' Recipients are resolved before Send so the address is checked against the address
@@ -218,13 +217,15 @@ Public Class clsOutlook
             oMsg.Subject = theSubject
             oMsg.Body = theBody
             oMsg.Send()
+            myReturn = True
 
         Catch exc As Exception
+            ErrorMessage = exc.Message
+            myReturn = False
         End Try
 
         oMsg = Nothing
         oMail = Nothing
-        myReturn = True
         Cursor.Current = Cursors.Default
         Return myReturn
 
@@ -346,6 +347,7 @@ Public Class clsOutlook
                 oApp = Nothing
             Catch
             End Try
+            Connected = False
         End If
     End Sub
 #End Region
