@@ -79,7 +79,7 @@ Public Class clsMailboxManager
         End If
 
         ' Check if the mailbox number and password are non zero
-        If Not Integer.TryParse(txtMail_Number.Text, Number) Then Number = 0
+        Number = Mailbox_Number
         ' Zero is what the Leave and MouseLeave handlers put into an empty box, so it stands for
         ' "no number entered".
         If Number = 0 Or txtMail_Password.Text.Length = 0 Then

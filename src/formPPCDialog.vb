@@ -267,7 +267,6 @@ Public Class formPPCDialog
         ' the device is back.
         AddHandler myRAPI.RAPIDisconnected, New RAPIConnectedHandler(AddressOf DeviceDisconnected)
         Connect()
-        Timer1.Enabled = (myRAPI.Connected = False)
         If myRAPI.Connected = False Then Timer1.Start()
     End Sub
 

@@ -88,8 +88,9 @@ Public Class form_Task
             dateReminder.Value = Task.ReminderDate.Date
             cboReminder.Text = TimeString_Rounded(Task.ReminderDate)
         Else
-            dateReminder.Value = If(Date.Now.Hour = 23 AndAlso Date.Now.Minute > 30, Today.AddDays(1), Today())
-            cboReminder.Text = TimeString_Rounded(Date.Now)
+            Dim load_time As Date = Date.Now
+            dateReminder.Value = If(load_time.Hour = 23 AndAlso load_time.Minute > 30, load_time.Date.AddDays(1), load_time.Date)
+            cboReminder.Text = TimeString_Rounded(load_time)
         End If
         start_Date.Value = Task.Start
         end_Date.Value = Task.EndTime

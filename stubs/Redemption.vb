@@ -182,7 +182,6 @@ Namespace Redemption
         End Property
     End Class
 
-
     Public Class SafeAppointmentItem
         Inherits SafeItem
 
