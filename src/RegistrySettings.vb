@@ -298,10 +298,10 @@ Public Class RegistrySettings
         Registry.SaveSetting(myAppName, "FY", "Month", FY_Start_Month.ToString)
         Registry.SaveSetting(myAppName, "FY", "DayOfMonth", FY_Start_Day.ToString)
         Registry.SaveSetting(myAppName, "Post Office", "Name", PO_Name)
-        Registry.SaveSetting(myAppName, "Post Office", "Password", PO_Password)
+        Registry.SaveSetting(myAppName, "Post Office", "Password", Protect(PO_Password))
         Registry.SaveSetting(myAppName, "Post Office", "POEmail", PO_Email)
         Registry.SaveSetting(myAppName, "Post Office", "Mailbox", Me.Mailbox_Number.ToString)
-        Registry.SaveSetting(myAppName, "Post Office", "MailboxPassword", Me.Mailbox_Password)
+        Registry.SaveSetting(myAppName, "Post Office", "MailboxPassword", Protect(Me.Mailbox_Password))
         Registry.SaveSetting(myAppName, "Post Office", "MailboxEmail", Me.Mailbox_Email)
         Registry.SaveSetting(myAppName, "Post Office", "MailboxName", Me.Mailbox_Name)
         Registry.SaveSetting(myAppName, "Alerts", "Show", Me.Show_Alerts.ToString)
@@ -388,10 +388,10 @@ Public Class RegistrySettings
         FY_Start_Day = CInt(Registry.GetSetting(myAppName, "FY", "DayOfMonth", "1"))
         FY_Start_Of_Year = FY_Year.SetFYStart(FY_Start_Month, FY_Start_Day)
         PO_Name = CStr(Registry.GetSetting(myAppName, "Post Office", "Name", ""))
-        PO_Password = CStr(Registry.GetSetting(myAppName, "Post Office", "Password", ""))
+        PO_Password = Unprotect(CStr(Registry.GetSetting(myAppName, "Post Office", "Password", "")))
         PO_Email = CStr(Registry.GetSetting(myAppName, "Post Office", "POEmail", ""))
         Me.Mailbox_Number = CInt(Registry.GetSetting(myAppName, "Post Office", "Mailbox", "0"))
-        Me.Mailbox_Password = CStr(Registry.GetSetting(myAppName, "Post Office", "MailboxPassword", ""))
+        Me.Mailbox_Password = Unprotect(CStr(Registry.GetSetting(myAppName, "Post Office", "MailboxPassword", "")))
         Me.Mailbox_Email = CStr(Registry.GetSetting(myAppName, "Post Office", "MailboxEmail", ""))
         Me.Mailbox_Name = CStr(Registry.GetSetting(myAppName, "Post Office", "MailboxName", ""))
         Me.Show_Alerts = Boolean.Parse(Registry.GetSetting(myAppName, "Alerts", "Show", "True"))
@@ -429,6 +429,17 @@ Public Class RegistrySettings
             DisplayStringToWidth = CInt(parseCommand(2))
         Catch e As Exception
             DisplayStringToWidth = thedefaultWidth
+        End Try
+    End Function
+    ' The passwords are stored encrypted for this user (DPAPI); one stored before that is read as it stands.
+    Private Function Protect(ByVal thePassword As String) As String
+        Return Convert.ToBase64String(System.Security.Cryptography.ProtectedData.Protect(System.Text.Encoding.UTF8.GetBytes(thePassword), Nothing, System.Security.Cryptography.DataProtectionScope.CurrentUser))
+    End Function
+    Private Function Unprotect(ByVal theStoredString As String) As String
+        Try
+            Return System.Text.Encoding.UTF8.GetString(System.Security.Cryptography.ProtectedData.Unprotect(Convert.FromBase64String(theStoredString), Nothing, System.Security.Cryptography.DataProtectionScope.CurrentUser))
+        Catch e As Exception
+            Return theStoredString
         End Try
     End Function
     Private Function StringToVisible(ByVal theRegistryString As String, ByVal thedefaultVisibility As Boolean) As Boolean

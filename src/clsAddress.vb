@@ -282,13 +282,14 @@ Public Class clsAddress
                         Address(5) = mylines(2)
                     End If
 
-                Case 4 'should be 4 lines, with a city/state/country line, and the home country is listed
-                    Address(0) = mylines(0)
-                    Address(1) = mylines(1)
-                    Address(2) = GetUSCity(mylines(2))
-                    Address(3) = GetUSState(mylines(2))
-                    Address(4) = GetUSPostalCode(mylines(2))
-                    Address(5) = mylines(3)
+                Case 4 To 6 '4 to 6 lines, with a city/state/country line, and the home country is listed
+                    ' Lines before the street are joined into the name with ", ".
+                    Address(0) = String.Join(", ", mylines, 0, mylines.Length - 3)
+                    Address(1) = mylines(mylines.Length - 3)
+                    Address(2) = GetUSCity(mylines(mylines.Length - 2))
+                    Address(3) = GetUSState(mylines(mylines.Length - 2))
+                    Address(4) = GetUSPostalCode(mylines(mylines.Length - 2))
+                    Address(5) = mylines(mylines.Length - 1)
 
                 Case Else
                     Address(0) = ""

@@ -83,7 +83,7 @@ Public Class formDataCenterManager
             MyResult = True
         End If
 
-        Me.MailboxesChanged = False
+        If MyResult Then Me.MailboxesChanged = False
         Return MyResult
 
     End Function

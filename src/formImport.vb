@@ -190,8 +190,7 @@ Public Class formImport
       Exit Sub
     End Try
     strLine = LineInput_Field_Aware()
-    ' An empty file, or one whose first line is not ended by a line break, reaches end of stream
-    ' on the first read and stops here.
+    ' An empty file reaches end of stream on the first read and stops here.
     If sr_EOF Then
       Me.Cursor = Cursors.Default
       MessageBox.Show("Unable to convert this text from " & Me.rawData.DataSetName & " into fields: " & vbCrLf & strLine, "Open Text File", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -329,8 +328,8 @@ Public Class formImport
     EndOfRow = False
     Do Until EndOfRow
 
-      ' Peek returns -1 once the stream is exhausted, and sr_EOF is set only then. A line returned
-      ' with sr_EOF still False was ended by a line break.
+      ' Peek returns -1 once the stream is exhausted. sr_EOF is set only when nothing is left to
+      ' return, so a last line without a line break is returned first.
       If sr.Peek > 0 Then
         ch = sr.Read
         Select Case ch
@@ -354,7 +353,7 @@ Public Class formImport
         End Select
       Else
         EndOfRow = True
-        sr_EOF = True
+        If tf.Length = 0 Then sr_EOF = True
       End If
     Loop
 

@@ -314,12 +314,12 @@ Public Class formReport
 
         Try
             If Navigator.Visible = True Then
+                If common.globalSettings.NavigationDashboard And Navigator.Groups.Count > 1 Then Navigator.Groups.RemoveAt(0) 'this accomidates for the Dashboard grouping
                 If Navigator.Groups.Count > 0 Then
-                    ' The first group is selected before the Dashboard group at index 0 is
-                    ' dropped. The Dashboard group is kept when it is the only group.
+                    ' The Dashboard group at index 0 is dropped before the first group left is
+                    ' selected. The Dashboard group is kept when it is the only group.
                     Navigator.SelectedGroup = Navigator.Groups(0)
                 End If
-                If common.globalSettings.NavigationDashboard And Navigator.Groups.Count > 1 Then Navigator.Groups.RemoveAt(0) 'this accomidates for the Dashboard grouping
             End If
         Catch ex As Exception
             'Do nothing....

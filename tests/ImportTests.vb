@@ -11,7 +11,8 @@ Public Class ImportTests
         Dim file As String = TempFile(".csv")
         ' The import keeps its log of unread lines on the desktop.
         Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory))
-        IO.File.WriteAllLines(file, New String() {"Name,Company", "Acme deal,Acme", "Globex deal,Globex"})
+        ' The last line has no line break after it.
+        IO.File.WriteAllText(file, "Name,Company" & vbCrLf & "Acme deal,Acme" & vbCrLf & "Globex deal,Globex")
         Run(Sub()
                 ' The file's name typed into the file dialog's box, then Open.
                 Answer(Of Form)(Sub(f)

@@ -195,4 +195,25 @@ Public Class PostOfficeTests
         Assert.Equal(0, Listed(1, "secret"))
     End Sub
 
+    <Fact>
+    Public Sub A_mailbox_move_the_Data_Center_refused_is_saved_with_the_next_save()
+        Run(Sub()
+                NewPostOffice()
+                InDataCenterManager(Sub(m)
+                                        m.btnPO_Mailbox_List.RaiseClick()
+                                        m.TreeView1.SelectedNode = m.TreeView1.Nodes(0).Nodes(1)
+                                        m.btnMailbox_Indent.PerformClick()
+                                        ' The post office password was changed elsewhere: the save is refused, and Cancel stays.
+                                        Call New DataCenter.DataCenter().PO_Modify("", "North", "secret", "other", "")
+                                        AnswerMessage(DialogResult.Cancel)
+                                        m.btnSave.RaiseClick()
+                                        Assert.Contains("not successful", LastMessage)
+                                        Call New DataCenter.DataCenter().PO_Modify("", "North", "other", "secret", "")
+                                        AnswerMessage(DialogResult.OK)
+                                        m.btnSave.RaiseClick()
+                                    End Sub)
+            End Sub)
+        Assert.Contains("2^Mailbox 2^^secret^1^", New DataCenter.DataCenter().PO_Mailboxes_List("", "North", "secret"))
+    End Sub
+
 End Class

@@ -10,9 +10,14 @@ Public Class SettingsAndMendsTests
                 common.globalSettings.PO_Name = "North"
                 common.globalSettings.SaveSettings()
                 common.globalSettings.PO_Name = "South"
+                common.globalSettings.PO_Password = "secret"
                 common.globalSettings.SaveSettings()
             End Sub)
-        Assert.Equal("South", New RegistrySettings().PO_Name)
+        Dim settings As New RegistrySettings()
+        Assert.Equal("South", settings.PO_Name)
+        ' The post office password reads back, but is not stored as typed.
+        Assert.Equal("secret", settings.PO_Password)
+        Assert.NotEqual("secret", New CSettings(False).GetSetting(Environment.UserName, "Post Office", "Password", ""))
     End Sub
 
     <Fact>
@@ -34,15 +39,19 @@ Public Class SettingsAndMendsTests
                 acme.Data(common.globalLabels.ContactIndex) = "Jo Jones"
                 acme.Data(common.globalLabels.AddressIndex) = "1 Main St" & vbCrLf & "Suite 5" & vbCrLf & "Springfield, IL 62704"
                 CType(w.Pipeline.Opportunities(3), Opportunity).Data(common.globalLabels.AddressIndex) = "2 Elm St" & vbCrLf & "Dover, DE 19901"
+                ' A five-line address keeps its street, city and country.
+                CType(w.Pipeline.Opportunities(2), Opportunity).Data(common.globalLabels.AddressIndex) = "Globex" & vbCrLf & "Floor 2" & vbCrLf & "3 Oak St" & vbCrLf & "Salem, OR 97301" & vbCrLf & "Canada"
                 w.ListView1.Items(0).Selected = True
+                w.ListView1.Items(1).Selected = True
                 w.ListView1.Items(2).Selected = True
                 Answer(Of formJournalEntry)(Sub(f) f.DialogResult = DialogResult.OK)
                 w.Opportunity_MailMerge_Contacts(False)
                 Dim lines() As String = Split(Clipboard.GetText, vbCrLf)
-                Assert.Equal(3, lines.Length)
+                Assert.Equal(4, lines.Length)
                 Assert.Equal(New Opportunity().Mailmerge_Contact_Labels(","), lines(0))
                 Assert.StartsWith("Jo,Jones,1 Main St,Suite 5,", lines(1))
-                Assert.StartsWith(",,2 Elm St,,", lines(2))
+                Assert.Contains(",3 Oak St,Salem,OR,97301,Canada", lines(2))
+                Assert.StartsWith(",,2 Elm St,,", lines(3))
                 w.Pipeline.Dirty = False
                 w.Close()
             End Sub)
