@@ -138,7 +138,8 @@ Public Class formDataCenterManager
 
             Cursor.Current = Cursors.WaitCursor
             Try
-                SaveMessage = myDC.Mailbox_Update(myPass.Tergo("Modify_Mailbox"), PO_Name, TheBox.Name, TheBox.Number, OldPassword, TheBox.Password, TheBox.EmailAddress)
+                ' The packed box holds only number and password; name and e-mail go back as the Data Center gave them.
+                SaveMessage = myDC.Mailbox_Update(myPass.Tergo("Modify_Mailbox"), PO_Name, strArr(1), TheBox.Number, OldPassword, TheBox.Password, strArr(2))
                 If InStr(SaveMessage, "not successful") Then
                     MyResult = False
                 Else

@@ -770,7 +770,7 @@ Public Class formImport
       Me.ListLabels.SelectedItems(0).SubItems(2).Text = ""
     End If
     Me.ListLabels.SelectedItems(0).SubItems(2).Text = Me.ListLabels.SelectedItems(0).SubItems(2).Text & Me.txtConstant.TextBox.Text
-    Me.ListLabels.SelectedItems(0).Tag = Me.ListLabels.SelectedItems(0).Tag & "^" & Me.txtConstant.TextBox.Text
+    Me.ListLabels.SelectedItems(0).Tag = Me.ListLabels.SelectedItems(0).Tag & "^'" & Me.txtConstant.TextBox.Text
     Me.txtConstant.TextBox.Text = ""
     _Refresh_ListLabel_Example()
   End Sub
@@ -811,8 +811,9 @@ Public Class formImport
     For i = 0 To 24
 
       ' Tag holds the mapping as "^"-separated tokens. A number of 0 or more is a source column
-      ' index; -1, -2 and -3 are the space, comma and newline markers; anything non-numeric is a
-      ' constant. Tags start out empty, so the leading empty token adds nothing.
+      ' index; -1, -2 and -3 are the space, comma and newline markers; a constant follows a "'", so
+      ' one made of digits is not read as a column. Tags start out empty, so the leading empty token
+      ' adds nothing.
       aa = Split(ListLabels.Items(i).Tag, "^")
       strLine = ""
       If Not IsNothing(aa) Then
@@ -836,7 +837,7 @@ Public Class formImport
                 strLine = strLine.Trim
             End Select
           Else
-            strLine = strLine & a
+            strLine = strLine & Mid(a, 2)
           End If
         Next a
       End If
@@ -901,7 +902,7 @@ Public Class formImport
                 strLine = strLine.Trim
             End Select
           Else
-            strLine = strLine & a
+            strLine = strLine & Mid(a, 2)
           End If
 
         Next a

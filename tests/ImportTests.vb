@@ -44,6 +44,11 @@ Public Class ImportTests
                 mouse.Start()
                 GetType(ListView).GetMethod("OnItemDrag", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(import.listColumns, New Object() {New ItemDragEventArgs(MouseButtons.Left, import.listColumns.Items(1))})
 
+                ' A constant made of digits (7) is given to field 3 of every opportunity as it is.
+                import.ListLabels.Items(2).Selected = True
+                import.txtConstant.TextBox.Text = "7"
+                import.btn_Add_Constant.RaiseClick()
+
                 import.btnContinue.RaiseClick()
                 Dim w As formPipeline = Main.ActivePipelineWindow
                 Dim companies As New List(Of String)
@@ -52,6 +57,7 @@ Public Class ImportTests
                 Next
                 Assert.Contains("Acme", companies)
                 Assert.Contains("Globex", companies)
+                Assert.Equal("7", CType(w.Pipeline.Opportunities(1), Opportunity).Data(3))
                 w.Pipeline.Dirty = False
                 w.Close()
             End Sub)

@@ -193,6 +193,8 @@ Public Class PostOfficeTests
             End Sub)
         Assert.Equal(1, Listed(1, "changed"))
         Assert.Equal(0, Listed(1, "secret"))
+        ' The mailbox keeps its name.
+        Assert.Contains("1^Mailbox 1^", New DataCenter.DataCenter().PO_Mailboxes_List("", "North", "secret"))
     End Sub
 
     <Fact>
